@@ -1,0 +1,53 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox103 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents RemainingTimeAlarmValue As System.Windows.Forms.Label
+    Friend WithEvents RemainingTimeAlarmLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox102 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents RemainingCapAlarmValue As System.Windows.Forms.Label
+    Friend WithEvents RemainingCapAlarmLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox101 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents ManufacturerAccessValue As System.Windows.Forms.Label
+    Friend WithEvents ManufacturerAccessLabel As System.Windows.Forms.Label
+    Friend WithEvents ScanColumn2 As System.Windows.Forms.Label
+    Friend WithEvents LogColumn2 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents ScanColumn1 As System.Windows.Forms.Label
+    Friend WithEvents LogColumn1 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Main_Logo_PictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents StartStopLoggingButton As System.Windows.Forms.Button
+    Friend WithEvents FuelGuageBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ScaningIntervalTimer As System.Windows.Forms.Timer
+    Friend WithEvents KeepScanning As System.Windows.Forms.CheckBox
+    Friend WithEvents RCA_Flash_Arrow As System.Windows.Forms.Timer
+    Friend WithEvents LoggingIntervalTimer As System.Windows.Forms.Timer
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblClock As System.Windows.Forms.Label
+    Friend WithEvents Clock As System.Windows.Forms.Timer
+    Friend WithEvents VoltageChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents TemperatureChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents CurrentChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents VoltageYAxis As System.Windows.Forms.RadioButton
+    Friend WithEvents CurrentYAxis As System.Windows.Forms.RadioButton
+    Friend WithEvents TempYAxis As System.Windows.Forms.RadioButton
+    Friend WithEvents MinYAxisScaleLabel As System.Windows.Forms.Label
+    Friend WithEvents YAxisScaleGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ScaleApplyButton As System.Windows.Forms.Button
+    Friend WithEvents MaxScaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MinScaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MaxYAxisScaleLabel As System.Windows.Forms.Label
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ResultReadBlockRichTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents ReadSMBBlockASCIITextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ReadBlockButton As System.Windows.Forms.Button
+    Friend WithEvents LabelPro11 As System.Windows.Forms.Label
+    Friend WithEvents LabelPro10 As System.Windows.Forms.Label
+    Friend WithEvents ReadBlockSMBSendCommand As System.Windows.Forms.TextBox
+    Friend WithEvents ReadSMBWordGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ReadWordSMBSendCommandButton As System.Windows.Forms.Button
+    Friend WithEvents LabelPro6 As System.Windows.Forms.Label
+    Friend WithEvents ResultReadWordSMB As System.Windows.Forms.TextBox
+    Friend WithEvents LabelPro5 As System.Windows.Forms.Label
+    Friend WithEvents ReadWordSMBSendCommand As System.Windows.Forms.TextBox
+    Friend WithEvents SendSMBCommandGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SMBSendCommandButton As System.Windows.Forms.Button
+    Friend WithEvents LabelPro8 As System.Windows.Forms.Label
+    Friend WithEvents WriteWord1SMB As System.Windows.Forms.TextBox
+    Friend WithEvents LabelPro4 As System.Windows.Forms.Label
+    Friend WithEvents SMBSendCommand As System.Windows.Forms.TextBox
+    Friend WithEvents TwoWordRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents OneWordRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelPro9 As System.Windows.Forms.Label
+    Friend WithEvents WriteWord2SMB As System.Windows.Forms.TextBox
+    Friend WithEvents WriteOneWordSMB As System.Windows.Forms.TextBox
+    Friend WithEvents LabelPro14 As System.Windows.Forms.Label
+    Friend WithEvents ProCalcGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelProCalc5 As System.Windows.Forms.Label
+    Friend WithEvents LabelPro15 As System.Windows.Forms.Label
+    Friend WithEvents LabelPro16 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc15 As System.Windows.Forms.Label
+    Friend WithEvents LabelPro17 As System.Windows.Forms.Label
+    Friend WithEvents LabelPro19 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc7 As System.Windows.Forms.Label
+    Friend WithEvents LabelPro18 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc14 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc0 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc6 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc1 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc13 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc8 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc12 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc2 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc9 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc11 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc3 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc4 As System.Windows.Forms.Label
+    Friend WithEvents LabelProCalc10 As System.Windows.Forms.Label
+    Friend WithEvents CalcButtonF As System.Windows.Forms.Button
+    Friend WithEvents CalcButtonC As System.Windows.Forms.Button
+    Friend WithEvents CalcButtonE As System.Windows.Forms.Button
+End Class

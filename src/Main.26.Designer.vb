@@ -1,0 +1,61 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CalcButtonB As System.Windows.Forms.Button
+    Friend WithEvents CalcButtonClear As System.Windows.Forms.Button
+    Friend WithEvents CalcButton0 As System.Windows.Forms.Button
+    Friend WithEvents CalcButtonD As System.Windows.Forms.Button
+    Friend WithEvents CalcButtonA As System.Windows.Forms.Button
+    Friend WithEvents CalcButton9 As System.Windows.Forms.Button
+    Friend WithEvents CalcButton8 As System.Windows.Forms.Button
+    Friend WithEvents CalcButton7 As System.Windows.Forms.Button
+    Friend WithEvents CalcButton6 As System.Windows.Forms.Button
+    Friend WithEvents CalcButton5 As System.Windows.Forms.Button
+    Friend WithEvents CalcButton4 As System.Windows.Forms.Button
+    Friend WithEvents CalcButton3 As System.Windows.Forms.Button
+    Friend WithEvents CalcButton2 As System.Windows.Forms.Button
+    Friend WithEvents CalcButton1 As System.Windows.Forms.Button
+    Friend WithEvents CalcDecRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents CalcHexRadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents CRCCalc As System.Windows.Forms.GroupBox
+    Friend WithEvents CRCRichTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents LabelPro20 As System.Windows.Forms.Label
+    Friend WithEvents LabelPro21 As System.Windows.Forms.Label
+    Friend WithEvents CRC_LabelPro As System.Windows.Forms.Label
+    Friend WithEvents RegStatusPanel As System.Windows.Forms.Panel
+    Friend WithEvents BatteryPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents FillPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents FuelGuageLabel As System.Windows.Forms.Label
+    Friend WithEvents ArrowPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxPro As System.Windows.Forms.PictureBox
+    Friend WithEvents UsedHardwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DevInfoLabel1 As System.Windows.Forms.Label
+    Friend WithEvents DeviceValue As System.Windows.Forms.Label
+    Friend WithEvents DevInfoLabel2 As System.Windows.Forms.Label
+    Friend WithEvents VerValue As System.Windows.Forms.Label
+    Friend WithEvents DevInfoLabel3 As System.Windows.Forms.Label
+    Friend WithEvents RevValue As System.Windows.Forms.Label
+    Friend WithEvents DevInfoLabel4 As System.Windows.Forms.Label
+    Friend WithEvents BuildValue As System.Windows.Forms.Label
+    Friend WithEvents RelayBoardOnOff As System.Windows.Forms.CheckBox
+    Friend WithEvents FuelGaugeTypeBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents Clear As System.Windows.Forms.Button
+    Friend WithEvents RelayBoardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PresentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AbsentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConnectToAardvarkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConnectionStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents FuelGaugeTypeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents StatViewLabel7 As System.Windows.Forms.Label
+    Friend WithEvents StatViewLabel6 As System.Windows.Forms.Label
+    Friend WithEvents StatViewLabel5 As System.Windows.Forms.Label
+    Friend WithEvents StatViewLabel4 As System.Windows.Forms.Label
+    Friend WithEvents StatViewLabel0 As System.Windows.Forms.Label
+    Friend WithEvents StatViewLabel3 As System.Windows.Forms.Label
+    Friend WithEvents StatViewLabel1 As System.Windows.Forms.Label
+    Friend WithEvents StatViewLabel2 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StatViewLabel As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AardvarkSpeedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Cell4Voltage As System.Windows.Forms.Label
+    Friend WithEvents CheckBox36 As System.Windows.Forms.CheckBox
+    Friend WithEvents Cell4Voltage_Value As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox136 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AutoCycleStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents Bq40z50_SafetyAlertLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckBox55 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_SafetyAlert_Value As System.Windows.Forms.Label
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox155 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_SafetyStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckBox54 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_SafetyStatus_Value As System.Windows.Forms.Label
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox154 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_PFAlertLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckBox53 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_PFAlert_Value As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox153 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_PermFailureStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckBox52 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_PermFailureStatus_Value As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox152 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_OperationStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckBox51 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_OperationStatus_Value As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox151 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_ChargingStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents CheckBox50 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_Charging_Gauging_Status_Value As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox150 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq40z50_Ext_Reg_Panel As System.Windows.Forms.Panel
+    Friend WithEvents Label354 As System.Windows.Forms.Label
+    Friend WithEvents Label355 As System.Windows.Forms.Label
+    Friend WithEvents Label356 As System.Windows.Forms.Label
+    Friend WithEvents Bq40z50_SfStat0 As System.Windows.Forms.Label
+    Friend WithEvents Bq40z50_SfStat14 As System.Windows.Forms.Label
+    Friend WithEvents Bq40z50_SfStat13 As System.Windows.Forms.Label
+    Friend WithEvents Bq40z50_SfStat12 As System.Windows.Forms.Label
+    Friend WithEvents Bq40z50_SfStat11 As System.Windows.Forms.Label
+    Friend WithEvents Bq40z50_SfStat10 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,60 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox_LT4_Log_16 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT4_Log_15 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT4_Unit_15 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Name_15 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_15 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT4_Log_13 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT4_Unit_13 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Name_13 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_13 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Name_9 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_11 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT4_Log_9 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT4_Name_11 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_9 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Unit_11 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Unit_9 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT4_Log_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT4_Log_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT4_Log_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT4_Unit_10 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Unit_12 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Name_12 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Name_10 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_10 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_12 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Name_6 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_8 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT4_Log_6 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT4_Name_8 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_6 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Unit_8 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Unit_6 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT4_Log_8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT4_Log_7 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT4_Unit_7 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Name_7 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_7 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT4_Log_5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT4_Unit_5 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Name_5 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_5 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Name_1 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_3 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT4_Log_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT4_Name_3 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Val_1 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Unit_3 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Unit_1 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT4_Log_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Scan_LT4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT4_Log_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT4_Log_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT4_Unit_2 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Unit_4 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT4_Name_4 As System.Windows.Forms.Label
+
+End Class

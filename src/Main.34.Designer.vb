@@ -1,0 +1,60 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox_LT2_Log_1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT2_Name_3 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT2_Val_1 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT2_Unit_3 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT2_Unit_1 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT2_Log_3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_Scan_LT2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT2_Log_4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT2_Log_2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT2_Unit_2 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT2_Unit_4 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT2_Name_4 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT2_Name_2 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT2_Val_2 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT2_Val_4 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT1_Log_15 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT1_Name_17 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Val_15 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Unit_17 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Unit_15 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT1_Log_17 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT1_Log_18 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT1_Log_16 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT1_Unit_16 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Unit_18 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Name_18 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Name_16 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Val_16 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Val_18 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT1_Log_14 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT1_Unit_14 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Name_14 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Val_14 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Name_10 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Val_12 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT1_Log_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT1_Name_12 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Val_10 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Unit_12 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Unit_10 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT1_Log_12 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT1_Log_13 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LT1_Log_11 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT1_Unit_11 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Unit_13 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Name_13 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Name_11 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Val_11 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Val_13 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_LT1_Log_19 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label_LT1_Unit_19 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Name_19 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Val_19 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Name_6 As System.Windows.Forms.Label
+    Friend WithEvents Label_LT1_Val_8 As System.Windows.Forms.Label
+
+End Class

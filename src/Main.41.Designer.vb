@@ -1,0 +1,56 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox367 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Temp_a_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Temp_a_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Temp_a_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox267 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox366 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Temp_k_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Temp_k_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Temp_k_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox266 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox365 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_QMax_Time_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_QMax_Time_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_QMax_Time_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox265 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox364 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_QMaxPQ_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_QMaxPQ_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_QMaxPQ_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox264 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox363 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Cell1_QMaxDOD0_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_QMaxDOD0_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_QMaxDOD0_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox263 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox362 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Volt_Lo_Set_Label As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_QMax_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_QMax_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_QMax_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox262 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox217 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox361 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Volt_Lo_Set_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_DODEOC_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Volt_Lo_Set_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_DODEOC_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox317 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Cell1_DODEOC_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox218 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox261 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Volt_Lo_Cl_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox360 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Volt_Lo_Cl_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_DOD0_Time_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Volt_Lo_Cl_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_DOD0_Time_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox318 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_DOD0_Time_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox219 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox260 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Temp_Hi_Set_Label As System.Windows.Forms.Label
+End Class

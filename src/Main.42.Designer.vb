@@ -1,0 +1,57 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBox359 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Temp_Hi_Set_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_DOD0_PE_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Temp_Hi_Set_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_DOD0_PE_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_DOD0_PE_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox220 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox259 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Temp_Hi_Cl_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox358 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Temp_Hi_Cl_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_DOD0_PQ_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Temp_Hi_Cl_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_DOD0_PQ_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox320 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_DOD0_PQ_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox221 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox258 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Temp_Lo_Set_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox357 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Temp_Lo_Set_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1DOD0_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Temp_Lo_Set_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1DOD0_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox321 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Cell1DOD0_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox222 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox257 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Temp_Lo_Cl_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox356 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Temp_Lo_Cl_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_State_Time_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Temp_Lo_Cl_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_State_Time_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox322 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_State_Time_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox223 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox256 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_SOC_d_Set_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox355 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_SOC_d_Set_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1Gr_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_SOC_d_Set_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1Gr_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox323 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Cell1Gr_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox224 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox255 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_BTP_Dsg_Set_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox354 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_BTP_Dsg_Set_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_PackGr_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_BTP_Dsg_Set_Label1 As System.Windows.Forms.Label
+End Class

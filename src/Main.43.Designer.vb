@@ -1,0 +1,57 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Bq27z561_PackGr_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox324 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_PackGr_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox225 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox254 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_BTP_Chg_Set_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox353 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_BTP_Chg_Set_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_CompRes_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_BTP_Chg_Set_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_CompRes_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox325 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Cell1_CompRes_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox226 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox253 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Chg_Cur_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox333 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Chg_Cur_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_Pow_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Chg_Cur_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_Pow_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox326 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Cell1_Pow_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox227 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox233 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Chg_Volt_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox332 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Chg_Volt_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_Cur_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Chg_Volt_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_Cur_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox327 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Cell1_Cur_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox228 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox232 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Max_Cur_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox331 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Max_Cur_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_Volt_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Max_Cur_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cell1_Volt_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox328 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Cell1_Volt_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox229 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox231 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Cycle_Cnt_Label As System.Windows.Forms.Label
+    Friend WithEvents CheckBox330 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_Cycle_Cnt_Value As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_SoH_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_Cycle_Cnt_Label1 As System.Windows.Forms.Label
+    Friend WithEvents Bq27z561_SoH_Value As System.Windows.Forms.Label
+    Friend WithEvents CheckBox329 As System.Windows.Forms.CheckBox
+    Friend WithEvents Bq27z561_SoH_Label As System.Windows.Forms.Label
+End Class

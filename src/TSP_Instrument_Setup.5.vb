@@ -1,0 +1,4 @@
+Partial Public Class TSP_Instrument_Setup
+    Inherits System.Windows.Forms.Form
+
+End Class
