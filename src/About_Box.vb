@@ -6,7 +6,7 @@ Public NotInheritable Class About_Box
 
     Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Only the last 12 decoded characters are shown.
-        CopyRightLabel.Text = Right(Decrypt(Main.My_name), 12) + ", Copyright © 2020"
+        CopyRightLabel.Text = Strings.Right(Decrypt(Main.My_name), 12) + ", Copyright © 2020"
         EmailLabel.Text = Decrypt(Main.My_email)
     End Sub
 

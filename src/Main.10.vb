@@ -370,6 +370,7 @@ Partial Public Class Main
 
     'Auto Fill Procedure
     Private Sub ProgressBar()
+        Dim tempRSOC As Integer
 
         ' And binds tighter than Or, so this reads as three (gauge type, empty charge field)
         ' pairs. With no charge reading for the selected gauge, the whole battery graphic is

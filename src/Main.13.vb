@@ -22,6 +22,9 @@ Partial Public Class Main
     Public Discharge As Boolean
     Public OneTimeTurn As Boolean
     Public OneTimeTurnIsStarted As Boolean
+    Public OFFAditionalPulse As Boolean
+    Public EnablePulsingCheckBox As Boolean
+    Public ExtraScanAutocycleItems As Boolean
     Dim txtFileContents As String
     Dim DataFile As String
     Public Sample As Double
@@ -29,6 +32,7 @@ Partial Public Class Main
 
     Friend Declare Function GetKeyState Lib "user32" (ByVal nVirtKey As Integer) As Short
     Friend Declare Function Beep Lib "kernel32.dll" (ByVal dwFreq As Integer, ByVal dwDuration As Integer) As Boolean
+    Friend Declare Function GetTickCount Lib "kernel32.dll" () As Integer
 
     Public Function RegRead(ByVal cmd As Byte, ByVal NumBytesToRead As Integer, Optional ByVal Extcmd As Byte = &HFF, Optional ByVal AddLo As Byte = &HFF, Optional ByVal AddHi As Byte = &HFF) As String
         Dim NumTransferred As Integer

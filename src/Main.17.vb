@@ -7,6 +7,13 @@ Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
+    ''' The all/none state that the Scan and Log column headers toggle.
+    ''' </summary>
+    Private ScanCheckBoxes, LogCheckBoxes As Boolean
+    ' Time of the first row of a log run.
+    Private StartTime As Date
+
+    ''' <summary>
     ''' Both scan headers share the ScanCheckBoxes flag, so ScanColumn2_Click must stay identical to
     ''' this. The flag, not the current state of the boxes, decides whether a click selects all or
     ''' clears all.
@@ -103,7 +110,7 @@ Partial Public Class Main
         Sample += 1
         ' DateDiff with "s" counts second boundaries crossed, not time rounded. For example,
         ' 10:00:00.9 to 10:00:01.1 gives 1, while 10:00:01.0 to 10:00:01.9 gives 0.
-        ElapsedTime = DateDiff("s", StartTime, Now)
+        Dim ElapsedTime As Long = DateDiff("s", StartTime, Now)
         ' Only indices 0 to 2 write a row. For any other selection Sample still advances and
         ' DataisSaved is still cleared, but nothing is appended.
         Select Case FuelGauge_ComboBox.SelectedIndex

@@ -10,6 +10,10 @@ Partial Public Class Main
 
     ' Changed by I2C Dongle !
     Public Voltage As Integer ' 10mV
+    Private RSOC, ASOC, RemCap, FltRM, BattStatus As Integer
+    ' Last voltage (mV), current (mA) and temperature read, and the cell voltages, for the charts.
+    Private VChart, IChart, TChart, V1Chart, V2Chart, V3Chart, V4Chart As Double
+    Private ImageConst As Boolean
 
 
     Public StopDrawingFlag As Boolean                   ' Stop Drawing Flag

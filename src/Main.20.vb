@@ -22,6 +22,46 @@ Partial Public Class Main
     ''' </summary>
     Public ConditionCheckBoxes As String
     ''' <summary>
+    ''' The same "0"/"1" scheme for the Bq27742-G1 conditions: 1-5 discharge stop, 6-14 charge stop,
+    ''' 15-17 pulsing start, 18-20 pulsing stop. PulsingConditionCheckBoxes holds the pulsing
+    ''' start (1-7) and stop (9-15) choices; characters 4-5 and 12-13 are "10" for ANY, "01" for ALL.
+    ''' </summary>
+    Public ConditionCheckBoxes_01 As String = ""
+    Public PulsingConditionCheckBoxes As String = ""
+    ''' <summary>
+    ''' How many conditions of each group are chosen; the ALL rule needs that many to be met.
+    ''' </summary>
+    Public TotalStopChargeCheckBoxesChecked As Integer
+    Public TotalStopDischargeCheckBoxesChecked As Integer
+    Public TotalPulsingStartCheckBoxesChecked As Integer
+    Public TotalPulsingStopCheckBoxesChecked As Integer
+    ''' <summary>
+    ''' Stop and pulsing limits: RSOC/ASOC in %, voltage in mV, capacities in mAh.
+    ''' </summary>
+    Public RSOC_ASOC_Charge, VoltageCharge, RemCapCharge As Double
+    Public RSOC_ASOC_Discharge, VoltageDischarge, RemCapDischarge As Double
+    Public RSOC_ASOCStartPulsing, VoltageStartPulsing, RemCapStartPulsing As Double
+    Public RSOC_ASOCStopPulsing, VoltageStopPulsing, RemCapStopPulsing As Double
+    Private ASOCCharge, ASOCDischarge, ASOCStartPulsing, ASOCStopPulsing As Double
+    Public Stop_DSCH_SOC, Stop_DSCH_RemCap, Stop_DSCH_RM, Stop_DSCH_Voltage As Double
+    Public Stop_CH_SOC, Stop_CH_RemCap, Stop_CH_RM, Stop_CH_Voltage As Double
+    Public SOC_PulsingStart, RemCap_PulsingStart, Voltage_PulsingStart As Double
+    Public SOC_PulsingStop, RemCap_PulsingStop, Voltage_PulsingStop As Double
+    ''' <summary>
+    ''' Rest before charging or discharging, in minutes.
+    ''' </summary>
+    Public RelTimeBeforeCharge, RelTimeBeforeDischarge As Long
+    ''' <summary>
+    ''' Pulses in one series, and the pause between series in ms.
+    ''' </summary>
+    Public PulsesInSeries As Integer = 3
+    Public TimeBetweenSeries As Integer
+    ''' <summary>
+    ''' TSP levels while pulsing (level 0 = output off), and the level kept when pulsing stops.
+    ''' </summary>
+    Public Start_Discharge_0_1, Start_Discharge_0_2 As Boolean, Start_Discharge_1_2 As Boolean = True
+    Public Stop_Discharge_0 As Boolean, Stop_Discharge_1 As Boolean = True, Stop_Discharge_2 As Boolean
+    ''' <summary>
     ''' Start of the relaxation period, set only when the operator picks a phase at the relaxation
     ''' prompt.
     ''' </summary>

@@ -16,6 +16,7 @@ Partial Public Class Main
         Dim CHConditionFulfilled As Integer = 0 ' To count how many conditions fulfilled for Charge or Discharge stop if multiple conditions check for AND function.
         Dim DSCHConditionFulfilled As Integer = 0 ' To count how many conditions fulfilled for Pulsing if multiple conditions check for AND function.
         Dim UnitMins As String
+        Dim RestRelaxTime As Long
 
         'When Condition check boxes are checked, it defines the number of Conditions to be met, If everything is met TotalStopChargeCheckBoxesChecked or TotalStopDischargeCheckBoxesChecked will be equal to CHConditionFulfilled
         'When Condition is met WRITE to Relay Board "111" (LBR is Full Discharge, RBR is Full Charge)

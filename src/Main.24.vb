@@ -3,6 +3,8 @@ Imports System.Management
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
+    ' Set before code writes ReadSMBBlockASCIITextBox, so its TextChanged handler skips that write.
+    Private ProgramChange As Boolean
 
     Private Sub Calc_CRC_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Calc_CRC_Button.Click
         Dim i2, i3, i5, i7 As Integer
@@ -411,6 +413,10 @@ Read_Block_Repeat:
 Read_Block_End:
         I2C_DEVICE = "&h" & TargetAddressTextBox.Text
     End Sub
+
+    Private Function IsEven(ByVal Number As Integer) As Boolean
+        Return Number Mod 2 = 0
+    End Function
 
     Private Sub ReadSMBBlockASCIITextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadSMBBlockASCIITextBox.TextChanged
         If ProgramChange = True Then ProgramChange = False : Exit Sub

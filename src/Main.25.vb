@@ -6,6 +6,11 @@ Imports System.Drawing.Color
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
+    ' Auto_Cycle_Setup's pulsed charge page while the relay board is in use.
+    Private AutocycleTabPageSave As TabPage
+    ' True once ReadFlash or ReadEeprom has read every row.
+    Public DUMP As Boolean
+
     'Unlock button
     Private Sub UnlockButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnlockButton.Click
         ' Leaves the gauge alone while the timer's first check is using the bus.

@@ -3,8 +3,6 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Friend Const VK_CONTROL As Integer = 17
-    Friend Declare Function GetKeyState Lib "user32" (ByVal nVirtKey As Integer) As Short
 
     Private Sub TemperatureChart_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TemperatureChart.MouseWheel
         Try

@@ -238,6 +238,16 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
+    ''' True when Value is not empty, has Length characters (any length when Length is 0) and every
+    ''' character fits Kind: "Hex" takes hex digits, with single spaces between bytes, "Dec" digits.
+    ''' </summary>
+    Public Shared Function CHeckInputValue(ByVal Value As String, ByVal Kind As String, ByVal Length As Integer) As Boolean
+        If Value = "" Or (Length > 0 And Len(Value) <> Length) Then Return False
+        If Kind = "Hex" Then Return Regex.IsMatch(Value, "^[0-9A-Fa-f]+( [0-9A-Fa-f]+)*$")
+        Return Regex.IsMatch(Value, "^[0-9]+$")
+    End Function
+
+    ''' <summary>
     ''' Decodes four hex digits holding a packed date: the top 7 bits are years after 1980, the next
     ''' 4 the month and the low 5 the day. For example, "44CF" is 0100010 0110 01111, which is year
     ''' 34, month 6 and day 15, returned as "15-Jun-2014" with the month name abbreviated in the
@@ -355,6 +365,9 @@ Partial Public Class Main
         End If
     End Sub
 #Region "ToolTips"
+    ' The bits ("0", "1" or "X") that ToolTip_Draw shows, and how many there are (8, 16 or 32).
+    Private TooltipBinaryString As String = ""
+    Private UsedBits As Integer
 
     ''' <summary>
     ''' Draws TooltipBinaryString most significant bit first, as UsedBits colored squares of 20 px.

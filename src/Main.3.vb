@@ -45,7 +45,6 @@ Partial Public Class Main
     ''' Control.Invoke runs the update on the label's UI thread and blocks until it finishes. The
     ''' WMI event handlers call these from a non-UI thread.
     ''' </summary>
-    Delegate Sub UpdateLabelTextDelegate(ByVal lbl As Label, ByVal text As String)
 
     Private Sub UpdateLabelText(ByVal lbl As Label, ByVal text As String)
         Dim del As New UpdateLabelTextDelegate(AddressOf UpdateLabelTextByDelegate)
@@ -57,7 +56,6 @@ Partial Public Class Main
     End Sub
 
 
-    Delegate Sub UpdateLabelColorDelegate(ByVal lbl1 As Label, ByVal ForeColor As Color)
     Private Sub UpdateLabelForeColor(ByVal lbl1 As Label, ByVal ForeColor As Color)
         Dim del As New UpdateLabelColorDelegate(AddressOf UpdateLabelForecolorByDelegate)
         lbl1.Invoke(del, New Object() {lbl1, ForeColor})
@@ -287,6 +285,26 @@ OPENPORT:
         For i = 0 To (Len(KEYSTR) / 2) - 1
             HEXSTR = Hex(CInt("&H" & Mid(KEYSTR, (i * 2) + 1, 2)) + i)
             Inc = Inc & HEXSTR
+        Next i
+    End Function
+
+    ''' <summary>
+    ''' Each character as two hex digits of its code: "AB" gives "4142".
+    ''' </summary>
+    Public Shared Function HexString(ByVal Text As String) As String
+        HexString = ""
+        For i = 1 To Len(Text)
+            HexString = HexString & Strings.Right("0" & Hex(Asc(Mid(Text, i, 1))), 2)
+        Next i
+    End Function
+
+    ''' <summary>
+    ''' The reverse of HexString: "4142" gives "AB". 00 bytes are left out.
+    ''' </summary>
+    Private Function hex2ascii(ByVal HexText As String) As String
+        hex2ascii = ""
+        For i = 1 To Len(HexText) - 1 Step 2
+            If Mid(HexText, i, 2) <> "00" Then hex2ascii = hex2ascii & Chr(CInt("&H" & Mid(HexText, i, 2)))
         Next i
     End Function
 

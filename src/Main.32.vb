@@ -11,6 +11,9 @@ Imports System.Drawing
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
+    ' The Status View page while it is taken out for the Bq27742-G1.
+    Private tabPageSave As TabPage
+
 #Region "Events"
 
 #Region "Form Events"

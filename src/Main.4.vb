@@ -8,6 +8,9 @@ Imports System.Environment
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
+    ' Hidden owner of the help windows, made on first use.
+    Private mHelpParent As Form
+
     Private Sub ControlRelayBoardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ControlRelayBoardToolStripMenuItem.Click
         ' CanSelect is true only while the form is shown and enabled. A window that is already
         ' open, even minimised, is restored and raised instead of being set up again.

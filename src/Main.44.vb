@@ -433,6 +433,39 @@ Partial Public Class Main
     End Class
 
     ''' <summary>
+    ''' The program's error reporter: the message in a box titled like the main form, through bz.
+    ''' Every caller runs it on a thread of its own.
+    ''' </summary>
+    Private Sub ShowThreadExceptionDialog(ByVal ex As Exception)
+        Dim Report As New bz(Nothing)
+        Report.og = ex
+        Report.oh = Me
+        Report.oi()
+    End Sub
+
+    Private Sub ErrorHandling(ByVal ex As Exception)
+        ShowThreadExceptionDialog(ex)
+    End Sub
+
+    Private Sub ErrorExceptionDisplay(ByVal ex As Exception)
+        ShowThreadExceptionDialog(ex)
+    End Sub
+
+    Private Sub msg(ByVal Message As String, ByVal Style As MsgBoxStyle)
+        ShowThreadExceptionDialog(New Exception(Message))
+    End Sub
+
+    ' The log text could not be written at exit.
+    Private Sub ExceptionKillingTimer()
+        ShowThreadExceptionDialog(New Exception("Cannot access LOG file!"))
+    End Sub
+
+    ' The COM port settings could not be applied.
+    Private Sub SaveErrorsfunc()
+        ShowThreadExceptionDialog(New Exception("Not connected to instrument: the COM port settings are not valid."))
+    End Sub
+
+    ''' <summary>
     ''' Signature for changing a label's fore color. Windows Forms controls may only be changed on
     ''' the thread that created them, so from a worker thread the call has to go through
     ''' Control.Invoke with a delegate of this shape.

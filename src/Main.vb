@@ -10,6 +10,7 @@ Partial Public Class Main
     'USB Arduino device
     Private WithEvents deviceArrival As ManagementEventWatcher
     Private WithEvents deviceRemoval As ManagementEventWatcher
+    Private deviceArrivalQuery, deviceRemovalQuery As WqlEventQuery
 
 
     Private PrintList As New List(Of String)() 'String List to show Loading Files.
@@ -26,11 +27,22 @@ Partial Public Class Main
     ''' </summary>
     Public devices(3) As Integer
     Public SerNum(3) As Integer
+    ' Adapters found by the last search, and by the last arrival or removal event.
+    Public num As Integer
+    Private LastNumberOfPorts As Integer
+    ' Serial number of the adapter in use.
+    Public Aa_SN As Integer
+    Public pullUps As Boolean
 
     Public usbinuse As Boolean = False
     Public I2C_Speed As Integer = 200
 
     Public ExpDateOK As Boolean = False
+    ' Where the expiry date is kept: the same names Expiry_Date saves a key under.
+    Private Const m_LORVIVEX_ADDIN_APPNAME As String = "SBR"
+    Private Const m_LORVIVEX_ADDIN_APPSECTION As String = "Usage"
+    Private Const m_LORVIVEX_ADDIN_APPKEY As String = "Expiry"
+    Public vntRegItem As Object
     Public PressedButton As Boolean = False
     Public AutoCycleConditionIsChecked As Boolean = False
     Public AsocForCharge As Boolean = False
@@ -76,6 +88,11 @@ Partial Public Class Main
     Public SenderChart As String = ""
     Public COM_Buffer As String = ""
     Public USB_Buffer As String = ""
+    Public VISAResourceString As String = ""
+    ' The last VISA error text, and how long (ms) a VISA call or an error box may take.
+    Public VISA_message As String = ""
+    Public GetTimeout As Integer = 2000
+    Public TSP_Instrument_is_ON As Boolean
     Public COMIdentificationQuery As String = ""
     Public USBIdentificationQuery As String = ""
     Public BaudRateIndex As Integer = 8

@@ -288,7 +288,7 @@ Partial Public Class TSP_Instrument_Setup
                 ' "The type initializer" is exactly 20 characters and is how
                 ' TypeInitializationException messages begin. That prefix in Main.VISA_message is
                 ' read as the VISA components failing to load, not as a wrong resource string.
-                If Left(Main.VISA_message, 20) = "The type initializer" Then
+                If Strings.Left(Main.VISA_message, 20) = "The type initializer" Then
                     MsgBox("USB communication use NI-VISA resources." & vbCr _
                            & "VISA/VISA.NET Shared Components are broken" & vbCr _
                            & "or not installed on this PC!", MsgBoxStyle.Exclamation, Me.Text)
@@ -312,7 +312,7 @@ Partial Public Class TSP_Instrument_Setup
             Me.USB_Stat_PictureBox.Image = My.Resources.Empty_Led
             Me.USB_Test_Label.Text = "Not connected to instrument ..."
             Main.TSP_Instrument_in_Use = False
-            If Left(Main.VISA_message, 20) = "The type initializer" Then
+            If Strings.Left(Main.VISA_message, 20) = "The type initializer" Then
                 MsgBox("USB communication use NI-VISA resources." & vbCr _
                        & "VISA/VISA.NET Shared Components are broken" & vbCr _
                        & "or not installed on this PC!", MsgBoxStyle.Exclamation, Me.Text)
