@@ -240,7 +240,7 @@ OPENPORT:
     ''' <summary>
     ''' Alt+C works only when fuel gauge index 0 is selected. Alt+K toggles KeepScanning.
     ''' </summary>
-    Private Sub MainForm_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Protected Overrides Sub OnKeyUp(ByVal e As System.Windows.Forms.KeyEventArgs)
         MyBase.OnKeyUp(e)
         If e.Alt = True And e.KeyCode = Keys.R Then
             RefreshButton.PerformClick()

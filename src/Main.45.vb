@@ -903,7 +903,6 @@ Partial Public Class Main
         Me.LiIonStaticDataBox.Controls.Add(Me.Label115)
         Me.LiIonStaticDataBox.Controls.Add(Me.DesignCapacityLabel)
         Me.LiIonStaticDataBox.Controls.Add(Me.Label114)
-        Me.LiIonStaticDataBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LiIonStaticDataBox.Location = New System.Drawing.Point(8, 551)
         Me.LiIonStaticDataBox.Margin = New System.Windows.Forms.Padding(4)
         Me.LiIonStaticDataBox.Name = "LiIonStaticDataBox"

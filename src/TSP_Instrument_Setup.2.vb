@@ -9,7 +9,7 @@ Partial Public Class TSP_Instrument_Setup
     ''' Mirrors the saved in-use flag in the check box, then re-tests the link named by
     ''' Main.ChannelnUse.
     ''' </summary>
-    Private Sub TSP_Instrument_Setup_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TSP_Instrument_Setup_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Check for Previously setup of a TSP Series instrument
         If Main.TSP_Instrument_in_Use Then

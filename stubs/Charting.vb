@@ -293,6 +293,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Class Chart
         Inherits Control
+        Implements System.ComponentModel.ISupportInitialize
 
         Public Property BorderlineColor As Color
         Public Property BorderlineDashStyle As ChartDashStyle
@@ -311,6 +312,13 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Series.Chart = Me
             DoubleBuffered = True
             SetStyle(ControlStyles.ResizeRedraw, True)
+        End Sub
+
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+            Invalidate()
         End Sub
 
         Friend Function PlotArea(ByVal Size As Size) As Rectangle
