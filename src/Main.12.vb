@@ -452,7 +452,7 @@ Partial Public Class Main
                         StArr = (RegRead(&H44, VB, &H44, &H62, 0))
                         If StArr Is Nothing Then GoTo 1
                         If Microsoft.VisualBasic.Left(VerValue.Text, 1) = "3" Then
-                            Label_LT3_Val_1.Text = CStr(Val("&h" & Mid(StArr, 3, 8)))
+                            Label_LT3_Val_1.Text = CStr(Val("&h" & Mid(StArr, 1, 8)))
                         Else
                             ' Sixteen bytes give 32 digits: eight four-digit fields starting at
                             ' digits 29, 25, …, 1, each shown doubled. For example, 0x0010 is

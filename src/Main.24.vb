@@ -315,6 +315,78 @@ Modif:
         I2C_DEVICE = "&h" & TargetAddressTextBox.Text
     End Sub
 
+    Private Sub WriteBlockSMBSendCommand_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WriteBlockSMBSendCommand.TextChanged
+        HexFilter(WriteBlockSMBSendCommand, 2)
+        WriteBlockCountAndCRC()
+    End Sub
+
+    Private Sub WriteSMBBlockDataRichTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WriteSMBBlockDataRichTextBox.TextChanged
+        ' Hex digits and single spaces only, upper case. Rewriting the text loses the caret, so it
+        ' is put back, one place earlier when a rejected character was removed.
+        Dim r As Regex = New Regex("[^a-fA-F0-9 ]")
+        Dim Caret As Integer = WriteSMBBlockDataRichTextBox.SelectionStart
+        If r.IsMatch(WriteSMBBlockDataRichTextBox.Text) Then Caret -= 1
+        Dim Cleaned As String = r.Replace(WriteSMBBlockDataRichTextBox.Text, "").ToUpper.Replace("  ", " ")
+        If Cleaned <> WriteSMBBlockDataRichTextBox.Text Then
+            WriteSMBBlockDataRichTextBox.Text = Cleaned
+            WriteSMBBlockDataRichTextBox.SelectionStart = Math.Max(Caret, 0)
+        End If
+        WriteBlockCountAndCRC()
+    End Sub
+
+    ''' <summary>
+    ''' The block data as two-digit hex bytes without spaces. Example: "1 a2" gives "01A2".
+    ''' </summary>
+    Private Function WriteBlockData() As String
+        WriteBlockData = ""
+        For Each DataByte As String In WriteSMBBlockDataRichTextBox.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+            WriteBlockData = WriteBlockData & Strings.Right("0" & DataByte, 2)
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Shows the number of data bytes to send and the CRC-8 over the write address, the command,
+    ''' that count and the data, as the two labels' tooltips describe.
+    ''' </summary>
+    Private Sub WriteBlockCountAndCRC()
+        Dim Data As String = WriteBlockData()
+        WriteBlockExtraBytesFront.Text = ""
+        WriteBlockExtraBytesEnd.Text = ""
+        If Data = "" Then Exit Sub
+        WriteBlockExtraBytesFront.Text = Strings.Right("0" & Hex(Len(Data) \ 2), 2)
+        If WriteBlockSMBSendCommand.Text = "" Then Exit Sub
+        WriteBlockExtraBytesEnd.Text = Strings.Right("0" & CRC8(Strings.Right("0" & Hex(CInt(Val("&h" & TargetAddressTextBox1.Text)) << 1), 2) & Strings.Right("0" & WriteBlockSMBSendCommand.Text, 2) & WriteBlockExtraBytesFront.Text & Data), 2)
+    End Sub
+
+    Private Sub WriteSMBBlockButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WriteSMBBlockButton.Click
+        If RegularCheck(3) = True Then Exit Sub
+        If WriteBlockSMBSendCommand.Text = "" Then MsgBox("Command field is empty.", 48, "Warning !") : Application.DoEvents() : Exit Sub
+        If Len(WriteBlockSMBSendCommand.Text) < 2 Then WriteBlockSMBSendCommand.Text = "0" + WriteBlockSMBSendCommand.Text
+        WriteBlockSMBSendCommand.Text = WriteBlockSMBSendCommand.Text.ToUpper()
+        If CHeckInputValue(WriteBlockSMBSendCommand.Text, "Hex", 2) = False Then
+            MsgBox("Wrong command.", MsgBoxStyle.Exclamation, "Warning !")
+            Application.DoEvents() : Exit Sub
+        End If
+        ' Every byte must have one or two hex digits.
+        If WriteBlockData() = "" Or WriteSMBBlockDataRichTextBox.Text.Split(" "c).Any(Function(DataByte) Len(DataByte) > 2) Then
+            MsgBox("Wrong data.", MsgBoxStyle.Exclamation, "Warning !")
+            Application.DoEvents() : Exit Sub
+        End If
+        If KeepScanning.Checked = True Then
+            MsgBox("Periodic scanning is in progress." + vbCr + "Uncheck 'Keep Scanning' first from main screen.", MsgBoxStyle.Exclamation, "Warning !")
+            Application.DoEvents() : Exit Sub
+        End If
+        I2C_DEVICE = "&h" & TargetAddressTextBox1.Text
+        ' The command is followed by the byte count and the data. Holding Ctrl during the click
+        ' adds the CRC byte as PEC.
+        If GetKeyState(VK_CONTROL) < 0 Then
+            WriteStringData("&h" & WriteBlockSMBSendCommand.Text, WriteBlockExtraBytesFront.Text & WriteBlockData() & WriteBlockExtraBytesEnd.Text)
+        Else
+            WriteStringData("&h" & WriteBlockSMBSendCommand.Text, WriteBlockExtraBytesFront.Text & WriteBlockData())
+        End If
+        I2C_DEVICE = "&h" & TargetAddressTextBox.Text
+    End Sub
+
     Private Sub ReadBlockSMBSendCommand_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadBlockSMBSendCommand.TextChanged
         ' The front and end bytes belong to the previous read, so they are cleared when the
         ' command changes.
@@ -398,7 +470,7 @@ Read_Block_Repeat:
             ReadSMBBlockASCIITextBox.Text = hex2ascii(Resa1)
         End If
 
-        If Len(Resa1) > 2 Then
+        If Len(Resa1) >= 2 Then
             For I2 As Integer = 1 To Len(Resa1) Step 2
                 If ii = "" Then
                     ii = ii + Mid(Resa1, I2, 2)

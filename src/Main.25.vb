@@ -192,7 +192,7 @@ restore_bitrate:
             Index += 2
             Rows += 1
         End While
-        Aardvark.aa_i2c_write(AA_handle, Aardvark.I2C_DEVICE, Aardvark.AA_I2C_NO_FLAGS, CInt(TempLen / 2), i2cbuffer)
+        Aardvark.aa_i2c_write(AA_handle, Aardvark.I2C_DEVICE, Aardvark.AA_I2C_NO_FLAGS, CInt(TempLen / 2) + 1, i2cbuffer)
     End Sub
 
     Public Function ReadFlash(ByVal FlassAddress As Integer, ByVal Rows As Integer) As String

@@ -811,7 +811,7 @@ Partial Public Class Main
         '
         Me.RevValue.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.RevValue.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RevValue.Location = New System.Drawing.Point(80, 54)
+        Me.RevValue.Location = New System.Drawing.Point(80, 58)
         Me.RevValue.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.RevValue.Name = "RevValue"
         Me.RevValue.Size = New System.Drawing.Size(70, 16)
@@ -835,7 +835,7 @@ Partial Public Class Main
         Me.DevInfoLabel3.AutoSize = True
         Me.DevInfoLabel3.BackColor = System.Drawing.Color.Transparent
         Me.DevInfoLabel3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DevInfoLabel3.Location = New System.Drawing.Point(8, 54)
+        Me.DevInfoLabel3.Location = New System.Drawing.Point(8, 58)
         Me.DevInfoLabel3.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.DevInfoLabel3.Name = "DevInfoLabel3"
         Me.DevInfoLabel3.Size = New System.Drawing.Size(40, 17)
@@ -857,7 +857,7 @@ Partial Public Class Main
         '
         Me.BuildValue.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me.BuildValue.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.BuildValue.Location = New System.Drawing.Point(80, 72)
+        Me.BuildValue.Location = New System.Drawing.Point(80, 76)
         Me.BuildValue.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.BuildValue.Name = "BuildValue"
         Me.BuildValue.Size = New System.Drawing.Size(70, 16)
@@ -869,7 +869,7 @@ Partial Public Class Main
         Me.DevInfoLabel4.AutoSize = True
         Me.DevInfoLabel4.BackColor = System.Drawing.Color.Transparent
         Me.DevInfoLabel4.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DevInfoLabel4.Location = New System.Drawing.Point(8, 72)
+        Me.DevInfoLabel4.Location = New System.Drawing.Point(8, 76)
         Me.DevInfoLabel4.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.DevInfoLabel4.Name = "DevInfoLabel4"
         Me.DevInfoLabel4.Size = New System.Drawing.Size(47, 17)

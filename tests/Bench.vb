@@ -91,6 +91,32 @@ Public Module Bench
         Return Battery_Reader.My.MyProject.Forms.Main
     End Function
 
+    ''' <summary>
+    ''' A click on any control, as the user's: its Click handlers run.
+    ''' </summary>
+    Public Sub Click(ByVal Target As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Target, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs Body with the Ctrl key held down on the X display, as for a Ctrl+click.
+    ''' </summary>
+    Public Sub WithCtrl(ByVal Body As Action)
+        Process.Start("xdotool", "keydown ctrl").WaitForExit()
+        Try
+            Body()
+        Finally
+            Process.Start("xdotool", "keyup ctrl").WaitForExit()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' One of the example bus files of stubs/bus.
+    ''' </summary>
+    Public Function ExampleBus(ByVal Name As String) As String
+        Return File.ReadAllText(Path.Combine(Folder, "bus", Name & ".txt"))
+    End Function
+
     Public Function Ini(ByVal ParamArray Lines As String()) As String
         Return String.Join(vbCrLf, Lines) & vbCrLf
     End Function
