@@ -85,15 +85,13 @@ Partial Public Class Main
     End Sub
 
     Private Sub CopyChartImageToClipBoard()
-        ' Controls(String) finds a child by its Name, so this lookup depends on a control on the
-        ' tab page being named exactly as SenderChart.
-        Dim oSize As Size = GraphViewTabPage.Controls(SenderChart).Size
+        Dim oSize As Size = oChart.Size
         Using oMemoryStream As New MemoryStream()
             Try
                 ' Must first re-sized Chart to either full screen size or a fixed size..
                 ' Chart does not like being re-sized on the fly.
-                GraphViewTabPage.Controls(SenderChart).Size = New System.Drawing.Size(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width, System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height)
-                DirectCast(GraphViewTabPage.Controls(SenderChart), Chart).SaveImage(oMemoryStream, System.Drawing.Imaging.ImageFormat.Png)
+                oChart.Size = New System.Drawing.Size(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width, System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height)
+                DirectCast(oChart, Chart).SaveImage(oMemoryStream, System.Drawing.Imaging.ImageFormat.Png)
                 ' SaveImage leaves the stream at its end. Rewinding is needed so the Bitmap reads
                 ' the PNG from its first byte.
                 oMemoryStream.Seek(0, SeekOrigin.Begin)
@@ -101,7 +99,7 @@ Partial Public Class Main
                     System.Windows.Forms.Clipboard.SetImage(oBitmap)
                 End Using
                 ' Put back the Chart's original size.
-                GraphViewTabPage.Controls(SenderChart).Size = oSize
+                oChart.Size = oSize
             Finally
                 oMemoryStream.Close()
                 oMemoryStream.Dispose()
@@ -491,16 +489,16 @@ Partial Public Class Main
                     ' is reported through the Catch.
                     Dim extension As String = System.IO.Path.GetExtension(.FileName).ToString.ToLower
                     ' The size is kept first so it can be restored after the full-screen render.
-                    Dim oSaveSize As Size = GraphViewTabPage.Controls(SenderChart).Size
+                    Dim oSaveSize As Size = oChart.Size
                     If ImageFormatDictionary.ContainsKey(extension) Then
                         ' Must first re-sized Chart to either full screen size or a fixed size..
                         ' Chart does not like being re-sized on the fly.
-                        GraphViewTabPage.Controls(SenderChart).Size = New System.Drawing.Size(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width, System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height)
+                        oChart.Size = New System.Drawing.Size(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width, System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height)
                         ' The image is rendered at the primary screen's bounds, so its pixel size
                         ' follows that screen rather than the chart's size on the form.
-                        DirectCast(GraphViewTabPage.Controls(SenderChart), Chart).SaveImage(.FileName, System.Drawing.Imaging.ImageFormat.Png)
+                        DirectCast(oChart, Chart).SaveImage(.FileName, System.Drawing.Imaging.ImageFormat.Png)
                         ' Put back the Chart's original size.
-                        GraphViewTabPage.Controls(SenderChart).Size = oSaveSize
+                        oChart.Size = oSaveSize
                     Else
                         Throw New Exception(String.Format("Only image formats '{0}' supported",
                                              String.Join(", ", ImageFormatDictionary.Keys)))

@@ -310,7 +310,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Sub New()
             ChartAreas.Chart = Me
             Series.Chart = Me
-            DoubleBuffered = True
+            SetStyle(ControlStyles.AllPaintingInWmPaint, True)
             SetStyle(ControlStyles.ResizeRedraw, True)
         End Sub
 

@@ -1,6 +1,7 @@
 ' The test bench. Every test body runs on one UI thread, where the program's default form instances
 ' live, as they do in the program. A modal box that shows up meanwhile is noted in Seen and answered
-' with the next reply in Replies (Cancel when none is left), so no test waits on a person.
+' with the next reply in Replies (Cancel when none is left); a file dialog is given the next path
+' in Files. So no test waits on a person.
 Imports System.IO
 Imports System.Reflection
 Imports System.Threading
@@ -11,23 +12,32 @@ Public Module Bench
     Public ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
     Public ReadOnly Seen As New List(Of String)
     Public ReadOnly Replies As New Queue(Of DialogResult)
+    Public ReadOnly Files As New Queue(Of String)
     ' Exceptions that the program's event handlers let out on the UI thread.
     Private ReadOnly Thrown As New List(Of Exception)
     Private Invoker As Control
 
     Private Sub StartUIThread()
         Dim Ready As New ManualResetEvent(False)
+        Dim Failure As Exception = Nothing
         Dim UI As New Thread(Sub()
-                                 Invoker = New Control()
-                                 Invoker.CreateControl()
-                                 AddHandler Application.ThreadException, Sub(sender, e) Thrown.Add(e.Exception)
-                                 Ready.Set()
-                                 Application.Run()
+                                 Try
+                                     Invoker = New Control()
+                                     Invoker.CreateControl()
+                                     AddHandler Application.ThreadException, Sub(sender, e) Thrown.Add(e.Exception)
+                                 Catch ex As Exception
+                                     Failure = ex
+                                     Invoker = Nothing
+                                 Finally
+                                     Ready.Set()
+                                 End Try
+                                 If Failure Is Nothing Then Application.Run()
                              End Sub)
         UI.IsBackground = True
         UI.SetApartmentState(ApartmentState.STA)
         UI.Start()
         Ready.WaitOne()
+        If Failure IsNot Nothing Then Throw New Exception("The UI thread could not start", Failure)
     End Sub
 
     ''' <summary>
@@ -56,7 +66,12 @@ Public Module Bench
 
     Private Sub AnswerBoxes()
         For Each Box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Box.Modal Then
+            Dim Accept = Box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Save" Or b.Text = "Open")
+            If Box.Modal And Accept IsNot Nothing And Files.Count > 0 Then
+                Seen.Add(Box.Text)
+                Box.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle <> ComboBoxStyle.DropDownList).Text = Files.Dequeue()
+                Accept.PerformClick()
+            ElseIf Box.Modal Then
                 Dim Message = TryCast(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(Box), String)
                 Seen.Add(Box.Text & ": " & If(Message, Box.Name))
                 Box.DialogResult = If(Replies.Count > 0, Replies.Dequeue(), DialogResult.Cancel)
@@ -66,14 +81,10 @@ Public Module Bench
 
     ''' <summary>
     ''' Starts the program's main form afresh, as the program does, with this Settings.ini beside it
-    ''' and this bus file (Nothing: no adapter). Earlier forms are disposed and the adapter freed.
+    ''' and this bus file (Nothing: no adapter). Earlier forms are disposed first (their handlers
+    ''' may still write Settings.ini) and the adapter freed.
     ''' </summary>
     Public Function Start(ByVal Settings As String, Optional ByVal Bus As String = Nothing) As Main
-        Dim BusFile = Path.Combine(Folder, "test_bus.txt")
-        File.Delete(BusFile)
-        If Bus IsNot Nothing Then File.WriteAllText(BusFile, Bus)
-        Environment.SetEnvironmentVariable("AARDVARK_BUS", BusFile)
-        File.WriteAllText(Path.Combine(Folder, "Settings.ini"), Settings)
         Dim Forms As Object = Battery_Reader.My.MyProject.Forms
         For Each FormProperty In Forms.GetType().GetProperties().Where(Function(p) GetType(Form).IsAssignableFrom(p.PropertyType))
             Dim Field = Forms.GetType().GetField("m_" & FormProperty.Name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -86,9 +97,34 @@ Public Module Bench
             FormProperty.SetValue(Forms, Nothing)
         Next
         Aardvark.aa_close(0)
-        Seen.Clear()
+        Dim BusFile = Path.Combine(Folder, "test_bus.txt")
+        File.Delete(BusFile)
+        If Bus IsNot Nothing Then File.WriteAllText(BusFile, Bus)
+        Environment.SetEnvironmentVariable("AARDVARK_BUS", BusFile)
+        File.WriteAllText(Path.Combine(Folder, "Settings.ini"), Settings)
+        Seen.Clear() : Replies.Clear() : Files.Clear()
         Battery_Reader.My.MyProject.Forms.Main.Show()
         Return Battery_Reader.My.MyProject.Forms.Main
+    End Function
+
+    ''' <summary>
+    ''' Lets the program's timers run for a while, as its message loop does.
+    ''' </summary>
+    Public Sub Pump(ByVal Milliseconds As Integer)
+        PumpUntil(Function() False, Milliseconds)
+    End Sub
+
+    ''' <summary>
+    ''' Lets the timers run until Done holds, for at most Milliseconds; True if it came to hold.
+    ''' </summary>
+    Public Function PumpUntil(ByVal Done As Func(Of Boolean), Optional ByVal Milliseconds As Integer = 20000) As Boolean
+        Dim Until = Now.AddMilliseconds(Milliseconds)
+        While Now < Until
+            If Done() Then Return True
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+        Return Done()
     End Function
 
     ''' <summary>

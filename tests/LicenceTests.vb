@@ -1,9 +1,5 @@
 ' The licence rules the start rests on: the stored expiry value is made by Inc and read by DeInc.
 Public Class LicenceTests
-    Public Sub New()
-        Environment.SetEnvironmentVariable("computername", "TestBox")
-    End Sub
-
     <Fact>
     Public Sub DeIncReadsBackTheDateInc()
         Dim Stored As String = Main.Inc("12/31/2026 10:20:30")
