@@ -127,3 +127,31 @@ Public Class ChartTests
         Assert.Matches("^1,[0-9/]+ [0-9:]+,[01],7600,-1200$", Lines(Header + 1))
     End Sub
 End Class
+
+Public Class PrintTests
+    ' The printer is CUPS's PDF printer (.ci/run sets it up); its files land in PDF_DIR.
+    Private Shared Function Printed(ByVal Title As String, ByVal Since As Date) As Boolean
+        For Each Pdf In Directory.GetFiles(Environment.GetEnvironmentVariable("PDF_DIR"), "*.pdf")
+            If File.GetLastWriteTime(Pdf) < Since Then Continue For
+            Dim Text = Process.Start(New ProcessStartInfo("pdftotext", """" & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            If Text.StandardOutput.ReadToEnd().Contains(Title) Then Return True
+        Next
+        Return False
+    End Function
+
+    <Fact>
+    Public Sub ReportStatusAndGraphsGoToThePrinter()
+        UI(Sub()
+               Dim P = Start(Ini("[LastUsedFuelgauge]", "SelectedIndex=0"), ExampleBus("bq40z50"))
+               P.RefreshButton.PerformClick()
+               For Each Job In {New With {.Button = P.PrintButton, .Title = "BATTERY REPORT"},
+                                New With {.Button = P.PrintStatusButton, .Title = "BATTERY STATUS"},
+                                New With {.Button = P.PrintGraphicsButton, .Title = "BATTERY CYCLING GRAPHICS"}}
+                   Dim Since = Now.AddSeconds(-1)
+                   Replies.Enqueue(DialogResult.OK)
+                   Click(Job.Button)
+                   Assert.True(PumpUntil(Function() Printed(Job.Title, Since), 30000), Job.Title)
+               Next
+           End Sub)
+    End Sub
+End Class
