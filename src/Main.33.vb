@@ -421,7 +421,7 @@ Partial Public Class Main
                     TSP_Current = Val(COM_Buffer)
 
                 Catch ex As Exception
-                    TSP_Instrument_Setup.TSP_V_RtbNoZoom.Text = ""
+                    TSP_Instrument_Setup.TSP_I_RtbNoZoom.Text = ""
                     TSP_Current = 0
                     TSP_Ins_Err_Label.Text = "COM Error"
                     Application.DoEvents()
@@ -448,7 +448,7 @@ Partial Public Class Main
                     TSP_Current = Val(USB_Buffer)
 
                 Catch ex As Exception
-                    TSP_Instrument_Setup.TSP_V_RtbNoZoom.Text = ""
+                    TSP_Instrument_Setup.TSP_I_RtbNoZoom.Text = ""
                     TSP_Current = 0
                     TSP_Ins_Err_Label.Text = "USB Error"
                     Application.DoEvents()

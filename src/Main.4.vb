@@ -429,6 +429,68 @@ Partial Public Class Main
         End If
     End Sub
 
+    Private Sub TSP_Inst_Setup_ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TSP_Inst_Setup_ToolStripMenuItem.Click
+        If TSP_Instrument_Setup.CanSelect = True Then
+            TSP_Instrument_Setup.WindowState = FormWindowState.Normal
+            TSP_Instrument_Setup.BringToFront()
+        Else
+            TSP_Instrument_Setup.Icon = Me.Icon
+            TSP_Instrument_Setup.Text = TSP_Instrument_Setup.Text & "    (" & RunInstance & " Instance)"
+
+            With TSP_Instrument_Setup
+                ' The port list is filled once; GetSerialPortNames appends.
+                If .COM_Port_ComboBox.Items.Count = 0 Then GetSerialPortNames()
+                .COM_Port_ComboBox.SelectedIndex = PortName
+                .Baud_Rate_ComboBox.SelectedIndex = BaudRateIndex
+                .Data_Bits_ComboBox.SelectedIndex = DataBitsIndex
+                .Stop_Bits_ComboBox.SelectedIndex = StopBitsIndex
+                .Parity_ComboBox.SelectedIndex = ParityIndex
+                .Flow_Control_ComboBox.SelectedIndex = FlowContIndex
+                .COM_Check_Command_TextBox.Text = COMIdentificationQuery
+                .USB_Check_Command_TextBox.Text = USBIdentificationQuery
+                .VISAResourceStringTextBox.Text = VISAResourceString
+
+                For i As Integer = 1 To 5
+                    .Start_Charge2_GroupBox.Controls("TSP_Charge2_TextBox_" & i).Text = S_TSP_Charge2(i - 1)
+                    .Start_DisCharge2_GroupBox.Controls("TSP_Discharge2_TextBox_" & i).Text = S_TSP_Discharge2(i - 1)
+                    .TSP_V_Read_GroupBox.Controls("TSP_V_TextBox_" & i).Text = S_TSP_V(i - 1)
+                    .TSP_I_Read_GroupBox.Controls("TSP_I_TextBox_" & i).Text = S_TSP_I(i - 1)
+                Next i
+                For i As Integer = 1 To 8
+                    .TSP_Init_GroupBox.Controls("TSP_Init_TextBox_" & i).Text = S_TSP_Init(i - 1)
+                Next i
+                For i As Integer = 1 To 2
+                    .Enable_Disable_Output_GroupBox.Controls("TSP_Enable_Output_TextBox_" & i).Text = S_TSP_Enable_Output(i - 1)
+                    .Enable_Disable_Output_GroupBox.Controls("TSP_Disable_Output_TextBox_" & i).Text = S_TSP_Disable_Output(i - 1)
+                Next i
+                For i As Integer = 1 To 10
+                    .Start_Charge_GroupBox.Controls("TSP_Charge_TextBox_" & i).Text = S_TSP_Charge(i - 1)
+                    .Start_DisCharge_GroupBox.Controls("TSP_Discharge_TextBox_" & i).Text = S_TSP_Discharge(i - 1)
+                Next i
+
+                .TSP_Init_Delay_TextBox.Text = S_TSP_Init_Delay
+                .TSP_En_Dis_Delay_TextBox.Text = S_TSP_En_Dis_Delay
+                .TSP_Charge_Commands_Delay_TextBox.Text = S_TSP_Charge_Commands_Delay
+                .TSP_Charge2_Commands_Delay_TextBox.Text = S_TSP_Charge2_Commands_Delay
+                .TSP_Discharge_Commands_Delay_TextBox.Text = S_TSP_Discharge_Commands_Delay
+                .TSP_Discharge2_Commands_Delay_TextBox.Text = S_TSP_Discharge2_Commands_Delay
+                .TSP_V_Commands_Delay_TextBox.Text = S_TSP_V_Commands_Delay
+                .TSP_V_Responce_Delay_TextBox.Text = S_TSP_V_Responce_Delay
+                .TSP_I_Commands_Delay_TextBox.Text = S_TSP_I_Commands_Delay
+                .TSP_I_Responce_Delay_TextBox.Text = S_TSP_I_Responce_Delay
+
+                If ChannelnUse = "USB" Then
+                    .USBPortRadioButton.Checked = True
+                Else
+                    .COMPortRadioButton.Checked = True
+                End If
+                .Display_TSP_Values.Checked = TSP_Meas_Panel
+            End With
+
+            TSP_Instrument_Setup.Show()
+        End If
+    End Sub
+
 #Region "TSP Ins CheckBox's"
     ''' <summary>
     ''' TSP_Ins_CheckBox_1 can only stay on while TSP_Ins_CheckBox_11 is on: checking 1 checks 11,

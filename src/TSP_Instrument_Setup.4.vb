@@ -313,11 +313,11 @@ Partial Public Class TSP_Instrument_Setup
                     For ColCont As Integer = 1 To 2
                         If Config(0, RowCount) = "TSP_Enable_Field_" & ColCont.ToString Then
                             Enable_Disable_Output_GroupBox.Controls("TSP_Enable_Output_TextBox_" & ColCont.ToString).Text = Config(1, RowCount)
-                            Main.S_TSP_Init(ColCont - 1) = Config(1, RowCount)
+                            Main.S_TSP_Enable_Output(ColCont - 1) = Config(1, RowCount)
                         End If
                         If Config(0, RowCount) = "TSP_Disable_Field_" & ColCont.ToString Then
                             Enable_Disable_Output_GroupBox.Controls("TSP_Disable_Output_TextBox_" & ColCont.ToString).Text = Config(1, RowCount)
-                            Main.S_TSP_Init(ColCont - 1) = Config(1, RowCount)
+                            Main.S_TSP_Disable_Output(ColCont - 1) = Config(1, RowCount)
                         End If
                     Next
                     ' 10 charge and 10 discharge fields, the same counts as in the export.

@@ -82,7 +82,7 @@ Public Module Bench
     ''' <summary>
     ''' Starts the program's main form afresh, as the program does, with this Settings.ini beside it
     ''' and this bus file (Nothing: no adapter). Earlier forms are disposed first (their handlers
-    ''' may still write Settings.ini) and the adapter freed.
+    ''' may still write Settings.ini) and the adapter and the VISA session freed.
     ''' </summary>
     Public Function Start(ByVal Settings As String, Optional ByVal Bus As String = Nothing) As Main
         Dim Forms As Object = Battery_Reader.My.MyProject.Forms
@@ -97,6 +97,7 @@ Public Module Bench
             FormProperty.SetValue(Forms, Nothing)
         Next
         Aardvark.aa_close(0)
+        Battery_Reader.VISAUSB.VISAClose("")
         Dim BusFile = Path.Combine(Folder, "test_bus.txt")
         File.Delete(BusFile)
         If Bus IsNot Nothing Then File.WriteAllText(BusFile, Bus)
