@@ -323,13 +323,12 @@ Partial Public Class Auto_Cycle_Setup
             Main.ConditionCheckBoxes = Strings.Left(Main.ConditionCheckBoxes, 15) + "1" + Strings.Right(Main.ConditionCheckBoxes, 4)
         End If
 
-        ' Select Case True takes the first case whose condition holds. Indices 0 to 2 and 4 use
-        ' ConditionCheckBoxes, and so does -1 when nothing is selected. Index 3 uses
-        ' ConditionCheckBoxes_01, and any index above 4 writes neither set. Positions 3 to 7 and
-        ' 11 to 15 of ConditionCheckBoxes, and all of ConditionCheckBoxes_01, keep their earlier
-        ' values when their branch is not taken.
+        ' Select Case True takes the first case whose condition holds. Every index but 1 uses
+        ' ConditionCheckBoxes, and so does -1 when nothing is selected. Index 1 (Bq27742-G1) uses
+        ' ConditionCheckBoxes_01. Positions 3 to 7 and 11 to 15 of ConditionCheckBoxes, and all of
+        ' ConditionCheckBoxes_01, keep their earlier values when their branch is not taken.
         Select Case True
-            Case Main.FuelGauge_ComboBox.SelectedIndex <= 2 Or Main.FuelGauge_ComboBox.SelectedIndex = 4
+            Case Main.FuelGauge_ComboBox.SelectedIndex <> 1
                 If CheckBox3_FD.Checked = True Then '3rd bit is FD
                     Main.ConditionCheckBoxes = Strings.Left(Main.ConditionCheckBoxes, 2) + "1" + Strings.Right(Main.ConditionCheckBoxes, 17)
                 Else
@@ -421,10 +420,10 @@ Partial Public Class Auto_Cycle_Setup
                     Main.PulsingConditionCheckBoxes = Strings.Left(Main.PulsingConditionCheckBoxes, 10) + "0" + Strings.Right(Main.PulsingConditionCheckBoxes, 5)
                 End If
 
-            Case Main.FuelGauge_ComboBox.SelectedIndex = 3
+            Case Main.FuelGauge_ComboBox.SelectedIndex = 1
                 If Stop_DSCH_SOC_CheckBox.Checked = True Then '1st bit
                     ' ConditionCheckBoxes_01 uses the same 20-character scheme and is filled only
-                    ' for the gauge at index 3.
+                    ' for the gauge at index 1.
                     Main.ConditionCheckBoxes_01 = "1" + Strings.Right(Main.ConditionCheckBoxes_01, 19)
                     Main.Stop_DSCH_SOC = Val(Stop_DSCH_SOC_TextBox.Text)
                 Else

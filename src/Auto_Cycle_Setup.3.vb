@@ -16,13 +16,11 @@ Partial Public Class Auto_Cycle_Setup
         Main.TotalPulsingStopCheckBoxesChecked = 0
 
         ' Select Case True runs the first Case whose expression is True. A SelectedIndex of -1
-        ' (nothing selected) satisfies <= 2 and is checked like 0 to 2. An index of 5 or above
-        ' matches no Case, so no group is counted and AutoCycleConditionIsChecked is still set
-        ' True below.
+        ' (nothing selected) is checked like 0 and 2.
         Select Case True
 
-#Region "Case 0..2 and 4"
-            Case Main.FuelGauge_ComboBox.SelectedIndex <= 2 Or Main.FuelGauge_ComboBox.SelectedIndex = 4
+#Region "Case 0 and 2"
+            Case Main.FuelGauge_ComboBox.SelectedIndex <> 1
 
                 ' ConditionCheckBoxes holds one character per checkbox and only "1" counts as
                 ' checked. Characters 1 to 7 are the discharge stop conditions; position 8 is not
@@ -92,10 +90,10 @@ Partial Public Class Auto_Cycle_Setup
 
 #End Region
 
-#Region "Case 3 BAT750 batteries"
-            ' Index 3 uses ConditionCheckBoxes_01 instead, with its groups packed back to back: 1
+#Region "Case 1 Bq27742-G1"
+            ' Index 1 uses ConditionCheckBoxes_01 instead, with its groups packed back to back: 1
             ' to 5 discharge stop, 6 to 14 charge stop, 15 to 17 pulse start, 18 to 20 pulse stop.
-            Case Main.FuelGauge_ComboBox.SelectedIndex = 3
+            Case Main.FuelGauge_ComboBox.SelectedIndex = 1
 
                 For CheckCondition As Integer = 1 To 5
                     Select Case Mid(Strings.Left(Main.ConditionCheckBoxes_01, 5), CheckCondition, 1)
@@ -154,7 +152,7 @@ Partial Public Class Auto_Cycle_Setup
 
         End Select
 
-        ' Reached only when every required group has at least one "1", or when no Case matched.
+        ' Reached only when every required group has at least one "1".
         Main.AutoCycleConditionIsChecked = True
 
     End Sub

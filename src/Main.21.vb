@@ -221,8 +221,8 @@ CASE1:                                  If Mid(PulsingConditionCheckBoxes, 2, 1)
                                         If Mid(PulsingConditionCheckBoxes, 3, 1) = "1" Then If RemCap < RemCapStartPulsing Then GoTo STARTPULSING
                                     Case FuelGauge_ComboBox.SelectedIndex = 1 'Customized fuel gauge
                                         If Mid(ConditionCheckBoxes_01, 15, 1) = "1" Then If RSOC < SOC_PulsingStart Then GoTo STARTPULSING
-                                        If Mid(ConditionCheckBoxes_01, VK_CONTROL, 1) = "1" Then If Voltage < RemCap_PulsingStart Then GoTo STARTPULSING
-                                        If Mid(ConditionCheckBoxes_01, 16, 1) = "1" Then If RemCap < Voltage_PulsingStart Then GoTo STARTPULSING
+                                        If Mid(ConditionCheckBoxes_01, VK_CONTROL, 1) = "1" Then If Voltage < Voltage_PulsingStart Then GoTo STARTPULSING
+                                        If Mid(ConditionCheckBoxes_01, 16, 1) = "1" Then If RemCap < RemCap_PulsingStart Then GoTo STARTPULSING
                                 End Select
                             Case "01"
                                 Select Case True 'Checking which fuel gauge is used
@@ -241,8 +241,8 @@ CASE1:                                  If Mid(PulsingConditionCheckBoxes, 2, 1)
                                         If Mid(PulsingConditionCheckBoxes, 3, 1) = "1" Then If RemCap < RemCapStartPulsing Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
                                     Case FuelGauge_ComboBox.SelectedIndex = 1 'Customized fuel gauge
                                         If Mid(ConditionCheckBoxes_01, 15, 1) = "1" Then If RSOC < SOC_PulsingStart Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
-                                        If Mid(ConditionCheckBoxes_01, VK_CONTROL, 1) = "1" Then If Voltage < RemCap_PulsingStart Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
-                                        If Mid(ConditionCheckBoxes_01, 16, 1) = "1" Then If RemCap < Voltage_PulsingStart Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
+                                        If Mid(ConditionCheckBoxes_01, VK_CONTROL, 1) = "1" Then If Voltage < Voltage_PulsingStart Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
+                                        If Mid(ConditionCheckBoxes_01, 16, 1) = "1" Then If RemCap < RemCap_PulsingStart Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
                                 End Select
                                 ' The > 0 guard keeps 0 = 0 from passing here. The case with no
                                 ' start boxes checked is handled by the next line.
@@ -318,8 +318,8 @@ CASE4:                                  If Mid(PulsingConditionCheckBoxes, 10, 1
 
                                     Case FuelGauge_ComboBox.SelectedIndex = 1 'Customized fuel gauge
                                         If Mid(ConditionCheckBoxes_01, 18, 1) = "1" Then If RSOC < SOC_PulsingStop Then GoTo CASE3
-                                        If Mid(ConditionCheckBoxes_01, 20, 1) = "1" Then If Voltage < RemCap_PulsingStop Then GoTo CASE3
-                                        If Mid(ConditionCheckBoxes_01, 19, 1) = "1" Then If RemCap < Voltage_PulsingStop Then GoTo CASE3
+                                        If Mid(ConditionCheckBoxes_01, 20, 1) = "1" Then If Voltage < Voltage_PulsingStop Then GoTo CASE3
+                                        If Mid(ConditionCheckBoxes_01, 19, 1) = "1" Then If RemCap < RemCap_PulsingStop Then GoTo CASE3
 
                                 End Select
                             Case "01"
@@ -338,8 +338,8 @@ CASE4:                                  If Mid(PulsingConditionCheckBoxes, 10, 1
 
                                     Case FuelGauge_ComboBox.SelectedIndex = 1 'Customized fuel gauge
                                         If Mid(ConditionCheckBoxes_01, 18, 1) = "1" Then If RSOC < SOC_PulsingStop Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
-                                        If Mid(ConditionCheckBoxes_01, 20, 1) = "1" Then If Voltage < RemCap_PulsingStop Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
-                                        If Mid(ConditionCheckBoxes_01, 19, 1) = "1" Then If RemCap < Voltage_PulsingStop Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
+                                        If Mid(ConditionCheckBoxes_01, 20, 1) = "1" Then If Voltage < Voltage_PulsingStop Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
+                                        If Mid(ConditionCheckBoxes_01, 19, 1) = "1" Then If RemCap < RemCap_PulsingStop Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
 
                                 End Select
 
@@ -493,7 +493,7 @@ DONOTHING:
 CASE5:                              If Mid(ConditionCheckBoxes, 10, 1) = "1" Then If Voltage > VoltageCharge Then GoTo CASE7
 
                                     Select Case True    'Battery Status check if checked
-                                        Case FuelGauge_ComboBox.SelectedIndex <> 4
+                                        Case FuelGauge_ComboBox.SelectedIndex = 0
                                             ' A status flag counts as set when its indicator's
                                             ' BackColor is Coral. In this any-condition rule it
                                             ' also needs the last character of
@@ -539,7 +539,7 @@ CASE5:                              If Mid(ConditionCheckBoxes, 10, 1) = "1" The
                             End If
                             If Mid(ConditionCheckBoxes, 10, 1) = "1" Then If Voltage > VoltageCharge Then CHConditionFulfilled = CHConditionFulfilled + 1
                             Select Case True
-                                Case FuelGauge_ComboBox.SelectedIndex <> 4 'Battery Status Check Boxes for Batery Life
+                                Case FuelGauge_ComboBox.SelectedIndex = 0 'Battery Status Check Boxes for Batery Life
                                     If Mid(ConditionCheckBoxes, 11, 1) = "1" Then If BatStat5.BackColor = Color.Coral Then CHConditionFulfilled = CHConditionFulfilled + 1
                                     If Mid(ConditionCheckBoxes, 12, 1) = "1" Then If BatStat15.BackColor = Color.Coral Then CHConditionFulfilled = CHConditionFulfilled + 1
                                     If Mid(ConditionCheckBoxes, 13, 1) = "1" Then If BatStat14.BackColor = Color.Coral Then CHConditionFulfilled = CHConditionFulfilled + 1
@@ -627,7 +627,7 @@ CASE7:
                                     End If
 CASE8:                              If Mid(ConditionCheckBoxes, 2, 1) = "1" Then If Voltage < VoltageDischarge Then GoTo CASE9
                                     Select Case True    'Battery Status Check Boxes for Batery Life
-                                        Case FuelGauge_ComboBox.SelectedIndex <> 4
+                                        Case FuelGauge_ComboBox.SelectedIndex = 0
                                             If Mid(ConditionCheckBoxes, 3, 1) = "1" Then If BatStat4.BackColor = Color.Coral And Microsoft.VisualBasic.Right(BatteryStatusValue.Text, 1) <> "7" Then GoTo CASE9
                                             If Mid(ConditionCheckBoxes, 4, 1) = "1" Then If BatStat11.BackColor = Color.Coral And Microsoft.VisualBasic.Right(BatteryStatusValue.Text, 1) <> "7" Then GoTo CASE9
                                             If Mid(ConditionCheckBoxes, 5, 1) = "1" Then If BatStat9.BackColor = Color.Coral And Microsoft.VisualBasic.Right(BatteryStatusValue.Text, 1) <> "7" Then GoTo CASE9
@@ -665,7 +665,7 @@ CASE8:                              If Mid(ConditionCheckBoxes, 2, 1) = "1" Then
                             End If
                             If Mid(ConditionCheckBoxes, 2, 1) = "1" Then If Voltage < VoltageDischarge Then CHConditionFulfilled = CHConditionFulfilled + 1
                             Select Case True
-                                Case FuelGauge_ComboBox.SelectedIndex <> 4 'Battery Status Check boxes for Battery Life
+                                Case FuelGauge_ComboBox.SelectedIndex = 0 'Battery Status Check boxes for Battery Life
                                     If Mid(ConditionCheckBoxes, 3, 1) = "1" Then If BatStat4.BackColor = Color.Coral Then CHConditionFulfilled = CHConditionFulfilled + 1
                                     If Mid(ConditionCheckBoxes, 4, 1) = "1" Then If BatStat11.BackColor = Color.Coral Then CHConditionFulfilled = CHConditionFulfilled + 1
                                     If Mid(ConditionCheckBoxes, 5, 1) = "1" Then If BatStat9.BackColor = Color.Coral Then CHConditionFulfilled = CHConditionFulfilled + 1

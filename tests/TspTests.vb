@@ -108,6 +108,21 @@ Public Class TspTests
     End Sub
 
     <Fact>
+    Public Sub AutoCycleChargesThroughTheInstrument()
+        UI(Sub()
+               Setup("[Autocycle]", "NumberCycles=1", "StopCycleAfter=Charge", "ConditionCheckBoxes=10000000100000000000", "DischargeStopRSOC=5",
+                     "ChargeStopRSOC=50", "PulsingState=OffPulses", "PulsingConditionCheckBoxes=0001001000010010")
+               Dim P = Battery_Reader.My.MyProject.Forms.Main
+               Replies.Enqueue(DialogResult.Yes)
+               P.StartAutoCycleToolStripMenuItem.PerformClick()
+               Assert.True(PumpUntil(Function() P.Charge))
+               Assert.Equal({"4.2", "1"}, {CStr(P.TSP_Voltage_Read()), CStr(P.TSP_Current_Read())})
+               P.StopAutoCycleToolStripMenuItem.PerformClick()
+               Assert.Equal({"0", "Yellow"}, {CStr(P.TSP_Current_Read()), CStr(P.TSP_Stat_PictureBox.Tag)})
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ExportThenImportRestoresTheScripts()
         Dim Cfg = Path.Combine(Folder, "bench.tsp.cfg")
         File.Delete(Cfg)
