@@ -73,7 +73,7 @@ Public Module Bench
                 Accept.PerformClick()
             ElseIf Box.Modal Then
                 Dim Message = TryCast(Box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(Box), String)
-                Seen.Add(Box.Text & ": " & If(Message, Box.Name))
+                Seen.Add(Box.Text & ": " & If(Message, Box.Name & " " & String.Join(" ", Box.Controls.Cast(Of Control)().Select(Function(c) c.Text))))
                 Box.DialogResult = If(Replies.Count > 0, Replies.Dequeue(), DialogResult.Cancel)
             End If
         Next
