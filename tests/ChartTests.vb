@@ -133,7 +133,7 @@ Public Class PrintTests
     Private Shared Function Printed(ByVal Title As String, ByVal Since As Date) As Boolean
         For Each Pdf In Directory.GetFiles(Environment.GetEnvironmentVariable("PDF_DIR"), "*.pdf")
             If File.GetLastWriteTime(Pdf) < Since Then Continue For
-            Dim Text = Process.Start(New ProcessStartInfo("pdftotext", """" & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim Text = Process.Start(New ProcessStartInfo("pdftotext", """" & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
             If Text.StandardOutput.ReadToEnd().Contains(Title) Then Return True
         Next
         Return False
