@@ -379,11 +379,9 @@ Modif:
         I2C_DEVICE = "&h" & TargetAddressTextBox1.Text
         ' The command is followed by the byte count and the data. Holding Ctrl during the click
         ' adds the CRC byte as PEC.
-        If GetKeyState(VK_CONTROL) < 0 Then
-            WriteStringData("&h" & WriteBlockSMBSendCommand.Text, WriteBlockExtraBytesFront.Text & WriteBlockData() & WriteBlockExtraBytesEnd.Text)
-        Else
-            WriteStringData("&h" & WriteBlockSMBSendCommand.Text, WriteBlockExtraBytesFront.Text & WriteBlockData())
-        End If
+        Dim Block As String = WriteBlockExtraBytesFront.Text & WriteBlockData()
+        If GetKeyState(VK_CONTROL) < 0 Then Block &= WriteBlockExtraBytesEnd.Text
+        WriteStringData("&h" & WriteBlockSMBSendCommand.Text, Block)
         I2C_DEVICE = "&h" & TargetAddressTextBox.Text
     End Sub
 
