@@ -23,6 +23,14 @@ Public Class AutoCycleTests
         Return Relay_Board_Control.ReadRelayRegister(&H27)
     End Function
 
+    ' Lets the program run until Done holds, noting each new latch value in Latches.
+    Private Shared Function Watch(ByVal Latches As List(Of String), ByVal Done As Func(Of Boolean)) As Boolean
+        Return PumpUntil(Function()
+                             If Latches.LastOrDefault() <> Latch() Then Latches.Add(Latch())
+                             Return Done()
+                         End Function)
+    End Function
+
     Private Shared Function Started(ByVal Answer As DialogResult, ByVal ParamArray Keys As String()) As Main
         Started = Start(Cycle(0, Keys), ExampleBus("bq40z50"))
         Replies.Enqueue(Answer)
@@ -80,10 +88,7 @@ Public Class AutoCycleTests
         UI(Sub()
                Dim Latches As New List(Of String)
                Dim P = Started(DialogResult.Yes, "DischargeStopRSOC=20", "NumberCycles=1")
-               Assert.True(PumpUntil(Function()
-                                         If Latches.LastOrDefault() <> Latch() Then Latches.Add(Latch())
-                                         Return Not P.AutoCycleCheckTimer.Enabled
-                                     End Function))
+               Assert.True(Watch(Latches, Function() Not P.AutoCycleCheckTimer.Enabled))
                Assert.Equal({"FF", "FE", "FF", "FD", "FF"}, Latches)
                Assert.Equal("Successfully completed 1 of 1 Discharges", P.AutoCycleStatusLabel.Text)
                Assert.True(P.KeepScanning.Enabled)
@@ -115,13 +120,9 @@ Public Class AutoCycleTests
                Dim P = Started(DialogResult.No, "PulsingState=ONPulses", "PulsingConditionCheckBoxes=1001001010010010", "StartPulsingRSOC=50",
                                "StopPulsingRSOC=5", "TotalPulsingStartCheckBoxesChecked=1", "TotalPulsingStopCheckBoxesChecked=1",
                                "TimerPulsingONTime=1", "TimerPulsingOFFTime=1", "PulsesInSeries=2", "TimeBetweenSeries=2")
-               Dim Watch = Function(Done As Func(Of Boolean)) PumpUntil(Function()
-                                                                           If Latches.LastOrDefault() <> Latch() Then Latches.Add(Latch())
-                                                                           Return Done()
-                                                                       End Function)
-               Assert.True(Watch(Function() P.TimerPulsingOFFTime.Interval = 2000))
+               Assert.True(Watch(Latches, Function() P.TimerPulsingOFFTime.Interval = 2000))
                Assert.Equal(2, P.PulseCounter)
-               Assert.True(Watch(Function() P.TimerPulsingOFFTime.Interval = 1000))
+               Assert.True(Watch(Latches, Function() P.TimerPulsingOFFTime.Interval = 1000))
                Assert.Equal(0, P.PulseCounter)
                P.StopAutoCycleToolStripMenuItem.PerformClick()
                Assert.Equal({"FF", "FD", "F9", "FD", "F9", "FD", "F9"}, Latches)

@@ -154,6 +154,15 @@ Public Module Bench
         Return File.ReadAllText(Path.Combine(Folder, "bus", Name & ".txt"))
     End Function
 
+    ''' <summary>
+    ''' The program started with gauge type Gauge and its example bus (or Bus), every register set
+    ''' to scan unless Scan is False.
+    ''' </summary>
+    Public Function Program(ByVal Gauge As Integer, Optional ByVal Bus As String = Nothing, Optional ByVal Scan As Boolean = True) As Main
+        Program = Start(Ini("[LastUsedFuelgauge]", "SelectedIndex=" & Gauge), If(Bus, ExampleBus({"bq40z50", "bq27742-g1", "bq27z561-r1"}(Gauge))))
+        If Scan Then Program.SetScanAllToolStripMenuItem.PerformClick()
+    End Function
+
     Public Function Ini(ByVal ParamArray Lines As String()) As String
         Return String.Join(vbCrLf, Lines) & vbCrLf
     End Function

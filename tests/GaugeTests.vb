@@ -1,13 +1,6 @@
 ' The gauge jobs (3, 4, 6, 7, 8, 16 to 21) through the program's own handlers, over the Aardvark
 ' stand-in and the example bus files of stubs/bus.
 Public Class GaugeTests
-    Private Shared ReadOnly Gauges As String() = {"bq40z50", "bq27742-g1", "bq27z561-r1"}
-
-    Private Shared Function Program(ByVal Gauge As Integer, Optional ByVal Bus As String = Nothing, Optional ByVal Scan As Boolean = True) As Main
-        Program = Start(Ini("[LastUsedFuelgauge]", "SelectedIndex=" & Gauge), If(Bus, ExampleBus(Gauges(Gauge))))
-        If Scan Then Program.SetScanAllToolStripMenuItem.PerformClick()
-    End Function
-
     <Fact>
     Public Sub RefreshShowsTheBq40z50Registers()
         UI(Sub()

@@ -5,10 +5,6 @@ Imports System.IO
 Imports System.Reflection
 
 Public Class ProgramTests
-    Private Shared Function Program(ByVal Bus As String, Optional ByVal Index As Integer = 0) As Main
-        Return Start(Ini("[LastUsedFuelgauge]", "SelectedIndex=" & Index, "[Intervals]", "ScaningInterval=2000", "LogInterval=5000"), ExampleBus(Bus))
-    End Function
-
     ' Runs the program's own exe from the output folder, gives Keys (xdotool commands) to its
     ' window Title once that shows, and waits for it to end.
     Private Shared Function EndsAfter(ByVal Title As String, ByVal Keys As String, ByVal Seconds As Integer) As Boolean
@@ -36,7 +32,7 @@ Public Class ProgramTests
         Try
             SaveSetting("SBR", "Usage", "Expiry", Main.Inc(CStr(Now.AddDays(5).AddHours(1))))
             UI(Sub()
-                   Dim P = Program("bq40z50")
+                   Dim P = Program(0, Scan:=False)
                    Assert.Contains(Seen, Function(Box) Box.Contains("after 5 day(s)") And Box.Contains("Code: 42434A3D4027"))
                    Assert.True(P.ExpDateOK)
                End Sub)
@@ -51,7 +47,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub ScanAndLogIntervalsAreRangeCheckedUnlessCtrlIsHeld()
         UI(Sub()
-               Dim P = Program("bq40z50")
+               Dim P = Program(0, Scan:=False)
                P.SetScanLoggingToolStripMenuItem.PerformClick()
                Dim F = Battery_Reader.My.MyProject.Forms.Interval_Set
                Assert.Equal({"2000", "5000"}, {F.ScanIntervalBox.Text, F.LogIntervalBox.Text})
@@ -75,7 +71,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub ToolsOpenTheDataFlashAndAuthenticationFormsForTheGauge()
         UI(Sub()
-               Dim P = Program("bq40z50")
+               Dim P = Program(0, Scan:=False)
                P.RefreshButton.PerformClick()
                P.NewGaugesDataFlashToolStripMenuItem.PerformClick()
                Dim Flash = Battery_Reader.My.MyProject.Forms.NewGauges_Data_Flash
@@ -84,14 +80,14 @@ Public Class ProgramTests
                P.SHAToolStripMenuItem.PerformClick()
                Assert.Equal(0, Battery_Reader.My.MyProject.Forms.SHA_Authentication.Authentication_FuelGauge_ComboBox.SelectedIndex)
 
-               P = Program("bq27742-g1", 1)
+               P = Program(1, Scan:=False)
                P.NewGaugesDataFlashToolStripMenuItem.PerformClick()
                Assert.Equal(3, Battery_Reader.My.MyProject.Forms.NewGauges_Data_Flash.DF_FuelGauge_ComboBox.SelectedIndex)
                P.SHAToolStripMenuItem.PerformClick()
                Assert.True(Battery_Reader.My.MyProject.Forms.SHA_Authentication.Visible)
                Assert.Equal(1, Battery_Reader.My.MyProject.Forms.SHA_Authentication.Authentication_FuelGauge_ComboBox.SelectedIndex)
 
-               P = Program("bq27z561-r1", 2)
+               P = Program(2, Scan:=False)
                P.SHAToolStripMenuItem.PerformClick()
                Assert.Contains(Seen, Function(Box) Box.Contains("SHA-256"))
            End Sub)
@@ -100,7 +96,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub HelpOpensItsFilesAndAbout()
         UI(Sub()
-               Dim P = Program("bq40z50")
+               Dim P = Program(0, Scan:=False)
                Dim HelpParent = GetType(Main).GetField("mHelpParent", BindingFlags.NonPublic Or BindingFlags.Instance)
                P.UserGuadeToolStripMenuItem.PerformClick()
                Assert.NotNull(HelpParent.GetValue(P))
@@ -115,7 +111,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub ExitAsksFirstAndEndsTheProgram()
         UI(Sub()
-               Dim P = Program("bq40z50")
+               Dim P = Program(0, Scan:=False)
                Replies.Enqueue(DialogResult.No)
                P.ExitToolStripMenuItem.PerformClick()
                Assert.Contains(Seen, Function(Box) Box.Contains("Do you want to exit?"))
@@ -131,8 +127,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub ShortcutsLogoAndClock()
         UI(Sub()
-               Dim P = Program("bq27742-g1", 1)
-               P.SetScanAllToolStripMenuItem.PerformClick()
+               Dim P = Program(1)
                Dim KeyUp = Sub(Keys As Keys) GetType(Main).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(P, {New KeyEventArgs(Keys)})
                KeyUp(Keys.Alt Or Keys.R)
                Assert.Equal("0742", P.DeviceValue.Text)
