@@ -293,7 +293,7 @@ Partial Class Auto_Cycle_Setup
         Me.Stop_CH_DSCH_Conditions_TabControl.Location = New System.Drawing.Point(8, 8)
         Me.Stop_CH_DSCH_Conditions_TabControl.Margin = New System.Windows.Forms.Padding(4)
         Me.Stop_CH_DSCH_Conditions_TabControl.Name = "Stop_CH_DSCH_Conditions_TabControl"
-        Me.Stop_CH_DSCH_Conditions_TabControl.Size = New System.Drawing.Size(744, 520)
+        Me.Stop_CH_DSCH_Conditions_TabControl.Size = New System.Drawing.Size(794, 520)
         Me.Stop_CH_DSCH_Conditions_TabControl.TabIndex = 0
         '
         'CH_DSCH_Cond_TabPage
@@ -403,7 +403,7 @@ Partial Class Auto_Cycle_Setup
         Me.Stop_DSCH_GroupBox.Location = New System.Drawing.Point(6, 6)
         Me.Stop_DSCH_GroupBox.Margin = New System.Windows.Forms.Padding(4)
         Me.Stop_DSCH_GroupBox.Name = "Stop_DSCH_GroupBox"
-        Me.Stop_DSCH_GroupBox.Size = New System.Drawing.Size(358, 476)
+        Me.Stop_DSCH_GroupBox.Size = New System.Drawing.Size(382, 476)
         Me.Stop_DSCH_GroupBox.TabIndex = 9
         Me.Stop_DSCH_GroupBox.TabStop = False
         Me.Stop_DSCH_GroupBox.Text = "Conditions to Start Charging (Stop Discharging)"
@@ -580,10 +580,10 @@ Partial Class Auto_Cycle_Setup
         Me.Stop_Puls_Cond_GroupBox.Controls.Add(Me.Stop_Pulsing_Relays_In_Use_Panel)
         Me.Stop_Puls_Cond_GroupBox.Controls.Add(Me.Bq27742G1_PulsingStopPanel)
         Me.Stop_Puls_Cond_GroupBox.Controls.Add(Me.Bq40z50_etc_PulsingStopPanel)
-        Me.Stop_Puls_Cond_GroupBox.Location = New System.Drawing.Point(372, 58)
+        Me.Stop_Puls_Cond_GroupBox.Location = New System.Drawing.Point(396, 58)
         Me.Stop_Puls_Cond_GroupBox.Margin = New System.Windows.Forms.Padding(4)
         Me.Stop_Puls_Cond_GroupBox.Name = "Stop_Puls_Cond_GroupBox"
-        Me.Stop_Puls_Cond_GroupBox.Size = New System.Drawing.Size(358, 250)
+        Me.Stop_Puls_Cond_GroupBox.Size = New System.Drawing.Size(382, 250)
         Me.Stop_Puls_Cond_GroupBox.TabIndex = 28
         Me.Stop_Puls_Cond_GroupBox.TabStop = False
         Me.Stop_Puls_Cond_GroupBox.Text = "Conditions to Stop Pulsing"
@@ -681,7 +681,7 @@ Partial Class Auto_Cycle_Setup
         Me.Start_Puls_Cond_GroupBox.Location = New System.Drawing.Point(6, 58)
         Me.Start_Puls_Cond_GroupBox.Margin = New System.Windows.Forms.Padding(4)
         Me.Start_Puls_Cond_GroupBox.Name = "Start_Puls_Cond_GroupBox"
-        Me.Start_Puls_Cond_GroupBox.Size = New System.Drawing.Size(358, 250)
+        Me.Start_Puls_Cond_GroupBox.Size = New System.Drawing.Size(382, 250)
         Me.Start_Puls_Cond_GroupBox.TabIndex = 38
         Me.Start_Puls_Cond_GroupBox.TabStop = False
         Me.Start_Puls_Cond_GroupBox.Text = "Conditions to Start Pulsing"
@@ -777,10 +777,10 @@ Partial Class Auto_Cycle_Setup
         Me.Stop_CH_GroupBox.Controls.Add(Me.AnyChargeRadioButton)
         Me.Stop_CH_GroupBox.Controls.Add(Me.Bq27742G1_Stop_CH_Panel)
         Me.Stop_CH_GroupBox.Controls.Add(Me.Bq40z50_etc_Stop_CH_Panel)
-        Me.Stop_CH_GroupBox.Location = New System.Drawing.Point(372, 6)
+        Me.Stop_CH_GroupBox.Location = New System.Drawing.Point(396, 6)
         Me.Stop_CH_GroupBox.Margin = New System.Windows.Forms.Padding(4)
         Me.Stop_CH_GroupBox.Name = "Stop_CH_GroupBox"
-        Me.Stop_CH_GroupBox.Size = New System.Drawing.Size(358, 476)
+        Me.Stop_CH_GroupBox.Size = New System.Drawing.Size(382, 476)
         Me.Stop_CH_GroupBox.TabIndex = 48
         Me.Stop_CH_GroupBox.TabStop = False
         Me.Stop_CH_GroupBox.Text = "Conditions to Start Discharging (Stop Charging)"
@@ -937,7 +937,7 @@ Partial Class Auto_Cycle_Setup
         '
         'OK
         '
-        Me.OK.Location = New System.Drawing.Point(540, 600)
+        Me.OK.Location = New System.Drawing.Point(590, 600)
         Me.OK.Margin = New System.Windows.Forms.Padding(4)
         Me.OK.Name = "OK"
         Me.OK.Size = New System.Drawing.Size(100, 28)
@@ -947,7 +947,7 @@ Partial Class Auto_Cycle_Setup
         '
         'Cancel
         '
-        Me.Cancel.Location = New System.Drawing.Point(648, 600)
+        Me.Cancel.Location = New System.Drawing.Point(698, 600)
         Me.Cancel.Margin = New System.Windows.Forms.Padding(4)
         Me.Cancel.Name = "Cancel"
         Me.Cancel.Size = New System.Drawing.Size(100, 28)
@@ -979,7 +979,7 @@ Partial Class Auto_Cycle_Setup
         Me.PulsingIntervalsGroupBox.Location = New System.Drawing.Point(6, 314)
         Me.PulsingIntervalsGroupBox.Margin = New System.Windows.Forms.Padding(4)
         Me.PulsingIntervalsGroupBox.Name = "PulsingIntervalsGroupBox"
-        Me.PulsingIntervalsGroupBox.Size = New System.Drawing.Size(358, 170)
+        Me.PulsingIntervalsGroupBox.Size = New System.Drawing.Size(382, 170)
         Me.PulsingIntervalsGroupBox.TabIndex = 68
         Me.PulsingIntervalsGroupBox.TabStop = False
         Me.PulsingIntervalsGroupBox.Text = "Pulses intervals set"
@@ -1247,7 +1247,7 @@ Partial Class Auto_Cycle_Setup
         '
         'PulsingPictureBox
         '
-        Me.PulsingPictureBox.Location = New System.Drawing.Point(380, 322)
+        Me.PulsingPictureBox.Location = New System.Drawing.Point(404, 322)
         Me.PulsingPictureBox.Margin = New System.Windows.Forms.Padding(4)
         Me.PulsingPictureBox.Name = "PulsingPictureBox"
         Me.PulsingPictureBox.Size = New System.Drawing.Size(340, 100)
@@ -1258,7 +1258,7 @@ Partial Class Auto_Cycle_Setup
         'Label_9
         '
         Me.Label_9.AutoSize = True
-        Me.Label_9.Location = New System.Drawing.Point(380, 430)
+        Me.Label_9.Location = New System.Drawing.Point(404, 430)
         Me.Label_9.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label_9.Name = "Label_9"
         Me.Label_9.TabIndex = 97
@@ -1267,7 +1267,7 @@ Partial Class Auto_Cycle_Setup
         'Label_10
         '
         Me.Label_10.AutoSize = True
-        Me.Label_10.Location = New System.Drawing.Point(550, 430)
+        Me.Label_10.Location = New System.Drawing.Point(574, 430)
         Me.Label_10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label_10.Name = "Label_10"
         Me.Label_10.TabIndex = 98
@@ -1276,7 +1276,7 @@ Partial Class Auto_Cycle_Setup
         'Label_12
         '
         Me.Label_12.AutoSize = True
-        Me.Label_12.Location = New System.Drawing.Point(550, 454)
+        Me.Label_12.Location = New System.Drawing.Point(574, 454)
         Me.Label_12.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label_12.Name = "Label_12"
         Me.Label_12.TabIndex = 99
@@ -1285,7 +1285,7 @@ Partial Class Auto_Cycle_Setup
         'Label_11
         '
         Me.Label_11.AutoSize = True
-        Me.Label_11.Location = New System.Drawing.Point(380, 454)
+        Me.Label_11.Location = New System.Drawing.Point(404, 454)
         Me.Label_11.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label_11.Name = "Label_11"
         Me.Label_11.TabIndex = 100
@@ -1313,7 +1313,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq27742G1_Stop_CH_Panel.Location = New System.Drawing.Point(6, 22)
         Me.Bq27742G1_Stop_CH_Panel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq27742G1_Stop_CH_Panel.Name = "Bq27742G1_Stop_CH_Panel"
-        Me.Bq27742G1_Stop_CH_Panel.Size = New System.Drawing.Size(346, 290)
+        Me.Bq27742G1_Stop_CH_Panel.Size = New System.Drawing.Size(370, 290)
         Me.Bq27742G1_Stop_CH_Panel.TabIndex = 101
         Me.Bq27742G1_Stop_CH_Panel.Visible = False
         '
@@ -1493,7 +1493,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq27742G1_Stop_DSCH_Panel.Location = New System.Drawing.Point(6, 22)
         Me.Bq27742G1_Stop_DSCH_Panel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq27742G1_Stop_DSCH_Panel.Name = "Bq27742G1_Stop_DSCH_Panel"
-        Me.Bq27742G1_Stop_DSCH_Panel.Size = New System.Drawing.Size(346, 290)
+        Me.Bq27742G1_Stop_DSCH_Panel.Size = New System.Drawing.Size(370, 290)
         Me.Bq27742G1_Stop_DSCH_Panel.TabIndex = 119
         Me.Bq27742G1_Stop_DSCH_Panel.Visible = False
         '
@@ -1629,7 +1629,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq27742G1_PulsingStartPanel.Location = New System.Drawing.Point(6, 22)
         Me.Bq27742G1_PulsingStartPanel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq27742G1_PulsingStartPanel.Name = "Bq27742G1_PulsingStartPanel"
-        Me.Bq27742G1_PulsingStartPanel.Size = New System.Drawing.Size(346, 96)
+        Me.Bq27742G1_PulsingStartPanel.Size = New System.Drawing.Size(370, 96)
         Me.Bq27742G1_PulsingStartPanel.TabIndex = 133
         Me.Bq27742G1_PulsingStartPanel.Visible = False
         '
@@ -1728,7 +1728,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq27742G1_PulsingStopPanel.Location = New System.Drawing.Point(6, 22)
         Me.Bq27742G1_PulsingStopPanel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq27742G1_PulsingStopPanel.Name = "Bq27742G1_PulsingStopPanel"
-        Me.Bq27742G1_PulsingStopPanel.Size = New System.Drawing.Size(346, 96)
+        Me.Bq27742G1_PulsingStopPanel.Size = New System.Drawing.Size(370, 96)
         Me.Bq27742G1_PulsingStopPanel.TabIndex = 143
         Me.Bq27742G1_PulsingStopPanel.Visible = False
         '
@@ -1831,7 +1831,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq40z50_etc_Stop_DSCH_Panel.Location = New System.Drawing.Point(6, 22)
         Me.Bq40z50_etc_Stop_DSCH_Panel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq40z50_etc_Stop_DSCH_Panel.Name = "Bq40z50_etc_Stop_DSCH_Panel"
-        Me.Bq40z50_etc_Stop_DSCH_Panel.Size = New System.Drawing.Size(346, 290)
+        Me.Bq40z50_etc_Stop_DSCH_Panel.Size = New System.Drawing.Size(370, 290)
         Me.Bq40z50_etc_Stop_DSCH_Panel.TabIndex = 153
         '
         'Bq40z50_etc_Stop_CH_Panel
@@ -1852,7 +1852,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq40z50_etc_Stop_CH_Panel.Location = New System.Drawing.Point(6, 22)
         Me.Bq40z50_etc_Stop_CH_Panel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq40z50_etc_Stop_CH_Panel.Name = "Bq40z50_etc_Stop_CH_Panel"
-        Me.Bq40z50_etc_Stop_CH_Panel.Size = New System.Drawing.Size(346, 290)
+        Me.Bq40z50_etc_Stop_CH_Panel.Size = New System.Drawing.Size(370, 290)
         Me.Bq40z50_etc_Stop_CH_Panel.TabIndex = 154
         '
         'Bq40z50_etc_PulsingStartPanel
@@ -1869,7 +1869,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq40z50_etc_PulsingStartPanel.Location = New System.Drawing.Point(6, 22)
         Me.Bq40z50_etc_PulsingStartPanel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq40z50_etc_PulsingStartPanel.Name = "Bq40z50_etc_PulsingStartPanel"
-        Me.Bq40z50_etc_PulsingStartPanel.Size = New System.Drawing.Size(346, 96)
+        Me.Bq40z50_etc_PulsingStartPanel.Size = New System.Drawing.Size(370, 96)
         Me.Bq40z50_etc_PulsingStartPanel.TabIndex = 155
         '
         'Bq40z50_etc_PulsingStopPanel
@@ -1886,7 +1886,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq40z50_etc_PulsingStopPanel.Location = New System.Drawing.Point(6, 22)
         Me.Bq40z50_etc_PulsingStopPanel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq40z50_etc_PulsingStopPanel.Name = "Bq40z50_etc_PulsingStopPanel"
-        Me.Bq40z50_etc_PulsingStopPanel.Size = New System.Drawing.Size(346, 96)
+        Me.Bq40z50_etc_PulsingStopPanel.Size = New System.Drawing.Size(370, 96)
         Me.Bq40z50_etc_PulsingStopPanel.TabIndex = 156
         '
         'Pulsed_Charge_Conditions_TabPage
@@ -1920,7 +1920,7 @@ Partial Class Auto_Cycle_Setup
         Me.GroupBox1.Location = New System.Drawing.Point(6, 36)
         Me.GroupBox1.Margin = New System.Windows.Forms.Padding(4)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(358, 160)
+        Me.GroupBox1.Size = New System.Drawing.Size(382, 160)
         Me.GroupBox1.TabIndex = 158
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Conditions to Start Charge Pulsing"
@@ -1969,7 +1969,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq40z50_etc_ChargePulsingStartPanel.Location = New System.Drawing.Point(6, 22)
         Me.Bq40z50_etc_ChargePulsingStartPanel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq40z50_etc_ChargePulsingStartPanel.Name = "Bq40z50_etc_ChargePulsingStartPanel"
-        Me.Bq40z50_etc_ChargePulsingStartPanel.Size = New System.Drawing.Size(346, 96)
+        Me.Bq40z50_etc_ChargePulsingStartPanel.Size = New System.Drawing.Size(370, 96)
         Me.Bq40z50_etc_ChargePulsingStartPanel.TabIndex = 162
         '
         'PulsedChargeStartStopLabel16
@@ -2067,7 +2067,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq27742G1_ChargePulsingStartPanel.Location = New System.Drawing.Point(6, 22)
         Me.Bq27742G1_ChargePulsingStartPanel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq27742G1_ChargePulsingStartPanel.Name = "Bq27742G1_ChargePulsingStartPanel"
-        Me.Bq27742G1_ChargePulsingStartPanel.Size = New System.Drawing.Size(346, 96)
+        Me.Bq27742G1_ChargePulsingStartPanel.Size = New System.Drawing.Size(370, 96)
         Me.Bq27742G1_ChargePulsingStartPanel.TabIndex = 172
         Me.Bq27742G1_ChargePulsingStartPanel.Visible = False
         '
@@ -2155,7 +2155,7 @@ Partial Class Auto_Cycle_Setup
         'PulsedChargeStartStopLabel20
         '
         Me.PulsedChargeStartStopLabel20.AutoSize = True
-        Me.PulsedChargeStartStopLabel20.Location = New System.Drawing.Point(380, 318)
+        Me.PulsedChargeStartStopLabel20.Location = New System.Drawing.Point(404, 318)
         Me.PulsedChargeStartStopLabel20.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.PulsedChargeStartStopLabel20.Name = "PulsedChargeStartStopLabel20"
         Me.PulsedChargeStartStopLabel20.TabIndex = 182
@@ -2164,7 +2164,7 @@ Partial Class Auto_Cycle_Setup
         'PulsedChargeStartStopLabel21
         '
         Me.PulsedChargeStartStopLabel21.AutoSize = True
-        Me.PulsedChargeStartStopLabel21.Location = New System.Drawing.Point(550, 318)
+        Me.PulsedChargeStartStopLabel21.Location = New System.Drawing.Point(574, 318)
         Me.PulsedChargeStartStopLabel21.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.PulsedChargeStartStopLabel21.Name = "PulsedChargeStartStopLabel21"
         Me.PulsedChargeStartStopLabel21.TabIndex = 183
@@ -2173,7 +2173,7 @@ Partial Class Auto_Cycle_Setup
         'PulsedChargeStartStopLabel23
         '
         Me.PulsedChargeStartStopLabel23.AutoSize = True
-        Me.PulsedChargeStartStopLabel23.Location = New System.Drawing.Point(550, 342)
+        Me.PulsedChargeStartStopLabel23.Location = New System.Drawing.Point(574, 342)
         Me.PulsedChargeStartStopLabel23.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.PulsedChargeStartStopLabel23.Name = "PulsedChargeStartStopLabel23"
         Me.PulsedChargeStartStopLabel23.TabIndex = 184
@@ -2182,7 +2182,7 @@ Partial Class Auto_Cycle_Setup
         'PulsedChargeStartStopLabel22
         '
         Me.PulsedChargeStartStopLabel22.AutoSize = True
-        Me.PulsedChargeStartStopLabel22.Location = New System.Drawing.Point(380, 342)
+        Me.PulsedChargeStartStopLabel22.Location = New System.Drawing.Point(404, 342)
         Me.PulsedChargeStartStopLabel22.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.PulsedChargeStartStopLabel22.Name = "PulsedChargeStartStopLabel22"
         Me.PulsedChargeStartStopLabel22.TabIndex = 185
@@ -2202,7 +2202,7 @@ Partial Class Auto_Cycle_Setup
         Me.GroupBox2.Location = New System.Drawing.Point(6, 202)
         Me.GroupBox2.Margin = New System.Windows.Forms.Padding(4)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(358, 170)
+        Me.GroupBox2.Size = New System.Drawing.Size(382, 170)
         Me.GroupBox2.TabIndex = 186
         Me.GroupBox2.TabStop = False
         Me.GroupBox2.Text = "Charge pulses intervals set"
@@ -2322,10 +2322,10 @@ Partial Class Auto_Cycle_Setup
         Me.GroupBox3.Controls.Add(Me.PulsedChargeStartStopLabel2)
         Me.GroupBox3.Controls.Add(Me.Bq27742G1_ChargePulsingStopPanel)
         Me.GroupBox3.Controls.Add(Me.Bq40z50_etc_ChargePulsingStopPanel)
-        Me.GroupBox3.Location = New System.Drawing.Point(372, 36)
+        Me.GroupBox3.Location = New System.Drawing.Point(396, 36)
         Me.GroupBox3.Margin = New System.Windows.Forms.Padding(4)
         Me.GroupBox3.Name = "GroupBox3"
-        Me.GroupBox3.Size = New System.Drawing.Size(358, 160)
+        Me.GroupBox3.Size = New System.Drawing.Size(382, 160)
         Me.GroupBox3.TabIndex = 199
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Conditions to Stop Charge Pulsing"
@@ -2374,7 +2374,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq40z50_etc_ChargePulsingStopPanel.Location = New System.Drawing.Point(6, 22)
         Me.Bq40z50_etc_ChargePulsingStopPanel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq40z50_etc_ChargePulsingStopPanel.Name = "Bq40z50_etc_ChargePulsingStopPanel"
-        Me.Bq40z50_etc_ChargePulsingStopPanel.Size = New System.Drawing.Size(346, 96)
+        Me.Bq40z50_etc_ChargePulsingStopPanel.Size = New System.Drawing.Size(370, 96)
         Me.Bq40z50_etc_ChargePulsingStopPanel.TabIndex = 203
         '
         'PulsedChargeStartStopLabel19
@@ -2472,7 +2472,7 @@ Partial Class Auto_Cycle_Setup
         Me.Bq27742G1_ChargePulsingStopPanel.Location = New System.Drawing.Point(6, 22)
         Me.Bq27742G1_ChargePulsingStopPanel.Margin = New System.Windows.Forms.Padding(4)
         Me.Bq27742G1_ChargePulsingStopPanel.Name = "Bq27742G1_ChargePulsingStopPanel"
-        Me.Bq27742G1_ChargePulsingStopPanel.Size = New System.Drawing.Size(346, 96)
+        Me.Bq27742G1_ChargePulsingStopPanel.Size = New System.Drawing.Size(370, 96)
         Me.Bq27742G1_ChargePulsingStopPanel.TabIndex = 213
         Me.Bq27742G1_ChargePulsingStopPanel.Visible = False
         '
@@ -2559,7 +2559,7 @@ Partial Class Auto_Cycle_Setup
         '
         'PulsingChargePictureBox
         '
-        Me.PulsingChargePictureBox.Location = New System.Drawing.Point(380, 210)
+        Me.PulsingChargePictureBox.Location = New System.Drawing.Point(404, 210)
         Me.PulsingChargePictureBox.Margin = New System.Windows.Forms.Padding(4)
         Me.PulsingChargePictureBox.Name = "PulsingChargePictureBox"
         Me.PulsingChargePictureBox.Size = New System.Drawing.Size(340, 100)
@@ -2575,7 +2575,7 @@ Partial Class Auto_Cycle_Setup
         Me.Start_Pulsing_Relays_In_Use_Panel.Location = New System.Drawing.Point(6, 152)
         Me.Start_Pulsing_Relays_In_Use_Panel.Margin = New System.Windows.Forms.Padding(4)
         Me.Start_Pulsing_Relays_In_Use_Panel.Name = "Start_Pulsing_Relays_In_Use_Panel"
-        Me.Start_Pulsing_Relays_In_Use_Panel.Size = New System.Drawing.Size(346, 90)
+        Me.Start_Pulsing_Relays_In_Use_Panel.Size = New System.Drawing.Size(370, 90)
         Me.Start_Pulsing_Relays_In_Use_Panel.TabIndex = 224
         '
         'Stop_Pulsing_TSP_In_Use_Panel
@@ -2587,7 +2587,7 @@ Partial Class Auto_Cycle_Setup
         Me.Stop_Pulsing_TSP_In_Use_Panel.Location = New System.Drawing.Point(6, 152)
         Me.Stop_Pulsing_TSP_In_Use_Panel.Margin = New System.Windows.Forms.Padding(4)
         Me.Stop_Pulsing_TSP_In_Use_Panel.Name = "Stop_Pulsing_TSP_In_Use_Panel"
-        Me.Stop_Pulsing_TSP_In_Use_Panel.Size = New System.Drawing.Size(346, 90)
+        Me.Stop_Pulsing_TSP_In_Use_Panel.Size = New System.Drawing.Size(370, 90)
         Me.Stop_Pulsing_TSP_In_Use_Panel.TabIndex = 225
         Me.Stop_Pulsing_TSP_In_Use_Panel.Visible = False
         '
@@ -2638,7 +2638,7 @@ Partial Class Auto_Cycle_Setup
         Me.Stop_Pulsing_Relays_In_Use_Panel.Location = New System.Drawing.Point(6, 152)
         Me.Stop_Pulsing_Relays_In_Use_Panel.Margin = New System.Windows.Forms.Padding(4)
         Me.Stop_Pulsing_Relays_In_Use_Panel.Name = "Stop_Pulsing_Relays_In_Use_Panel"
-        Me.Stop_Pulsing_Relays_In_Use_Panel.Size = New System.Drawing.Size(346, 90)
+        Me.Stop_Pulsing_Relays_In_Use_Panel.Size = New System.Drawing.Size(370, 90)
         Me.Stop_Pulsing_Relays_In_Use_Panel.TabIndex = 230
         '
         'StartStopLabel10
@@ -2648,7 +2648,7 @@ Partial Class Auto_Cycle_Setup
         Me.StartStopLabel10.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.StartStopLabel10.Name = "StartStopLabel10"
         Me.StartStopLabel10.TabIndex = 231
-        Me.StartStopLabel10.Text = "Pulse the load of:"
+        Me.StartStopLabel10.Text = "Turn off the load of:"
         '
         'Start_Pulsing_TSP_In_Use_Panel
         '
@@ -2659,7 +2659,7 @@ Partial Class Auto_Cycle_Setup
         Me.Start_Pulsing_TSP_In_Use_Panel.Location = New System.Drawing.Point(6, 152)
         Me.Start_Pulsing_TSP_In_Use_Panel.Margin = New System.Windows.Forms.Padding(4)
         Me.Start_Pulsing_TSP_In_Use_Panel.Name = "Start_Pulsing_TSP_In_Use_Panel"
-        Me.Start_Pulsing_TSP_In_Use_Panel.Size = New System.Drawing.Size(346, 90)
+        Me.Start_Pulsing_TSP_In_Use_Panel.Size = New System.Drawing.Size(370, 90)
         Me.Start_Pulsing_TSP_In_Use_Panel.TabIndex = 232
         Me.Start_Pulsing_TSP_In_Use_Panel.Visible = False
         '
@@ -2727,7 +2727,7 @@ Partial Class Auto_Cycle_Setup
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.Cancel
-        Me.ClientSize = New System.Drawing.Size(760, 640)
+        Me.ClientSize = New System.Drawing.Size(810, 640)
         Me.Controls.Add(Me.Cancel)
         Me.Controls.Add(Me.OK)
         Me.Controls.Add(Me.Auto_Cycle_Logo_PictureBox)

@@ -336,6 +336,7 @@ wrong:
             WriteINI("RelayBoard", "Present", "YES")
             ' The board address is read from the INI as hex text.
             RelayBoardAddressConstant = Val("&h" & GetINIString("RelayBoard", "Address"))
+            Address = RelayBoardAddressConstant
             Relay_Board_Control.AddressTextLabel.Text = Hex(RelayBoardAddressConstant)
             AutoCycleToolStripMenuItem.Enabled = True
             ControlRelayBoardToolStripMenuItem.Enabled = True

@@ -31,8 +31,15 @@ Public Class AutoCycleTests
                          End Function)
     End Function
 
-    Private Shared Function Started(ByVal Answer As DialogResult, ByVal ParamArray Keys As String()) As Main
+    ' The cycle started the user's way: AutoCycle > Options (filled from the settings), Change
+    ' done in the window, OK, then Start answered with Answer.
+    Private Shared Function Started(ByVal Answer As DialogResult, ByVal Change As Action(Of Auto_Cycle_Setup), ByVal ParamArray Keys As String()) As Main
         Started = Start(Cycle(0, Keys), ExampleBus("bq40z50"))
+        Started.AutoCycleOptionsToolStripMenuItem.PerformClick()
+        Dim Options = Battery_Reader.My.MyProject.Forms.Auto_Cycle_Setup
+        Change?.Invoke(Options)
+        Click(Options.OK)
+        Assert.False(Options.Visible)
         Replies.Enqueue(Answer)
         Started.StartAutoCycleToolStripMenuItem.PerformClick()
         Assert.True(Started.AutoCycleCheckTimer.Enabled)
@@ -87,10 +94,10 @@ Public Class AutoCycleTests
     Public Sub CycleChargesDischargesCountsAndEndsThroughTheRelays()
         UI(Sub()
                Dim Latches As New List(Of String)
-               Dim P = Started(DialogResult.Yes, "DischargeStopRSOC=20", "NumberCycles=1")
+               Dim P = Started(DialogResult.Yes, Sub(Options) Options.RSOC_ASOC_DSCH_TextBox.Text = "20")
                Assert.True(Watch(Latches, Function() Not P.AutoCycleCheckTimer.Enabled))
-               Assert.Equal({"FF", "FE", "FF", "FD", "FF"}, Latches)
-               Assert.Equal("Successfully completed 1 of 1 Discharges", P.AutoCycleStatusLabel.Text)
+               Assert.Equal({"FF", "FE", "FF", "FD", "FF", "FE", "FF", "FD", "FF"}, Latches)
+               Assert.Equal("Successfully completed 2 of 2 Discharges", P.AutoCycleStatusLabel.Text)
                Assert.True(P.KeepScanning.Enabled)
            End Sub)
     End Sub
@@ -98,7 +105,7 @@ Public Class AutoCycleTests
     <Fact>
     Public Sub RestCountsDownBeforeTheChargeAndStopReleasesTheRelays()
         UI(Sub()
-               Dim P = Started(DialogResult.Yes, "RelaxTimeBeforeCharge=2")
+               Dim P = Started(DialogResult.Yes, Nothing, "RelaxTimeBeforeCharge=2")
                Assert.True(PumpUntil(Function() P.RelaxTimeLeftLabel.Text = "2 minutes before Charging"))
                Assert.Equal("FF", Latch())
                P.RelaxTime = Now.AddMinutes(-1)
@@ -117,7 +124,7 @@ Public Class AutoCycleTests
                Dim Latches As New List(Of String)
                ' Pulse the extra load (relay 3) once RSOC drops below 50, two pulses a series, 1 s on,
                ' 1 s off and 2 s between series.
-               Dim P = Started(DialogResult.No, "PulsingState=ONPulses", "PulsingConditionCheckBoxes=1001001010010010", "StartPulsingRSOC=50",
+               Dim P = Started(DialogResult.No, Nothing, "PulsingState=ONPulses", "PulsingConditionCheckBoxes=1001001010010010", "StartPulsingRSOC=50",
                                "StopPulsingRSOC=5", "TotalPulsingStartCheckBoxesChecked=1", "TotalPulsingStopCheckBoxesChecked=1",
                                "TimerPulsingONTime=1", "TimerPulsingOFFTime=1", "PulsesInSeries=2", "TimeBetweenSeries=2")
                Assert.True(Watch(Latches, Function() P.TimerPulsingOFFTime.Interval = 2000))
@@ -132,7 +139,7 @@ Public Class AutoCycleTests
     <Fact>
     Public Sub ReadErrorsStopTheCycleForSafety()
         UI(Sub()
-               Dim P = Started(DialogResult.Yes, "RelaxTimeBeforeCharge=5")
+               Dim P = Started(DialogResult.Yes, Nothing, "RelaxTimeBeforeCharge=5")
                P.I2CError()
                Assert.True(P.ErrorTimer.Enabled)
                P.ErrorTimer.Interval = 100
@@ -189,6 +196,18 @@ Public Class AutoCycleTests
                P.ConditionCheckBoxes_01 = "00010000000000001000" : P.Stop_DSCH_Voltage = 3900
                P.AutocycleConditionCheck()
                Assert.False(P.Discharge)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FirstStartFindsTheRelayBoardOnceTicked()
+        UI(Sub()
+               Dim P = Start(Nothing, ExampleBus("bq40z50"))
+               Assert.False(P.RelayBoardOnOff.Checked)
+               P.RelayBoardOnOff.Checked = True
+               P.RefreshButton.PerformClick()
+               Assert.DoesNotContain(Seen, Function(Box) Box.Contains("Relay board not present"))
+               Assert.True(P.RelayBoardOnOff.Checked)
            End Sub)
     End Sub
 

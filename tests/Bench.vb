@@ -81,8 +81,9 @@ Public Module Bench
 
     ''' <summary>
     ''' Starts the program's main form afresh, as the program does, with this Settings.ini beside it
-    ''' and this bus file (Nothing: no adapter). Earlier forms are disposed first (their handlers
-    ''' may still write Settings.ini) and the adapter and the VISA session freed.
+    ''' (Nothing: none, a first start) and this bus file (Nothing: no adapter). Earlier forms are
+    ''' disposed first (their handlers may still write Settings.ini) and the adapter and the VISA
+    ''' session freed.
     ''' </summary>
     Public Function Start(ByVal Settings As String, Optional ByVal Bus As String = Nothing) As Main
         Dim Forms As Object = Battery_Reader.My.MyProject.Forms
@@ -102,7 +103,8 @@ Public Module Bench
         File.Delete(BusFile)
         If Bus IsNot Nothing Then File.WriteAllText(BusFile, Bus)
         Environment.SetEnvironmentVariable("AARDVARK_BUS", BusFile)
-        File.WriteAllText(Path.Combine(Folder, "Settings.ini"), Settings)
+        File.Delete(Path.Combine(Folder, "Settings.ini"))
+        If Settings IsNot Nothing Then File.WriteAllText(Path.Combine(Folder, "Settings.ini"), Settings)
         Seen.Clear() : Replies.Clear() : Files.Clear()
         Battery_Reader.My.MyProject.Forms.Main.Show()
         Return Battery_Reader.My.MyProject.Forms.Main

@@ -129,8 +129,10 @@ Public Class ChartTests
 End Class
 
 Public Class PrintTests
-    ' The printer is CUPS's PDF printer (.ci/run sets it up); its files land in PDF_DIR.
+    ' The printer is CUPS's PDF printer (.ci/run sets it up); its files land in PDF_DIR, which it
+    ' makes when its first job ends.
     Private Shared Function Printed(ByVal Title As String, ByVal Since As Date) As Boolean
+        If Not Directory.Exists(Environment.GetEnvironmentVariable("PDF_DIR")) Then Return False
         For Each Pdf In Directory.GetFiles(Environment.GetEnvironmentVariable("PDF_DIR"), "*.pdf")
             If File.GetLastWriteTime(Pdf) < Since Then Continue For
             Dim Text = Process.Start(New ProcessStartInfo("pdftotext", """" & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
