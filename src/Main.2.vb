@@ -80,6 +80,8 @@ Partial Public Class Main
         ' This throws if the combo box has no items; it selects the first command.
         Commands_ComboBox.SelectedItem = Commands_ComboBox.Items.Item(0)
         'check app for expiration date
+        ' Windows always sets this variable; where it is missing, the machine's name stands in.
+        If Environ("computername") = "" Then Environment.SetEnvironmentVariable("computername", Environment.MachineName)
         Call ExpiryCheck()
 
         ' In Win32_DeviceChangeEvent, EventType 2 is a device arrival and 3 is a device removal.
@@ -894,6 +896,7 @@ Partial Public Class Main
         Else
             TargetAddressTextBox.Text = "0B"
         End If
+        Aardvark.I2C_DEVICE = "&h" & TargetAddressTextBox.Text
 
         'Setup Address For ProTab
         If CHeckInputValue(GetINIString("TargetAddress", "AddressForProTAB"), "Hex", 2) = True Then

@@ -96,7 +96,7 @@ Partial Public Class Main
                 ' the PNG from its first byte.
                 oMemoryStream.Seek(0, SeekOrigin.Begin)
                 Using oBitmap As New Bitmap(oMemoryStream)
-                    System.Windows.Forms.Clipboard.SetImage(oBitmap)
+                    System.Windows.Forms.Clipboard.SetImage(New Bitmap(oBitmap))
                 End Using
                 ' Put back the Chart's original size.
                 oChart.Size = oSize

@@ -83,7 +83,7 @@ Public Module Bench
     ''' Starts the program's main form afresh, as the program does, with this Settings.ini beside it
     ''' (Nothing: none, a first start) and this bus file (Nothing: no adapter). Earlier forms are
     ''' disposed first (their handlers may still write Settings.ini) and the adapter and the VISA
-    ''' session freed.
+    ''' session freed, as at a new start.
     ''' </summary>
     Public Function Start(ByVal Settings As String, Optional ByVal Bus As String = Nothing) As Main
         Dim Forms As Object = Battery_Reader.My.MyProject.Forms
@@ -98,6 +98,7 @@ Public Module Bench
             FormProperty.SetValue(Forms, Nothing)
         Next
         Aardvark.aa_close(0)
+        Aardvark.I2C_DEVICE = 0
         Battery_Reader.VISAUSB.VISAClose("")
         Dim BusFile = Path.Combine(Folder, "test_bus.txt")
         File.Delete(BusFile)

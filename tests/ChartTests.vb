@@ -88,9 +88,15 @@ Public Class ChartTests
                Menu(0).PerformClick()
                Files.Enqueue(Png)
                Menu(2).PerformClick()
-               ' The copy must run without error; Mono's clipboard keeps the bitmap that the
-               ' program disposes after the copy, so what it holds is not read back here.
                Menu(1).PerformClick()
+               ' Another program pastes the copy: the chart at screen size, which Mono hands on
+               ' serialized.
+               Dim Paste = Process.Start(New ProcessStartInfo("xclip", "-selection clipboard -t BITMAP -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+               Dim Pasted As New MemoryStream
+               Dim Reading = Paste.StandardOutput.BaseStream.CopyToAsync(Pasted)
+               Assert.True(PumpUntil(Function() Reading.IsCompleted))
+               Pasted.Position = 0
+               Assert.Equal(Screen.PrimaryScreen.Bounds.Width, CType(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(Pasted), Bitmap).Width)
            End Sub)
         Dim Lines = File.ReadAllLines(Csv)
         Assert.StartsWith("Date/Time,Pack Voltage,Cell 1 Voltage,Cell 2 Voltage", Lines(3))

@@ -45,6 +45,26 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub WithoutAComputerNameAnEmptyKeyDoesNotPass()
+        Dim Stored = GetSetting("SBR", "Usage", "Expiry", "")
+        Dim Name = Environment.GetEnvironmentVariable("computername")
+        Try
+            SaveSetting("SBR", "Usage", "Expiry", "")
+            Environment.SetEnvironmentVariable("computername", Nothing)
+            UI(Sub()
+                   Dim P = Program(0, Scan:=False)
+                   Dim Box = Battery_Reader.My.MyProject.Forms.Expiry_Date
+                   Box.KEYTextBox.Text = ""
+                   Click(Box.SubmitButton)
+                   Assert.False(P.ExpDateOK)
+               End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("computername", Name)
+            SaveSetting("SBR", "Usage", "Expiry", Stored)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ScanAndLogIntervalsAreRangeCheckedUnlessCtrlIsHeld()
         UI(Sub()
                Dim P = Program(0, Scan:=False)
@@ -72,7 +92,6 @@ Public Class ProgramTests
     Public Sub ToolsOpenTheDataFlashAndAuthenticationFormsForTheGauge()
         UI(Sub()
                Dim P = Program(0, Scan:=False)
-               P.RefreshButton.PerformClick()
                P.NewGaugesDataFlashToolStripMenuItem.PerformClick()
                Dim Flash = Battery_Reader.My.MyProject.Forms.NewGauges_Data_Flash
                Assert.True(Flash.Visible)
