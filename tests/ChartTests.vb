@@ -89,8 +89,10 @@ Public Class ChartTests
                Files.Enqueue(Png)
                Menu(2).PerformClick()
                Menu(1).PerformClick()
-               ' Another program pastes the copy: the chart at screen size, which Mono hands on
-               ' serialized.
+               ' Its message loop, as after a click, sends the program's claim to the clipboard to
+               ' the X server; then another program pastes the copy: the chart at screen size,
+               ' which Mono hands on serialized.
+               Application.DoEvents()
                Dim Paste = Process.Start(New ProcessStartInfo("xclip", "-selection clipboard -t BITMAP -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                Dim Pasted As New MemoryStream
                Dim Reading = Paste.StandardOutput.BaseStream.CopyToAsync(Pasted)
