@@ -32,6 +32,8 @@ Public Class Interval_Set
 
         If Main.KeepScanning.Checked = True Then
             Main.LiIonDataBox.Text = "Standard Battery Data - Scanning every " + CStr(Main.ScaningIntervalTimer.Interval) + " ms."
+        ElseIf Main.LiIonDataBox.Text.IndexOf(" / Logging every ") >= 0 Then
+            Main.LiIonDataBox.Text = Main.LiIonDataBox.Text.Substring(0, Main.LiIonDataBox.Text.IndexOf(" / Logging every "))
         End If
         If Main.LoggingIntervalTimer.Enabled = True Then
             Main.LiIonDataBox.Text = Main.LiIonDataBox.Text + " / Logging every " + CStr(Main.LoggingIntervalTimer.Interval) + " ms."
