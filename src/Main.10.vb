@@ -18,9 +18,9 @@ Partial Public Class Main
         Else
             WriteINI("CheckBoxes", "CheckBox_Scan_DAStat2", "0")
             Dim k1 As Integer
-            ' Gauges reporting a version starting with "1" have 7 DAStatus2 rows and others have
+            ' Gauges reporting version 1 have 7 DAStatus2 rows and others have
             ' 8, matching the row 8 hiding done on refresh.
-            If Microsoft.VisualBasic.Left(VerValue.Text, 1) = "1" Then
+            If Val(VerValue.Text) = 1 Then
                 k1 = 7
             Else
                 k1 = 8
@@ -556,7 +556,7 @@ Partial Public Class Main
                         ErrorinLOG = True
                         ErrorinLOGCount += 1
                     Else
-                        ErrorinLOG = False
+                        ErrorinLOG = True
                         ErrorinLOGCount = 0
                     End If
                     ' The warning appears only when the count is exactly 1. The count is never
@@ -567,9 +567,8 @@ Partial Public Class Main
                         Application.DoEvents()
                     End If
                 End Try
-                ' Only the file-in-use failure, matched on the first 34 characters of the message,
-                ' keeps the buffer for a retry on the next tick. Any other exception leaves
-                ' ErrorinLOG False, so the buffered lines are cleared as if saved.
+                ' Any failed write keeps the buffer for a retry on the next tick. Only a
+                ' successful write leaves ErrorinLOG False, so the buffered lines are cleared.
                 If ErrorinLOG = False Then
                     txtFileContents = ""
                     DataisSaved = True
