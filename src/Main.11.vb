@@ -38,8 +38,8 @@ Partial Public Class Main
         ' Growth steps the width one unit at a time; shrinking jumps straight to the new value.
         If prog > prog1 Then
             While prog1 <> prog
-                ProgBarLabel.Width = prog1
                 prog1 += 1
+                ProgBarLabel.Width = prog1
             End While
         Else
             ProgBarLabel.Width = prog
