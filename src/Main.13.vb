@@ -63,7 +63,7 @@ Partial Public Class Main
             DataOut(3) = AddHi
             ' The last byte is a CRC8 of the hex-digit string built here. That string starts with
             ' the 8-bit write address (the device address shifted left once), then 44 and 02.
-            DataOut(4) = CByte("&h" & CRC8(Strings.Right("0" & Hex(Aardvark.I2C_DEVICE << 1), 2) & "4402" & Hex(DataOut(2)) & "00"))
+            DataOut(4) = CByte("&h" & CRC8(Strings.Right("0" & Hex(Aardvark.I2C_DEVICE << 1), 2) & "4402" & Strings.Right("0" & Hex(AddLo), 2) & Strings.Right("0" & Hex(AddHi), 2)))
             Do
                 status = Aardvark.aa_i2c_write_ext(AA_handle, Aardvark.I2C_DEVICE, 0, 5, DataOut, NumTransferred)
                 If status = 0 Then
@@ -106,6 +106,7 @@ Partial Public Class Main
                 WriteFlags = 0
             End If
             Do
+                DataOut(0) = cmd
                 status = Aardvark.aa_i2c_write_ext(AA_handle, Aardvark.I2C_DEVICE, WriteFlags, NumToWrite, DataOut, NumTransferred)
                 If status = 0 Then
                     ' &HFF and &HFE only choose how the reply is handled. Any other Extcmd is sent
@@ -609,11 +610,9 @@ Err_Handler:
                 Catch ex As Exception
                     Dim t As New Threading.Thread(Sub() ErrorHandling(ex))
                     t.Start()
-                    ' Only a file-in-use message stops here. After any other exception the steps
-                    ' below still run and logging starts.
-                    If Strings.Left(ex.Message, 34) = "The process cannot access the file" Then
-                        Exit Sub
-                    End If
+                    ' Any exception stops here, so logging does not start without a freshly
+                    ' written file.
+                    Exit Sub
 
 
                 End Try
