@@ -14,6 +14,7 @@ Partial Public Class Main
     Private Sub EnableDisableCheckBoxes(ByVal EnableDisable As Boolean)
         ' Below disables checkboxe's according to the selected polling method
         ' for Termination and cycle count events
+        Dim AutoCycleLocked As New System.Collections.Generic.List(Of CheckBox)
 
         If AutoCycleCheckTimer.Enabled = True Then
             ' Autocycling is about to begin or is in progress. Check
@@ -29,6 +30,7 @@ Partial Public Class Main
             CheckBox110.Enabled = False
             CheckBox116.Enabled = False
             CheckBox123.Enabled = False
+            AutoCycleLocked.AddRange({CheckBox110, CheckBox116, CheckBox123})
             KeepScanning.Enabled = False
             RelayBoardOnOff.Enabled = False
             RelayBoardToolStripMenuItem.Enabled = False
@@ -42,6 +44,7 @@ Partial Public Class Main
                 ' functionality.
                 CheckBox115.Checked = True
                 CheckBox115.Enabled = False
+                AutoCycleLocked.Add(CheckBox115)
             End If
 
             If Auto_Cycle_Setup.CheckBox14_RSOC_ASOC.Text = "Relative State Of Charge rises above" _
@@ -51,6 +54,7 @@ Partial Public Class Main
                 ' functionality.
                 CheckBox114.Checked = True
                 CheckBox114.Enabled = False
+                AutoCycleLocked.Add(CheckBox114)
             End If
 
             ' The pulsing tests are separate Ifs from the charge and discharge tests. Both may hit
@@ -62,6 +66,7 @@ Partial Public Class Main
                 ' functionality.
                 CheckBox115.Checked = True
                 CheckBox115.Enabled = False
+                AutoCycleLocked.Add(CheckBox115)
             End If
 
             If Auto_Cycle_Setup.RSOC_ASOCPulsingStartCheckBox.Text = "Relative State Of Charge drops below" Or _
@@ -71,6 +76,7 @@ Partial Public Class Main
                 ' functionality.
                 CheckBox114.Checked = True
                 CheckBox114.Enabled = False
+                AutoCycleLocked.Add(CheckBox114)
             End If
 
         Else
@@ -130,7 +136,7 @@ Partial Public Class Main
         ' The array is rebuilt on every call. UBound gives the last index, so the loop covers
         ' every listed box.
         For i = 0 To UBound(MyCheckBoxes)
-            MyCheckBoxes(i).Enabled = EnableDisable
+            MyCheckBoxes(i).Enabled = EnableDisable And Not AutoCycleLocked.Contains(MyCheckBoxes(i))
         Next
         OptionsToolStripMenuItem.Enabled = EnableDisable
         ToolsToolStripMenuItem.Enabled = EnableDisable
@@ -261,9 +267,9 @@ Partial Public Class Main
 
 
         'RelayBoard options
-        RelayBoardOnOff.Enabled = EnableDisable
-        ControlRelayBoardToolStripMenuItem.Enabled = EnableDisable
-        RelayBoardToolStripMenuItem.Enabled = EnableDisable
+        RelayBoardOnOff.Enabled = EnableDisable And Not AutoCycleCheckTimer.Enabled
+        ControlRelayBoardToolStripMenuItem.Enabled = EnableDisable And Not AutoCycleCheckTimer.Enabled
+        RelayBoardToolStripMenuItem.Enabled = EnableDisable And Not AutoCycleCheckTimer.Enabled
 
         TargetAddressTextBox.Enabled = EnableDisable
 
