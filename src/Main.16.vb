@@ -24,9 +24,10 @@ Partial Public Class Main
         End If
 
         Auto_Cycle_Setup.Icon = Me.Icon
-        ' Appends on every pass that gets this far, including one that then leaves at the
-        ' RegularCheck test below.
-        Auto_Cycle_Setup.Text = Auto_Cycle_Setup.Text & "    (" & RunInstance & " Instance)"
+        ' Appends only when the title does not already end with the suffix, including on a pass
+        ' that then leaves at the RegularCheck test below.
+        Dim InstanceSuffix As String = "    (" & RunInstance & " Instance)"
+        If Not Auto_Cycle_Setup.Text.EndsWith(InstanceSuffix) Then Auto_Cycle_Setup.Text = Auto_Cycle_Setup.Text & InstanceSuffix
 
         Auto_Cycle_Setup.Auto_Cycle_Logo_PictureBox.Image = Main_Logo_PictureBox.Image
 
