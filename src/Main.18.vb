@@ -357,9 +357,16 @@ Partial Public Class Main
 
 
         ElseIf PEC = "YES" Then
-            ' Only the address and command go into this checksum, and HighByte and LowByte are not
-            ' sent on this path.
-            DataOut(1) = "&h" & CRC8(Microsoft.VisualBasic.Right("0" & Hex(I2C_DEVICE << 1), 2) & Microsoft.VisualBasic.Right("0" & Hex(Command.ToString), 2)) ' PEC
+            ' With data, HighByte and LowByte follow the command and the checksum covers them too.
+            ' Without data, only the address and command go into this checksum.
+            If TotalLength > 1 Then
+                DataOut(1) = HighByte
+                DataOut(2) = LowByte
+                DataOut(3) = "&h" & CRC8(Microsoft.VisualBasic.Right("0" & Hex(I2C_DEVICE << 1), 2) & Microsoft.VisualBasic.Right("0" & Hex(Command.ToString), 2) & Microsoft.VisualBasic.Right("0" & Hex(HighByte.ToString), 2) & Microsoft.VisualBasic.Right("0" & Hex(LowByte.ToString), 2)) ' PEC
+                TotalLength = 3
+            Else
+                DataOut(1) = "&h" & CRC8(Microsoft.VisualBasic.Right("0" & Hex(I2C_DEVICE << 1), 2) & Microsoft.VisualBasic.Right("0" & Hex(Command.ToString), 2)) ' PEC
+            End If
 
         Else
 
