@@ -258,6 +258,7 @@ ErrorExit2:
         Dim ReadBuff As String
         ReadData = ""
         I2CErrorLabel.Text = ""
+        RepeatCointer1 = 0
         If ExtCommand <> 0 Then
             ConvArray(0) = ExtCommand
             ' Address bytes are sent high first, then low.
@@ -277,6 +278,7 @@ ErrorExit2:
             If DataLenght = 65535 Then
                 count = Aardvark.aa_i2c_read(Me.AA_handle, aardvark.I2C_DEVICE, Aardvark.I2C_NO_FLAGS _
                                         , 1, Data)
+                If count <= 0 Then GoTo ErrorExit
                 ' For example, a first byte of 4 re-reads 5 bytes, and the result starts with
                 ' "04".
                 DataLenght = Data(0) + 1
@@ -292,8 +294,8 @@ ErrorExit2:
                 count = Aardvark.aa_i2c_read(Me.AA_handle, aardvark.I2C_DEVICE, Aardvark.I2C_NO_FLAGS _
                                         , DataLenght, Data)
             End If
-            ' Uses the shared counter without resetting it first. A previous successful read
-            ' leaves it at 0, which gives 3 retries, 20 ms apart.
+            ' Uses the shared counter, which is reset to 0 at the start of each call. This gives
+            ' 3 retries, 20 ms apart.
             If count <= 0 Then
                 If RepeatCointer1 >= 3 Then GoTo ErrorExit
                 Aardvark.aa_sleep_ms(20)
