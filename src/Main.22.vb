@@ -222,8 +222,11 @@ Partial Public Class Main
             Return
         End If
 
-        ' More than seven comma-separated fields are rejected before any slot is touched.
-        If Split(Custom_Set_TextBox.Text, ",").Length > 7 Then
+        ' More than seven comma-separated fields, or fewer without a clear request, are rejected
+        ' before any slot is touched.
+        If Split(Custom_Set_TextBox.Text, ",").Length > 7 Or
+            (Split(Custom_Set_TextBox.Text, ",").Length < 7 And Custom_Set_TextBox.Text <> "*" And
+             Not (Split(Custom_Set_TextBox.Text, ",").Length >= 2 AndAlso Split(Custom_Set_TextBox.Text, ",")(1) = "*")) Then
             Set_Result_PictureBox.Image = My.Resources.Wrong_sign
             MsgBox("Check the fields in comma separated command string!", MsgBoxStyle.Exclamation, "Warning !")
             Application.DoEvents()
