@@ -43,6 +43,8 @@ Partial Public Class Main
                         xAxis.ScaleView.Zoom(newStart, newEnd)
                         VoltageChart.ChartAreas(0).AxisX.ScaleView.Zoom(newStart, newEnd)
                         CurrentChart.ChartAreas(0).AxisX.ScaleView.Zoom(newStart, newEnd)
+                        VoltageFZoomLevel -= 1
+                        CurrentFZoomLevel -= 1
                     Else
                         xAxis.ScaleView.Zoom(newStart, newEnd)
                     End If
