@@ -17,12 +17,12 @@ Partial Public Class Main
         ' Every row below steps down by RegularFont.Height, while each block starts at a fixed Y
         ' (150, 200, 320, 350, 630) and the footer sits at 930. A larger regular font pushes rows
         ' down without moving those starts, so blocks can run into each other or into the footer.
-        Dim RegularFont As New Font("Arial", 12, FontStyle.Regular, GraphicsUnit.Pixel)
+        Static RegularFont As New Font("Arial", 12, FontStyle.Regular, GraphicsUnit.Pixel)
         ' Rows after a heading still step by RegularFont.Height. The heading font has the same
         ' 12-pixel size, so that step fits it.
-        Dim BoldFont As New Font("Arial", 12, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Pixel)
-        Dim TitleFont As New Font("Arial", 18, FontStyle.Bold, GraphicsUnit.Pixel)
-        Dim BottomlineFont As New Font("Arial", 8, FontStyle.Regular, GraphicsUnit.Pixel)
+        Static BoldFont As New Font("Arial", 12, FontStyle.Bold Or FontStyle.Underline, GraphicsUnit.Pixel)
+        Static TitleFont As New Font("Arial", 18, FontStyle.Bold, GraphicsUnit.Pixel)
+        Static BottomlineFont As New Font("Arial", 8, FontStyle.Regular, GraphicsUnit.Pixel)
 
 
         ' Any counter value other than 1 prints a first page, and a value of exactly 1 prints the
@@ -547,12 +547,13 @@ Partial Public Class Main
                 ' The group box is rendered to a bitmap at its on-screen width and height, so the
                 ' print shows what the box displays on the form at this moment. A width or height
                 ' of 0 makes the Bitmap constructor throw ArgumentException.
-                Dim Bq27742G1StatusGroupBoxBitmap = New Drawing.Bitmap(Bq27742G1StatusGroupBox.Width, Bq27742G1StatusGroupBox.Height)
+                Using Bq27742G1StatusGroupBoxBitmap = New Drawing.Bitmap(Bq27742G1StatusGroupBox.Width, Bq27742G1StatusGroupBox.Height)
                 Bq27742G1StatusGroupBox.DrawToBitmap(Bq27742G1StatusGroupBoxBitmap, New Drawing.Rectangle(0, 0, Bq27742G1StatusGroupBoxBitmap.Width, Bq27742G1StatusGroupBoxBitmap.Height))
                 ' The image goes at X = 70, Y = 630, below both register columns. Its printed size
                 ' follows the bitmap, not the page, so a taller group box can reach the footer at
                 ' 930.
                 e.Graphics.DrawImage(Bq27742G1StatusGroupBoxBitmap, PrintPosition.X, PrintPosition.Y)
+                End Using
 
 
             ElseIf (FuelGauge_ComboBox.SelectedIndex = 2) Then
