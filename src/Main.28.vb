@@ -144,6 +144,7 @@ Partial Public Class Main
                 Dim bmp3 As New Bitmap(Me.Bq27z561Status.Width, Me.Bq27z561Status.Height)
                 Me.Bq27z561Status.DrawToBitmap(bmp3, New Rectangle(0, 0, bmp3.Width, bmp3.Height))
                 e.Graphics.DrawImage(bmp3, posX, posY)
+                bmp3.Dispose()
         End Select
 
         'Print the StatusView page 
@@ -162,12 +163,17 @@ Partial Public Class Main
             ' With the origin at the margin, x = -70 puts the snapshot 70 units into the left
             ' margin.
             e.Graphics.DrawImage(bmp3, (StatusViewOffsetX - 70), StatusViewOffsetY)
+            bmp3.Dispose()
         End If
 
         'Print the page number at the bottom of the page
         e.Graphics.DrawString("Page 1 of 1", StandardFont, Brushes.Blue, 250, 930)
         ' Prints whatever lblClock shows at the moment of printing.
         e.Graphics.DrawString(lblClock.Text, StandardFont, Brushes.Blue, 470, 930)
+        StandardFont.Dispose()
+        UnderlineFont.Dispose()
+        BoldFont.Dispose()
+        TitleFont.Dispose()
 
     End Sub
 
@@ -275,10 +281,15 @@ Partial Public Class Main
 
         ' Scale the image to fit the width of the page
         e.Graphics.DrawImage(bmp, posX, posY, e.MarginBounds.Width, CInt(e.MarginBounds.Width / aspectRatio))
+        bmp.Dispose()
 
         'Print the page number at the bottom of the page
         e.Graphics.DrawString("Page 1 of 1", StandardFont, Brushes.Blue, 250, 930)
         e.Graphics.DrawString(lblClock.Text, StandardFont, Brushes.Blue, 470, 930)
+        StandardFont.Dispose()
+        UnderlineFont.Dispose()
+        BoldFont.Dispose()
+        TitleFont.Dispose()
 
     End Sub
 
