@@ -146,6 +146,7 @@ Partial Public Class Main
                 ToolTip.SetToolTip(MinScaleTextBox, "Decimal value [-50÷90]")
         End Select
         NewGauges_Data_Flash.DataGridValue_Len = 5
+        RemoveHandler MinScaleTextBox.KeyPress, AddressOf NewGauges_Data_Flash.Numbers_only
         AddHandler MinScaleTextBox.KeyPress, AddressOf NewGauges_Data_Flash.Numbers_only
     End Sub
 
@@ -165,6 +166,7 @@ Partial Public Class Main
                 ToolTip.SetToolTip(MaxScaleTextBox, "Decimal value [-50÷90]")
         End Select
         NewGauges_Data_Flash.DataGridValue_Len = 5
+        RemoveHandler MaxScaleTextBox.KeyPress, AddressOf NewGauges_Data_Flash.Numbers_only
         AddHandler MaxScaleTextBox.KeyPress, AddressOf NewGauges_Data_Flash.Numbers_only
     End Sub
 
@@ -408,7 +410,9 @@ Partial Public Class Main
             If Mid(TooltipBinaryString, c, 1) = "0" Then brush.Color = Color.LightGreen
             If Mid(TooltipBinaryString, c, 1) = "X" Then brush.Color = Color.LightGray
             SquareToolTipPoint.X = +SquareToolTipPoint.X + 20
-            e.Graphics.DrawRectangle(New Pen(Color.Black, 2), SquareToolTipPoint)
+            Using SquarePen As New Pen(Color.Black, 2)
+                e.Graphics.DrawRectangle(SquarePen, SquareToolTipPoint)
+            End Using
             e.Graphics.FillRectangle(brush, SquareToolTipPoint)
             e.Graphics.DrawString(Mid(TooltipBinaryString, c, 1), BitStringFnt, Brushes.Black, SquareToolTipPoint.X + 4, SquareToolTipPoint.Y + 3)
             ' Values wider than 8 bits wrap after half the bits. The second row restarts at x =
@@ -419,6 +423,9 @@ Partial Public Class Main
                 e.Graphics.DrawString("Low " + Type + ":", FunctionsBitString, Brushes.Black, 5, SquareToolTipPoint.Y + 3)
             End If
         Next
+        brush.Dispose()
+        BitStringFnt.Dispose()
+        FunctionsBitString.Dispose()
     End Sub
 
     Private Sub ToolTip_Popup(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PopupEventArgs) Handles ToolTip.Popup
