@@ -26,6 +26,7 @@ Partial Public Class Main
                 Try
                     If DataFile IsNot Nothing Then My.Computer.FileSystem.WriteAllText(DataFile, txtFileContents, True)
                 Catch ex As Exception
+                    MessageBox.Show("The data file could not be saved:" & vbCr & ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Dim thrdExceptionKillingTimer As New Thread(AddressOf Me.ExceptionKillingTimer)
                     thrdExceptionKillingTimer.Start()
                 End Try
@@ -73,12 +74,18 @@ Partial Public Class Main
     ''' ManagementEventWatcher raises EventArrived on a worker thread, so labels here change only
     ''' through Invoke.
     ''' </summary>
+    Private ReadOnly AardvarkDetectLock As New Object()
+
     Private Sub deviceArrival_EventArrived(ByVal sender As Object, ByVal e As System.Management.EventArrivedEventArgs) Handles deviceArrival.EventArrived
-        Call AArdvark_Detect_Connect()
+        SyncLock AardvarkDetectLock
+            Call AArdvark_Detect_Connect()
+        End SyncLock
     End Sub
 
     Private Sub deviceRemoval_EventArrived(ByVal sender As Object, ByVal e As System.Management.EventArrivedEventArgs) Handles deviceRemoval.EventArrived
-        Call AArdvark_Detect_Disconnect()
+        SyncLock AardvarkDetectLock
+            Call AArdvark_Detect_Disconnect()
+        End SyncLock
     End Sub
 
     Private Sub AArdvark_Detect_Disconnect()
@@ -204,6 +211,12 @@ OPENPORT:
         ' Pause after DisconnectPort's closes before reopening.
         aa_sleep_ms(200)
         AA_handle = Aardvark.aa_open(Aardvark_Port)
+        If AA_handle <= 0 Then
+            usbinuse = False
+            UpdateLabelText(ConnectionStatusLabel, "There is no free Aardvark device!")
+            UpdateLabelForeColor(ConnectionStatusLabel, Color.Red)
+            Exit Sub
+        End If
         ' Order matters: open, power the target, select I2C mode, set pull-ups, then bitrate (kHz)
         ' and bus timeout (150 ms).
         Call aa_target_power(AA_handle, AA_TARGET_POWER_BOTH)
@@ -228,6 +241,7 @@ OPENPORT:
     ''' Closes every index up to num from the last scan, not only the open one.
     ''' </summary>
     Sub DisconnectPort()
+        Call aa_close(AA_handle)
         For i = 0 To num - 1
             Call aa_close(i)
         Next
