@@ -11,6 +11,8 @@ Imports System.Drawing
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
+    Private AlarmChecksCleared As Boolean = False
+
     ' The Status View page while it is taken out for the Bq27742-G1.
     Private tabPageSave As TabPage
 
@@ -170,14 +172,16 @@ Partial Public Class Main
             End If
 
             ' Restores the RTA/OTA/OCA states saved by Case 2 before it cleared and hid these
-            ' boxes. For index 2 this runs first, so Case 2 then stores these restored values and
-            ' clears the boxes again.
-            Auto_Cycle_Setup.CheckBox6_RTA.Checked = RTA_CheckStat
+            ' boxes, only when Case 2 has cleared them since the last restore.
+            If AlarmChecksCleared = True Then
+                Auto_Cycle_Setup.CheckBox6_RTA.Checked = RTA_CheckStat
+                Auto_Cycle_Setup.CheckBox19_OTA.Checked = OTA_CheckStat
+                Auto_Cycle_Setup.CheckBox17_OCA.Checked = OCA_CheckStat
+                AlarmChecksCleared = False
+            End If
             Auto_Cycle_Setup.CheckBox6_RTA.Visible = True
 
-            Auto_Cycle_Setup.CheckBox19_OTA.Checked = OTA_CheckStat
             Auto_Cycle_Setup.CheckBox19_OTA.Visible = True
-            Auto_Cycle_Setup.CheckBox17_OCA.Checked = OCA_CheckStat
             Auto_Cycle_Setup.CheckBox17_OCA.Visible = True
 
             LiIonStaticDataBox.BringToFront()
@@ -374,6 +378,7 @@ Partial Public Class Main
                 Auto_Cycle_Setup.CheckBox19_OTA.Visible = False
                 Auto_Cycle_Setup.CheckBox17_OCA.Checked = False
                 Auto_Cycle_Setup.CheckBox17_OCA.Visible = False
+                AlarmChecksCleared = True
 
 
                 ' Only the stop panels are set here. The pulsing panels keep the visible state set
