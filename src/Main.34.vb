@@ -388,7 +388,7 @@ Partial Public Class Main
                     ' *********************************************************
                     ' ON TO PUTTING THE DATA IN THE COLUMNS.
                     ' *********************************************************
-                    Dim sw As StreamWriter = File.AppendText(.FileName)
+                    Using sw As StreamWriter = File.AppendText(.FileName)
                     ' There is one row per point of voltage series 0.
                     For i As Integer = 0 To VoltageChart.Series(0).Points.Count - 1
                         oFileText = Format(DateTime.FromOADate(VoltageChart.Series(0).Points(i).XValue) _
@@ -451,6 +451,7 @@ Partial Public Class Main
                         Application.DoEvents()
                     End If
                     sw.Close()
+                    End Using
                 End If
             End With
         Catch ex As Exception
@@ -531,11 +532,12 @@ Partial Public Class Main
                     If ImageFormatDictionary.ContainsKey(extension) Then
                         ' DrawToBitmap captures the tab page at its current size, so the three
                         ' charts appear in one image as laid out on the page.
-                        Dim bm As New Bitmap(GraphViewTabPage.Width, GraphViewTabPage.Height)
+                        Using bm As New Bitmap(GraphViewTabPage.Width, GraphViewTabPage.Height)
                         GraphViewTabPage.DrawToBitmap(bm, New Rectangle(0, 0, GraphViewTabPage.Width, GraphViewTabPage.Height))
                         ' A bitmap made in memory has no file format of its own, so Save without a
                         ' format writes PNG.
                         bm.Save(.FileName)
+                        End Using
                     Else
                         Throw New Exception(String.Format("Only image format '{0}' supported",
                                            String.Join(", ", ImageFormatDictionary.Keys)))
