@@ -299,6 +299,9 @@ Public Class Relay_Board_Control
         Dim DataOut() As Byte = {Value}
         Dim data_count As Long
         data_count = aa_i2c_write(Main.AA_handle, I2C_DEVICE, 0, 1, DataOut)
+        If data_count <= 0 Then
+            RelayBoardError()
+        End If
         If Main.TargetAddressTextBox.Text = "" Then
             MsgBox("Main target address field in the 'Table View' tab is empty.", MsgBoxStyle.Exclamation, "Warning !")
             Exit Sub
