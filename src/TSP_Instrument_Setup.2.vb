@@ -114,8 +114,8 @@ Partial Public Class TSP_Instrument_Setup
                 'Setup Local Vars
                 Dim Stringlist(3) As String
                 ' Split returns one entry per field and replaces the four-slot array declared
-                ' above. A reply with fewer than three commas makes the label line throw
-                ' IndexOutOfRangeException, and nothing in this handler catches it.
+                ' above. Three empty fields are added to the reply first, so a short reply
+                ' shows blank entries on the label line.
                 Dim Reply As String = ""
 
                 'Try to Reopen if previously Open but not active
@@ -130,11 +130,17 @@ Partial Public Class TSP_Instrument_Setup
                         'Check if Reply
                         If Not (Reply = "") Then
                             'Reply
-                            Stringlist = Split(Reply, ",")
+                            Stringlist = Split(Reply & ",,,", ",")
                             'Show on test box
                             Me.USB_Test_Label.Text = "Connected to:" & vbCr & Stringlist(0) & vbCr & Stringlist(1).Replace("MODEL", "Model:") & vbCr & "SN: " & Stringlist(2) & vbCr & "FW: " & Stringlist(3)
                             'Set LED to Green
                             Me.USB_Stat_PictureBox.Image = My.Resources.Green_Led
+                        Else
+                            Me.USB_Stat_PictureBox.Image = My.Resources.Empty_Led
+                            Me.USB_Test_Label.Text = "Not connected to instrument ..."
+                            Me.Use_TSP_Instrument_Setup.Checked = False
+                            Main.TSP_Instrument_in_Use = False
+                            Exit Sub
                         End If
                     Else
                         'No Device Found on specified Port
@@ -144,10 +150,14 @@ Partial Public Class TSP_Instrument_Setup
                         Me.Use_TSP_Instrument_Setup.Checked = False
                         Main.TSP_Instrument_in_Use = False
                         'Set Main LED to Yellow if it was Green
-                        If Not Main.TSP_Stat_PictureBox.Image Is My.Resources.Green_Led_1 Then Exit Sub
+                        If Not "Green".Equals(Main.TSP_Stat_PictureBox.Tag) Then Exit Sub
                         Main.TSP_Stat_PictureBox.Image = My.Resources.Yellow_Led_1
+                        Main.TSP_Stat_PictureBox.Tag = "Yellow"
                         Exit Sub
                     End If ' Connected to Port
+                Else
+                    'Store Buffer
+                    VISAUSB.VISARead(Reply)
                 End If ' Check if Already Connected
 
                 'Set LED to Green
@@ -173,7 +183,7 @@ Partial Public Class TSP_Instrument_Setup
         Dim Stringlist(3) As String
 
         'Validate Com Port Sel
-        If Me.COM_Port_ComboBox.SelectedItem.ToString = "None" Then
+        If Me.COM_Port_ComboBox.SelectedItem Is Nothing OrElse Me.COM_Port_ComboBox.SelectedItem.ToString = "None" Then
             ' Choosing "None" turns instrument use off without touching the port, the LED or the
             ' label.
             Me.Use_TSP_Instrument_Setup.Checked = False
@@ -230,6 +240,7 @@ Partial Public Class TSP_Instrument_Setup
         'Check Buffer if no data in Buffer Exit and Return Un-Authorised
         If Main.COM_Buffer = "" Then
             ' An empty line read back counts as no instrument, and the port is left open.
+            Me.COM_Stat_PictureBox.Image = My.Resources.Empty_Led
             Me.COM_Test_Label.Text = "Not connected to instrument ..."
             Me.Use_TSP_Instrument_Setup.Checked = False
             Main.TSP_Instrument_in_Use = False
@@ -237,8 +248,8 @@ Partial Public Class TSP_Instrument_Setup
         End If
 
         'Write Result to TextBox
-        Stringlist = Split(Main.COM_Buffer, ",")
-        ' The COM reply must hold at least four comma-separated fields. The model field is
+        Stringlist = Split(Main.COM_Buffer & ",,,", ",")
+        ' Missing fields in the COM reply show as blank entries. The model field is
         ' rewritten from " Model" to "Model:", so " Model 2450" shows as "Model: 2450". The USB
         ' path matches "MODEL" instead, so each link expects its own reply casing.
         Me.COM_Test_Label.Text = "Connected to:" & vbCr & Stringlist(0) & vbCr & Stringlist(1).Replace(" Model", "Model:") & vbCr & "SN: " & Stringlist(2) & vbCr & "FW: " & Stringlist(3)
@@ -274,7 +285,7 @@ Partial Public Class TSP_Instrument_Setup
             'Check if Reply
             If Not (Reply = "") Then
                 'Reply
-                Stringlist = Split(Reply, ",")
+                Stringlist = Split(Reply & ",,,", ",")
                 'Show on test box
                 Me.USB_Test_Label.Text = "Connected to:" & vbCr & Stringlist(0) & vbCr & Stringlist(1).Replace("MODEL", "Model:") & vbCr & "SN: " & Stringlist(2) & vbCr & "FW: " & Stringlist(3)
                 'Set LED to Green
