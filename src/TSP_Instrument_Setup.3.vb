@@ -27,7 +27,7 @@ Partial Public Class TSP_Instrument_Setup
                     Main.TSP_Instrument_in_Use = False
                     ' Only a green main-form LED is stepped down to yellow. Any other state is
                     ' left alone.
-                    If Main.TSP_Stat_PictureBox.Image Is My.Resources.Green_Led_1 Then Main.TSP_Stat_PictureBox.Image = My.Resources.Yellow_Led_1
+                    If "Green".Equals(Main.TSP_Stat_PictureBox.Tag) Then Main.TSP_Stat_PictureBox.Image = My.Resources.Yellow_Led_1 : Main.TSP_Stat_PictureBox.Tag = "Yellow"
                     ' Closing the port here lets the block below reopen it with the port and
                     ' settings now selected.
                     If Main.SMU_Port.IsOpen Then Main.SMU_Port.Close()
@@ -75,7 +75,7 @@ lblContinue:    Main.WriteINI("TSP_Series_Instrument", "COMSetings", Main.PortNa
                         If Buffer <> "" Then
                             ' The reply is split on commas. The label uses the first four fields
                             ' as maker, model, serial number and firmware.
-                            data = Split(Buffer, ",")
+                            data = Split(Buffer & ",,,", ",")
                             USB_Test_Label.Text = "Connected to:" & ControlChars.Cr & data(0) & ControlChars.Cr & data(1).Replace("MODEL", "Model:") & ControlChars.Cr & "SN: " & data(2) & ControlChars.Cr & "FW: " & data(3)
                             USB_Stat_PictureBox.Image = My.Resources.Green_Led
                         End If
@@ -84,7 +84,7 @@ lblContinue:    Main.WriteINI("TSP_Series_Instrument", "COMSetings", Main.PortNa
                         USB_Test_Label.Text = "Not connected to instrument ..."
                         Use_TSP_Instrument_Setup.Checked = False
                         Main.TSP_Instrument_in_Use = False
-                        If Main.TSP_Stat_PictureBox.Image Is My.Resources.Green_Led_1 Then Main.TSP_Stat_PictureBox.Image = My.Resources.Yellow_Led_1
+                        If "Green".Equals(Main.TSP_Stat_PictureBox.Tag) Then Main.TSP_Stat_PictureBox.Image = My.Resources.Yellow_Led_1 : Main.TSP_Stat_PictureBox.Tag = "Yellow"
                         ' This skips the green LED but still saves the strings, as the COM branch
                         ' does.
                         GoTo lblContinue1
