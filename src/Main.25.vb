@@ -438,6 +438,8 @@ wrong:
                         xAxis.ScaleView.Zoom(newZoom, newZoomMax)
                         CurrentChart.ChartAreas(0).AxisX.ScaleView.Zoom(newZoom, newZoomMax)
                         TemperatureChart.ChartAreas(0).AxisX.ScaleView.Zoom(newZoom, newZoomMax)
+                        CurrentFZoomLevel -= 1
+                        TemperatureFZoomLevel -= 1
                     Else
                         xAxis.ScaleView.Zoom(newZoom, newZoomMax)
                     End If
@@ -498,6 +500,8 @@ wrong:
                         xAxis.ScaleView.Zoom(newZoom, newZoomMax)
                         VoltageChart.ChartAreas(0).AxisX.ScaleView.Zoom(newZoom, newZoomMax)
                         TemperatureChart.ChartAreas(0).AxisX.ScaleView.Zoom(newZoom, newZoomMax)
+                        VoltageFZoomLevel -= 1
+                        TemperatureFZoomLevel -= 1
                     Else
                         xAxis.ScaleView.Zoom(newZoom, newZoomMax)
                     End If
