@@ -85,6 +85,13 @@ Public Class GaugeTests
                P.Bq27z561R1ToolStripMenuItem.PerformClick()
                Assert.True(P.Bq27z561R1_Panel.Visible)
                Assert.False(P.Bq27742G1_Panel.Visible)
+               ' The auto cycle's alarm stops ticked on the bq40z50 stay ticked across a visit to
+               ' another gauge.
+               P.Bq40z50ToolStripMenuItem.PerformClick()
+               Battery_Reader.My.MyProject.Forms.Auto_Cycle_Setup.CheckBox6_RTA.Checked = True
+               P.Bq27742G1ToolStripMenuItem.PerformClick()
+               P.Bq40z50ToolStripMenuItem.PerformClick()
+               Assert.True(Battery_Reader.My.MyProject.Forms.Auto_Cycle_Setup.CheckBox6_RTA.Checked)
            End Sub)
     End Sub
 
@@ -180,6 +187,10 @@ Public Class GaugeTests
                    Click(P.Set_Button)
                Next
                Assert.Equal("Voltage", P.Label_Custom_Name_1.Text)
+               ' A slot number alone is refused like any other incomplete string.
+               P.Custom_Set_TextBox.Text = "3"
+               Click(P.Set_Button)
+               Assert.Contains(Seen, Function(Box) Box.Contains("Check the fields in comma separated command string!"))
                P.CheckBox_Scan_Custom_1.Checked = True
                P.CheckBox_Scan_Custom_2.Checked = True
                P.RefreshButton.PerformClick()

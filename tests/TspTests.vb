@@ -144,6 +144,17 @@ Public Class TspTests
     End Sub
 
     <Fact>
+    Public Sub AReplyOfFewerThanFourFieldsStillIdentifiesTheInstrument()
+        UI(Sub()
+               Dim F = Setup("USB_Identification_Query=print(smu.measure.read())")
+               Assert.StartsWith("Connected to:" & vbCr & "0", F.USB_Test_Label.Text)
+               F.USB_Test_Label.Text = ""
+               Click(F.USBTestButton)
+               Assert.StartsWith("Connected to:" & vbCr & "0", F.USB_Test_Label.Text)
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub FailuresLeaveTheLinkDownAndClearOnlyTheirOwnReading()
         UI(Sub()
                Dim F = Setup()
