@@ -1,4 +1,4 @@
-' Jobs 13 and 14: the auto cycle over the relay board and the relay board itself, through the menus,
+' The auto cycle over the relay board and the relay board itself, through the menus,
 ' the setup forms and the cycle's own timers. The relay latch (address 27, active low: bit 0 charge,
 ' bit 1 load, bit 2 pulse load) is read back from the bus.
 Imports System.IO

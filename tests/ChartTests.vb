@@ -1,4 +1,4 @@
-' Jobs 9 to 12: Keep Scanning with its charts and battery picture, the chart tools, logging to a CSV
+' Keep Scanning with its charts and battery picture, the chart tools, logging to a CSV
 ' file and printing, through the program's own handlers.
 Imports System.IO
 Imports System.Reflection

@@ -1,4 +1,4 @@
-' The gauge jobs (3, 4, 6, 7, 8, 16 to 21) through the program's own handlers, over the Aardvark
+' The gauge jobs through the program's own handlers, over the Aardvark
 ' stand-in and the example bus files of stubs/bus.
 Public Class GaugeTests
     <Fact>

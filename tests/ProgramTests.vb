@@ -1,4 +1,4 @@
-' Jobs 2, 5, 22, 23 and 24: the licence dialogs, the scan and log intervals, the Tools forms, help
+' The licence dialogs, the scan and log intervals, the Tools forms, help
 ' and About, exit, the keyboard shortcuts, the logo and the clock. The two paths that end the
 ' program (an expired licence, Exit) run it as a process of its own.
 Imports System.IO

@@ -1,4 +1,4 @@
-' Job 1: the start restores the settings from Settings.ini, starts the licence trial and connects.
+' The start restores the settings from Settings.ini, starts the licence trial and connects.
 Imports System.IO
 
 Public Class StartUpTests

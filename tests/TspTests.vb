@@ -1,4 +1,4 @@
-' Job 15: the TSP source-meter over USB (VISA), through Options > TSP Instrument Setup, the form's
+' The TSP source-meter over USB (VISA), through Options > TSP Instrument Setup, the form's
 ' buttons and the main window's TSP panel.
 Imports System.IO
 
