@@ -10,7 +10,7 @@ Partial Class Main
         Label89.Location = New System.Drawing.Point(648, 199)
         Label89.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label89.Name = "Label89"
-        Label89.Size = New System.Drawing.Size(28, VK_CONTROL)
+        Label89.Size = New System.Drawing.Size(28, 17)
         Label89.TabIndex = 133
         Label89.Text = "mV"
         '
@@ -33,7 +33,7 @@ Partial Class Main
         Label14.Location = New System.Drawing.Point(232, 33)
         Label14.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label14.Name = "Label14"
-        Label14.Size = New System.Drawing.Size(36, VK_CONTROL)
+        Label14.Size = New System.Drawing.Size(36, 17)
         Label14.TabIndex = 18
         Label14.Text = "mAh"
         '
@@ -45,7 +45,7 @@ Partial Class Main
         Label50.Location = New System.Drawing.Point(232, 282)
         Label50.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label50.Name = "Label50"
-        Label50.Size = New System.Drawing.Size(28, VK_CONTROL)
+        Label50.Size = New System.Drawing.Size(28, 17)
         Label50.TabIndex = 63
         Label50.Text = "mA"
         '
@@ -68,7 +68,7 @@ Partial Class Main
         Label35.Location = New System.Drawing.Point(232, 420)
         Label35.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label35.Name = "Label35"
-        Label35.Size = New System.Drawing.Size(36, VK_CONTROL)
+        Label35.Size = New System.Drawing.Size(36, 17)
         Label35.TabIndex = 88
         Label35.Text = "mAh"
         '
@@ -78,7 +78,7 @@ Partial Class Main
         CheckBox102.Location = New System.Drawing.Point(329, 33)
         CheckBox102.Margin = New System.Windows.Forms.Padding(4)
         CheckBox102.Name = "CheckBox102"
-        CheckBox102.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox102.Size = New System.Drawing.Size(18, 17)
         CheckBox102.TabIndex = 19
         CheckBox102.UseVisualStyleBackColor = True
         '
@@ -101,7 +101,7 @@ Partial Class Main
         CellVoltage1Label.Location = New System.Drawing.Point(421, 199)
         CellVoltage1Label.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         CellVoltage1Label.Name = "CellVoltage1Label"
-        CellVoltage1Label.Size = New System.Drawing.Size(95, VK_CONTROL)
+        CellVoltage1Label.Size = New System.Drawing.Size(95, 17)
         CellVoltage1Label.TabIndex = 131
         CellVoltage1Label.Text = "Cell 1 Voltage"
         '
@@ -111,7 +111,7 @@ Partial Class Main
         CheckBox116.Location = New System.Drawing.Point(329, 420)
         CheckBox116.Margin = New System.Windows.Forms.Padding(4)
         CheckBox116.Name = "CheckBox116"
-        CheckBox116.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox116.Size = New System.Drawing.Size(18, 17)
         CheckBox116.TabIndex = 89
         CheckBox116.UseVisualStyleBackColor = True
         '
@@ -121,7 +121,7 @@ Partial Class Main
         CheckBox3.Location = New System.Drawing.Point(284, 62)
         CheckBox3.Margin = New System.Windows.Forms.Padding(4)
         CheckBox3.Name = "CheckBox3"
-        CheckBox3.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox3.Size = New System.Drawing.Size(18, 17)
         CheckBox3.TabIndex = 20
         CheckBox3.UseVisualStyleBackColor = True
         '
@@ -133,7 +133,7 @@ Partial Class Main
         CurrentLabel.Location = New System.Drawing.Point(5, 282)
         CurrentLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         CurrentLabel.Name = "CurrentLabel"
-        CurrentLabel.Size = New System.Drawing.Size(55, VK_CONTROL)
+        CurrentLabel.Size = New System.Drawing.Size(55, 17)
         CurrentLabel.TabIndex = 61
         CurrentLabel.Text = "Current"
         '
@@ -143,7 +143,7 @@ Partial Class Main
         CheckBox25.Location = New System.Drawing.Point(700, 199)
         CheckBox25.Margin = New System.Windows.Forms.Padding(4)
         CheckBox25.Name = "CheckBox25"
-        CheckBox25.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox25.Size = New System.Drawing.Size(18, 17)
         CheckBox25.TabIndex = 130
         CheckBox25.UseVisualStyleBackColor = True
         '
@@ -153,7 +153,7 @@ Partial Class Main
         CheckBox17.Location = New System.Drawing.Point(284, 447)
         CheckBox17.Margin = New System.Windows.Forms.Padding(4)
         CheckBox17.Name = "CheckBox17"
-        CheckBox17.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox17.Size = New System.Drawing.Size(18, 17)
         CheckBox17.TabIndex = 90
         CheckBox17.UseVisualStyleBackColor = True
         '
@@ -165,7 +165,7 @@ Partial Class Main
         RemainingTimeAlarmLabel.Location = New System.Drawing.Point(5, 62)
         RemainingTimeAlarmLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         RemainingTimeAlarmLabel.Name = "RemainingTimeAlarmLabel"
-        RemainingTimeAlarmLabel.Size = New System.Drawing.Size(150, VK_CONTROL)
+        RemainingTimeAlarmLabel.Size = New System.Drawing.Size(150, 17)
         RemainingTimeAlarmLabel.TabIndex = 21
         RemainingTimeAlarmLabel.Text = "Remaining Time Alarm"
         '
@@ -175,7 +175,7 @@ Partial Class Main
         CheckBox11.Location = New System.Drawing.Point(284, 282)
         CheckBox11.Margin = New System.Windows.Forms.Padding(4)
         CheckBox11.Name = "CheckBox11"
-        CheckBox11.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox11.Size = New System.Drawing.Size(18, 17)
         CheckBox11.TabIndex = 60
         CheckBox11.UseVisualStyleBackColor = True
         '
@@ -185,7 +185,7 @@ Partial Class Main
         CheckBox124.Location = New System.Drawing.Point(745, 172)
         CheckBox124.Margin = New System.Windows.Forms.Padding(4)
         CheckBox124.Name = "CheckBox124"
-        CheckBox124.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox124.Size = New System.Drawing.Size(18, 17)
         CheckBox124.TabIndex = 129
         CheckBox124.UseVisualStyleBackColor = True
         '
@@ -197,7 +197,7 @@ Partial Class Main
         FullChargeCapacityLabel.Location = New System.Drawing.Point(5, 447)
         FullChargeCapacityLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         FullChargeCapacityLabel.Name = "FullChargeCapacityLabel"
-        FullChargeCapacityLabel.Size = New System.Drawing.Size(138, VK_CONTROL)
+        FullChargeCapacityLabel.Size = New System.Drawing.Size(138, 17)
         FullChargeCapacityLabel.TabIndex = 91
         FullChargeCapacityLabel.Text = "Full Charge Capacity"
         '
@@ -218,7 +218,7 @@ Partial Class Main
         CheckBox110.Location = New System.Drawing.Point(329, 254)
         CheckBox110.Margin = New System.Windows.Forms.Padding(4)
         CheckBox110.Name = "CheckBox110"
-        CheckBox110.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox110.Size = New System.Drawing.Size(18, 17)
         CheckBox110.TabIndex = 59
         CheckBox110.UseVisualStyleBackColor = True
         '
@@ -230,7 +230,7 @@ Partial Class Main
         Label92.Location = New System.Drawing.Point(648, 172)
         Label92.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label92.Name = "Label92"
-        Label92.Size = New System.Drawing.Size(13, VK_CONTROL)
+        Label92.Size = New System.Drawing.Size(13, 17)
         Label92.TabIndex = 128
         Label92.Text = "-"
         '
@@ -253,7 +253,7 @@ Partial Class Main
         Label20.Location = New System.Drawing.Point(232, 62)
         Label20.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label20.Name = "Label20"
-        Label20.Size = New System.Drawing.Size(34, VK_CONTROL)
+        Label20.Size = New System.Drawing.Size(34, 17)
         Label20.TabIndex = 23
         Label20.Text = "min."
         '
@@ -265,7 +265,7 @@ Partial Class Main
         Label53.Location = New System.Drawing.Point(232, 254)
         Label53.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label53.Name = "Label53"
-        Label53.Size = New System.Drawing.Size(28, VK_CONTROL)
+        Label53.Size = New System.Drawing.Size(28, 17)
         Label53.TabIndex = 58
         Label53.Text = "mV"
         '
@@ -288,7 +288,7 @@ Partial Class Main
         Label59.Location = New System.Drawing.Point(232, 447)
         Label59.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label59.Name = "Label59"
-        Label59.Size = New System.Drawing.Size(36, VK_CONTROL)
+        Label59.Size = New System.Drawing.Size(36, 17)
         Label59.TabIndex = 93
         Label59.Text = "mAh"
         '
@@ -298,7 +298,7 @@ Partial Class Main
         CheckBox103.Location = New System.Drawing.Point(329, 62)
         CheckBox103.Margin = New System.Windows.Forms.Padding(4)
         CheckBox103.Name = "CheckBox103"
-        CheckBox103.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox103.Size = New System.Drawing.Size(18, 17)
         CheckBox103.TabIndex = 24
         CheckBox103.UseVisualStyleBackColor = True
         '
@@ -321,7 +321,7 @@ Partial Class Main
         CycleCountLabel.Location = New System.Drawing.Point(421, 172)
         CycleCountLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         CycleCountLabel.Name = "CycleCountLabel"
-        CycleCountLabel.Size = New System.Drawing.Size(83, VK_CONTROL)
+        CycleCountLabel.Size = New System.Drawing.Size(83, 17)
         CycleCountLabel.TabIndex = 126
         CycleCountLabel.Text = "Cycle Count"
         '
@@ -331,7 +331,7 @@ Partial Class Main
         CheckBox117.Location = New System.Drawing.Point(329, 447)
         CheckBox117.Margin = New System.Windows.Forms.Padding(4)
         CheckBox117.Name = "CheckBox117"
-        CheckBox117.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox117.Size = New System.Drawing.Size(18, 17)
         CheckBox117.TabIndex = 94
         CheckBox117.UseVisualStyleBackColor = True
         '
@@ -341,7 +341,7 @@ Partial Class Main
         CheckBox4.Location = New System.Drawing.Point(284, 89)
         CheckBox4.Margin = New System.Windows.Forms.Padding(4)
         CheckBox4.Name = "CheckBox4"
-        CheckBox4.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox4.Size = New System.Drawing.Size(18, 17)
         CheckBox4.TabIndex = 25
         CheckBox4.UseVisualStyleBackColor = True
         '
@@ -353,7 +353,7 @@ Partial Class Main
         VoltageLabel.Location = New System.Drawing.Point(5, 254)
         VoltageLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         VoltageLabel.Name = "VoltageLabel"
-        VoltageLabel.Size = New System.Drawing.Size(56, VK_CONTROL)
+        VoltageLabel.Size = New System.Drawing.Size(56, 17)
         VoltageLabel.TabIndex = 56
         VoltageLabel.Text = "Voltage"
         '
@@ -363,7 +363,7 @@ Partial Class Main
         CheckBox24.Location = New System.Drawing.Point(700, 172)
         CheckBox24.Margin = New System.Windows.Forms.Padding(4)
         CheckBox24.Name = "CheckBox24"
-        CheckBox24.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox24.Size = New System.Drawing.Size(18, 17)
         CheckBox24.TabIndex = 125
         CheckBox24.UseVisualStyleBackColor = True
         '
@@ -373,7 +373,7 @@ Partial Class Main
         CheckBox18.Location = New System.Drawing.Point(700, 6)
         CheckBox18.Margin = New System.Windows.Forms.Padding(4)
         CheckBox18.Name = "CheckBox18"
-        CheckBox18.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox18.Size = New System.Drawing.Size(18, 17)
         CheckBox18.TabIndex = 95
         CheckBox18.UseVisualStyleBackColor = True
         '
@@ -385,7 +385,7 @@ Partial Class Main
         BatteryModeLabel.Location = New System.Drawing.Point(5, 89)
         BatteryModeLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         BatteryModeLabel.Name = "BatteryModeLabel"
-        BatteryModeLabel.Size = New System.Drawing.Size(92, VK_CONTROL)
+        BatteryModeLabel.Size = New System.Drawing.Size(92, 17)
         BatteryModeLabel.TabIndex = 26
         BatteryModeLabel.Text = "Battery Mode"
         ToolTip.SetToolTip(BatteryModeLabel, "Switch between Battery Mode and Manufacturing Status" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "when Bq40z50 is selected and 'Keep Scanning' is Not Active" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "(Ctrl. + mouse click here)")
@@ -396,7 +396,7 @@ Partial Class Main
         CheckBox10.Location = New System.Drawing.Point(284, 254)
         CheckBox10.Margin = New System.Windows.Forms.Padding(4)
         CheckBox10.Name = "CheckBox10"
-        CheckBox10.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox10.Size = New System.Drawing.Size(18, 17)
         CheckBox10.TabIndex = 55
         CheckBox10.UseVisualStyleBackColor = True
         '
@@ -406,7 +406,7 @@ Partial Class Main
         CheckBox123.Location = New System.Drawing.Point(745, 144)
         CheckBox123.Margin = New System.Windows.Forms.Padding(4)
         CheckBox123.Name = "CheckBox123"
-        CheckBox123.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox123.Size = New System.Drawing.Size(18, 17)
         CheckBox123.TabIndex = 124
         CheckBox123.UseVisualStyleBackColor = True
         '
@@ -418,7 +418,7 @@ Partial Class Main
         RunTimetoEmptyLabel.Location = New System.Drawing.Point(421, 6)
         RunTimetoEmptyLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         RunTimetoEmptyLabel.Name = "RunTimetoEmptyLabel"
-        RunTimetoEmptyLabel.Size = New System.Drawing.Size(128, VK_CONTROL)
+        RunTimetoEmptyLabel.Size = New System.Drawing.Size(128, 17)
         RunTimetoEmptyLabel.TabIndex = 96
         RunTimetoEmptyLabel.Text = "Run Time to Empty"
         '
@@ -440,7 +440,7 @@ Partial Class Main
         CheckBox109.Location = New System.Drawing.Point(329, 226)
         CheckBox109.Margin = New System.Windows.Forms.Padding(4)
         CheckBox109.Name = "CheckBox109"
-        CheckBox109.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox109.Size = New System.Drawing.Size(18, 17)
         CheckBox109.TabIndex = 54
         CheckBox109.UseVisualStyleBackColor = True
         '
@@ -452,7 +452,7 @@ Partial Class Main
         Label95.Location = New System.Drawing.Point(648, 144)
         Label95.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label95.Name = "Label95"
-        Label95.Size = New System.Drawing.Size(32, VK_CONTROL)
+        Label95.Size = New System.Drawing.Size(32, 17)
         Label95.TabIndex = 123
         Label95.Text = "Hex"
         '
@@ -475,7 +475,7 @@ Partial Class Main
         Label17.Location = New System.Drawing.Point(232, 89)
         Label17.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label17.Name = "Label17"
-        Label17.Size = New System.Drawing.Size(32, VK_CONTROL)
+        Label17.Size = New System.Drawing.Size(32, 17)
         Label17.TabIndex = 28
         Label17.Text = "Hex"
         '
@@ -487,7 +487,7 @@ Partial Class Main
         Label56.Location = New System.Drawing.Point(232, 226)
         Label56.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label56.Name = "Label56"
-        Label56.Size = New System.Drawing.Size(23, VK_CONTROL)
+        Label56.Size = New System.Drawing.Size(23, 17)
         Label56.TabIndex = 53
         Label56.Text = "°C"
         '
@@ -511,7 +511,7 @@ Partial Class Main
         Label110.Location = New System.Drawing.Point(648, 6)
         Label110.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label110.Name = "Label110"
-        Label110.Size = New System.Drawing.Size(34, VK_CONTROL)
+        Label110.Size = New System.Drawing.Size(34, 17)
         Label110.TabIndex = 98
         Label110.Text = "min."
         '
@@ -521,7 +521,7 @@ Partial Class Main
         CheckBox104.Location = New System.Drawing.Point(329, 89)
         CheckBox104.Margin = New System.Windows.Forms.Padding(4)
         CheckBox104.Name = "CheckBox104"
-        CheckBox104.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox104.Size = New System.Drawing.Size(18, 17)
         CheckBox104.TabIndex = 29
         CheckBox104.UseVisualStyleBackColor = True
         '
@@ -544,7 +544,7 @@ Partial Class Main
         BatteryStatusLabel.Location = New System.Drawing.Point(421, 144)
         BatteryStatusLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         BatteryStatusLabel.Name = "BatteryStatusLabel"
-        BatteryStatusLabel.Size = New System.Drawing.Size(97, VK_CONTROL)
+        BatteryStatusLabel.Size = New System.Drawing.Size(97, 17)
         BatteryStatusLabel.TabIndex = 121
         BatteryStatusLabel.Text = "Battery Status"
         '
@@ -554,7 +554,7 @@ Partial Class Main
         CheckBox118.Location = New System.Drawing.Point(745, 6)
         CheckBox118.Margin = New System.Windows.Forms.Padding(4)
         CheckBox118.Name = "CheckBox118"
-        CheckBox118.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox118.Size = New System.Drawing.Size(18, 17)
         CheckBox118.TabIndex = 99
         CheckBox118.UseVisualStyleBackColor = True
         '
@@ -564,7 +564,7 @@ Partial Class Main
         CheckBox5.Location = New System.Drawing.Point(284, 117)
         CheckBox5.Margin = New System.Windows.Forms.Padding(4)
         CheckBox5.Name = "CheckBox5"
-        CheckBox5.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox5.Size = New System.Drawing.Size(18, 17)
         CheckBox5.TabIndex = 30
         CheckBox5.UseVisualStyleBackColor = True
         '
@@ -576,7 +576,7 @@ Partial Class Main
         TemperatureLabel.Location = New System.Drawing.Point(5, 226)
         TemperatureLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         TemperatureLabel.Name = "TemperatureLabel"
-        TemperatureLabel.Size = New System.Drawing.Size(90, VK_CONTROL)
+        TemperatureLabel.Size = New System.Drawing.Size(90, 17)
         TemperatureLabel.TabIndex = 51
         TemperatureLabel.Text = "Temperature"
         '
@@ -586,7 +586,7 @@ Partial Class Main
         CheckBox23.Location = New System.Drawing.Point(700, 144)
         CheckBox23.Margin = New System.Windows.Forms.Padding(4)
         CheckBox23.Name = "CheckBox23"
-        CheckBox23.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox23.Size = New System.Drawing.Size(18, 17)
         CheckBox23.TabIndex = 120
         CheckBox23.UseVisualStyleBackColor = True
         '
@@ -596,7 +596,7 @@ Partial Class Main
         CheckBox19.Location = New System.Drawing.Point(700, 33)
         CheckBox19.Margin = New System.Windows.Forms.Padding(4)
         CheckBox19.Name = "CheckBox19"
-        CheckBox19.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox19.Size = New System.Drawing.Size(18, 17)
         CheckBox19.TabIndex = 100
         CheckBox19.UseVisualStyleBackColor = True
         '
@@ -608,7 +608,7 @@ Partial Class Main
         AtRateLabel.Location = New System.Drawing.Point(5, 117)
         AtRateLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         AtRateLabel.Name = "AtRateLabel"
-        AtRateLabel.Size = New System.Drawing.Size(55, VK_CONTROL)
+        AtRateLabel.Size = New System.Drawing.Size(55, 17)
         AtRateLabel.TabIndex = 31
         AtRateLabel.Text = "At Rate"
         '
@@ -618,7 +618,7 @@ Partial Class Main
         CheckBox9.Location = New System.Drawing.Point(284, 226)
         CheckBox9.Margin = New System.Windows.Forms.Padding(4)
         CheckBox9.Name = "CheckBox9"
-        CheckBox9.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox9.Size = New System.Drawing.Size(18, 17)
         CheckBox9.TabIndex = 50
         CheckBox9.UseVisualStyleBackColor = True
         '
@@ -628,7 +628,7 @@ Partial Class Main
         CheckBox122.Location = New System.Drawing.Point(745, 117)
         CheckBox122.Margin = New System.Windows.Forms.Padding(4)
         CheckBox122.Name = "CheckBox122"
-        CheckBox122.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox122.Size = New System.Drawing.Size(18, 17)
         CheckBox122.TabIndex = 119
         CheckBox122.UseVisualStyleBackColor = True
         '
@@ -640,7 +640,7 @@ Partial Class Main
         AverageTimetoEmptyLabel.Location = New System.Drawing.Point(421, 33)
         AverageTimetoEmptyLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         AverageTimetoEmptyLabel.Name = "AverageTimetoEmptyLabel"
-        AverageTimetoEmptyLabel.Size = New System.Drawing.Size(155, VK_CONTROL)
+        AverageTimetoEmptyLabel.Size = New System.Drawing.Size(155, 17)
         AverageTimetoEmptyLabel.TabIndex = 101
         AverageTimetoEmptyLabel.Text = "Average Time to Empty"
         '
@@ -661,7 +661,7 @@ Partial Class Main
         CheckBox108.Location = New System.Drawing.Point(329, 199)
         CheckBox108.Margin = New System.Windows.Forms.Padding(4)
         CheckBox108.Name = "CheckBox108"
-        CheckBox108.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox108.Size = New System.Drawing.Size(18, 17)
         CheckBox108.TabIndex = 49
         CheckBox108.UseVisualStyleBackColor = True
         '
@@ -673,7 +673,7 @@ Partial Class Main
         Label98.Location = New System.Drawing.Point(648, 117)
         Label98.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label98.Name = "Label98"
-        Label98.Size = New System.Drawing.Size(28, VK_CONTROL)
+        Label98.Size = New System.Drawing.Size(28, 17)
         Label98.TabIndex = 118
         Label98.Text = "mV"
         '
@@ -696,7 +696,7 @@ Partial Class Main
         Label32.Location = New System.Drawing.Point(232, 117)
         Label32.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label32.Name = "Label32"
-        Label32.Size = New System.Drawing.Size(28, VK_CONTROL)
+        Label32.Size = New System.Drawing.Size(28, 17)
         Label32.TabIndex = 33
         Label32.Text = "mA"
         '
@@ -708,7 +708,7 @@ Partial Class Main
         Label23.Location = New System.Drawing.Point(232, 199)
         Label23.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label23.Name = "Label23"
-        Label23.Size = New System.Drawing.Size(13, VK_CONTROL)
+        Label23.Size = New System.Drawing.Size(13, 17)
         Label23.TabIndex = 48
         Label23.Text = "-"
         '
@@ -731,7 +731,7 @@ Partial Class Main
         Label107.Location = New System.Drawing.Point(648, 33)
         Label107.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label107.Name = "Label107"
-        Label107.Size = New System.Drawing.Size(34, VK_CONTROL)
+        Label107.Size = New System.Drawing.Size(34, 17)
         Label107.TabIndex = 103
         Label107.Text = "min."
         '
@@ -741,7 +741,7 @@ Partial Class Main
         CheckBox105.Location = New System.Drawing.Point(329, 117)
         CheckBox105.Margin = New System.Windows.Forms.Padding(4)
         CheckBox105.Name = "CheckBox105"
-        CheckBox105.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox105.Size = New System.Drawing.Size(18, 17)
         CheckBox105.TabIndex = 34
         CheckBox105.UseVisualStyleBackColor = True
         '
@@ -764,7 +764,7 @@ Partial Class Main
         ChargingVoltageLabel.Location = New System.Drawing.Point(421, 117)
         ChargingVoltageLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         ChargingVoltageLabel.Name = "ChargingVoltageLabel"
-        ChargingVoltageLabel.Size = New System.Drawing.Size(117, VK_CONTROL)
+        ChargingVoltageLabel.Size = New System.Drawing.Size(117, 17)
         ChargingVoltageLabel.TabIndex = 116
         ChargingVoltageLabel.Text = "Charging Voltage"
         '
@@ -774,7 +774,7 @@ Partial Class Main
         CheckBox119.Location = New System.Drawing.Point(745, 33)
         CheckBox119.Margin = New System.Windows.Forms.Padding(4)
         CheckBox119.Name = "CheckBox119"
-        CheckBox119.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox119.Size = New System.Drawing.Size(18, 17)
         CheckBox119.TabIndex = 104
         CheckBox119.UseVisualStyleBackColor = True
         '
@@ -784,7 +784,7 @@ Partial Class Main
         CheckBox6.Location = New System.Drawing.Point(284, 144)
         CheckBox6.Margin = New System.Windows.Forms.Padding(4)
         CheckBox6.Name = "CheckBox6"
-        CheckBox6.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox6.Size = New System.Drawing.Size(18, 17)
         CheckBox6.TabIndex = 35
         CheckBox6.UseVisualStyleBackColor = True
         '
@@ -796,7 +796,7 @@ Partial Class Main
         AtRateOKLabel.Location = New System.Drawing.Point(5, 199)
         AtRateOKLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         AtRateOKLabel.Name = "AtRateOKLabel"
-        AtRateOKLabel.Size = New System.Drawing.Size(79, VK_CONTROL)
+        AtRateOKLabel.Size = New System.Drawing.Size(79, 17)
         AtRateOKLabel.TabIndex = 46
         AtRateOKLabel.Text = "At Rate OK"
         '
@@ -806,7 +806,7 @@ Partial Class Main
         CheckBox22.Location = New System.Drawing.Point(700, 117)
         CheckBox22.Margin = New System.Windows.Forms.Padding(4)
         CheckBox22.Name = "CheckBox22"
-        CheckBox22.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox22.Size = New System.Drawing.Size(18, 17)
         CheckBox22.TabIndex = 115
         CheckBox22.UseVisualStyleBackColor = True
         '
@@ -816,7 +816,7 @@ Partial Class Main
         CheckBox20.Location = New System.Drawing.Point(700, 62)
         CheckBox20.Margin = New System.Windows.Forms.Padding(4)
         CheckBox20.Name = "CheckBox20"
-        CheckBox20.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox20.Size = New System.Drawing.Size(18, 17)
         CheckBox20.TabIndex = 105
         CheckBox20.UseVisualStyleBackColor = True
         '
@@ -828,7 +828,7 @@ Partial Class Main
         AtRateTimetoFullLabel.Location = New System.Drawing.Point(5, 144)
         AtRateTimetoFullLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         AtRateTimetoFullLabel.Name = "AtRateTimetoFullLabel"
-        AtRateTimetoFullLabel.Size = New System.Drawing.Size(132, VK_CONTROL)
+        AtRateTimetoFullLabel.Size = New System.Drawing.Size(132, 17)
         AtRateTimetoFullLabel.TabIndex = 36
         AtRateTimetoFullLabel.Text = "At Rate Time to Full"
         '
@@ -838,7 +838,7 @@ Partial Class Main
         CheckBox8.Location = New System.Drawing.Point(284, 199)
         CheckBox8.Margin = New System.Windows.Forms.Padding(4)
         CheckBox8.Name = "CheckBox8"
-        CheckBox8.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox8.Size = New System.Drawing.Size(18, 17)
         CheckBox8.TabIndex = 45
         CheckBox8.UseVisualStyleBackColor = True
         '
@@ -848,7 +848,7 @@ Partial Class Main
         CheckBox121.Location = New System.Drawing.Point(745, 89)
         CheckBox121.Margin = New System.Windows.Forms.Padding(4)
         CheckBox121.Name = "CheckBox121"
-        CheckBox121.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox121.Size = New System.Drawing.Size(18, 17)
         CheckBox121.TabIndex = 114
         CheckBox121.UseVisualStyleBackColor = True
         '
@@ -860,7 +860,7 @@ Partial Class Main
         AverageTimetoFullLabel.Location = New System.Drawing.Point(421, 62)
         AverageTimetoFullLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         AverageTimetoFullLabel.Name = "AverageTimetoFullLabel"
-        AverageTimetoFullLabel.Size = New System.Drawing.Size(138, VK_CONTROL)
+        AverageTimetoFullLabel.Size = New System.Drawing.Size(138, 17)
         AverageTimetoFullLabel.TabIndex = 106
         AverageTimetoFullLabel.Text = "Average Time to Full"
         '
@@ -881,7 +881,7 @@ Partial Class Main
         CheckBox107.Location = New System.Drawing.Point(329, 172)
         CheckBox107.Margin = New System.Windows.Forms.Padding(4)
         CheckBox107.Name = "CheckBox107"
-        CheckBox107.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox107.Size = New System.Drawing.Size(18, 17)
         CheckBox107.TabIndex = 44
         CheckBox107.UseVisualStyleBackColor = True
         '
@@ -893,7 +893,7 @@ Partial Class Main
         Label101.Location = New System.Drawing.Point(648, 89)
         Label101.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label101.Name = "Label101"
-        Label101.Size = New System.Drawing.Size(28, VK_CONTROL)
+        Label101.Size = New System.Drawing.Size(28, 17)
         Label101.TabIndex = 113
         Label101.Text = "mA"
         '
@@ -916,7 +916,7 @@ Partial Class Main
         Label29.Location = New System.Drawing.Point(232, 144)
         Label29.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label29.Name = "Label29"
-        Label29.Size = New System.Drawing.Size(34, VK_CONTROL)
+        Label29.Size = New System.Drawing.Size(34, 17)
         Label29.TabIndex = 38
         Label29.Text = "min."
         '
@@ -928,7 +928,7 @@ Partial Class Main
         Label26.Location = New System.Drawing.Point(232, 172)
         Label26.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label26.Name = "Label26"
-        Label26.Size = New System.Drawing.Size(34, VK_CONTROL)
+        Label26.Size = New System.Drawing.Size(34, 17)
         Label26.TabIndex = 43
         Label26.Text = "min."
         '
@@ -951,7 +951,7 @@ Partial Class Main
         Label104.Location = New System.Drawing.Point(648, 62)
         Label104.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Label104.Name = "Label104"
-        Label104.Size = New System.Drawing.Size(34, VK_CONTROL)
+        Label104.Size = New System.Drawing.Size(34, 17)
         Label104.TabIndex = 108
         Label104.Text = "min."
         '
@@ -961,7 +961,7 @@ Partial Class Main
         CheckBox106.Location = New System.Drawing.Point(329, 144)
         CheckBox106.Margin = New System.Windows.Forms.Padding(4)
         CheckBox106.Name = "CheckBox106"
-        CheckBox106.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox106.Size = New System.Drawing.Size(18, 17)
         CheckBox106.TabIndex = 39
         CheckBox106.UseVisualStyleBackColor = True
         '
@@ -984,7 +984,7 @@ Partial Class Main
         ChargingCurrentLabel.Location = New System.Drawing.Point(421, 89)
         ChargingCurrentLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         ChargingCurrentLabel.Name = "ChargingCurrentLabel"
-        ChargingCurrentLabel.Size = New System.Drawing.Size(116, VK_CONTROL)
+        ChargingCurrentLabel.Size = New System.Drawing.Size(116, 17)
         ChargingCurrentLabel.TabIndex = 111
         ChargingCurrentLabel.Text = "Charging Current"
         '
@@ -994,7 +994,7 @@ Partial Class Main
         CheckBox120.Location = New System.Drawing.Point(745, 62)
         CheckBox120.Margin = New System.Windows.Forms.Padding(4)
         CheckBox120.Name = "CheckBox120"
-        CheckBox120.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox120.Size = New System.Drawing.Size(18, 17)
         CheckBox120.TabIndex = 109
         CheckBox120.UseVisualStyleBackColor = True
         '
@@ -1004,7 +1004,7 @@ Partial Class Main
         CheckBox7.Location = New System.Drawing.Point(284, 172)
         CheckBox7.Margin = New System.Windows.Forms.Padding(4)
         CheckBox7.Name = "CheckBox7"
-        CheckBox7.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox7.Size = New System.Drawing.Size(18, 17)
         CheckBox7.TabIndex = 40
         CheckBox7.UseVisualStyleBackColor = True
         '
@@ -1016,7 +1016,7 @@ Partial Class Main
         AtRateTimetoEmptyLabel.Location = New System.Drawing.Point(5, 172)
         AtRateTimetoEmptyLabel.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         AtRateTimetoEmptyLabel.Name = "AtRateTimetoEmptyLabel"
-        AtRateTimetoEmptyLabel.Size = New System.Drawing.Size(149, VK_CONTROL)
+        AtRateTimetoEmptyLabel.Size = New System.Drawing.Size(149, 17)
         AtRateTimetoEmptyLabel.TabIndex = 41
         AtRateTimetoEmptyLabel.Text = "At Rate Time to Empty"
         '
@@ -1026,7 +1026,7 @@ Partial Class Main
         CheckBox21.Location = New System.Drawing.Point(700, 89)
         CheckBox21.Margin = New System.Windows.Forms.Padding(4)
         CheckBox21.Name = "CheckBox21"
-        CheckBox21.Size = New System.Drawing.Size(18, VK_CONTROL)
+        CheckBox21.Size = New System.Drawing.Size(18, 17)
         CheckBox21.TabIndex = 110
         CheckBox21.UseVisualStyleBackColor = True
         '

@@ -184,7 +184,7 @@ Partial Public Class Main
                     DeviceValue.Text = Mid(ReadBuff, 21, 2) & Mid(ReadBuff, 19, 2)
                     ' Data(3) and Data(4) go through Val as a decimal number, so "03" and "10"
                     ' show as "3.1", with leading and trailing zeros dropped.
-                    VerValue.Text = CStr(Val(Mid(ReadBuff, VK_CONTROL, 2) & "." & Mid(ReadBuff, 15, 2)))
+                    VerValue.Text = CStr(Val(Mid(ReadBuff, 17, 2) & "." & Mid(ReadBuff, 15, 2)))
                     ' Data(5) is shown in decimal, so &H0A shows as 10.
                     RevValue.Text = CStr(Val("&h" & Mid(ReadBuff, 13, 2)))
                     ' Data(7) is the high byte and Data(6) the low byte. Data(7)=&H00 with
@@ -199,9 +199,9 @@ Partial Public Class Main
                     FG = 2
                     ' In the word-read branch ReadBuff holds only 4 characters at this point, so
                     ' these Mid checks return empty and leave the selector unchanged.
-                    If Mid(ReadBuff, VK_CONTROL, 2) = "01" Then NewGauges_Data_Flash.DF_FuelGauge_ComboBox.SelectedIndex = 0
-                    If Mid(ReadBuff, VK_CONTROL, 2) = "02" Then NewGauges_Data_Flash.DF_FuelGauge_ComboBox.SelectedIndex = 1
-                    If Mid(ReadBuff, VK_CONTROL, 2) = "03" Then NewGauges_Data_Flash.DF_FuelGauge_ComboBox.SelectedIndex = 2
+                    If Mid(ReadBuff, 17, 2) = "01" Then NewGauges_Data_Flash.DF_FuelGauge_ComboBox.SelectedIndex = 0
+                    If Mid(ReadBuff, 17, 2) = "02" Then NewGauges_Data_Flash.DF_FuelGauge_ComboBox.SelectedIndex = 1
+                    If Mid(ReadBuff, 17, 2) = "03" Then NewGauges_Data_Flash.DF_FuelGauge_ComboBox.SelectedIndex = 2
                     If Mid(ReadBuff, 5, 4) = "7504" Then
                         NewGauges_Data_Flash.DF_FuelGauge_ComboBox.SelectedIndex = 2
                         Exit Sub

@@ -221,7 +221,7 @@ CASE1:                                  If Mid(PulsingConditionCheckBoxes, 2, 1)
                                         If Mid(PulsingConditionCheckBoxes, 3, 1) = "1" Then If RemCap < RemCapStartPulsing Then GoTo STARTPULSING
                                     Case FuelGauge_ComboBox.SelectedIndex = 1 'Customized fuel gauge
                                         If Mid(ConditionCheckBoxes_01, 15, 1) = "1" Then If RSOC < SOC_PulsingStart Then GoTo STARTPULSING
-                                        If Mid(ConditionCheckBoxes_01, VK_CONTROL, 1) = "1" Then If Voltage < Voltage_PulsingStart Then GoTo STARTPULSING
+                                        If Mid(ConditionCheckBoxes_01, 17, 1) = "1" Then If Voltage < Voltage_PulsingStart Then GoTo STARTPULSING
                                         If Mid(ConditionCheckBoxes_01, 16, 1) = "1" Then If RemCap < RemCap_PulsingStart Then GoTo STARTPULSING
                                 End Select
                             Case "01"
@@ -241,7 +241,7 @@ CASE1:                                  If Mid(PulsingConditionCheckBoxes, 2, 1)
                                         If Mid(PulsingConditionCheckBoxes, 3, 1) = "1" Then If RemCap < RemCapStartPulsing Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
                                     Case FuelGauge_ComboBox.SelectedIndex = 1 'Customized fuel gauge
                                         If Mid(ConditionCheckBoxes_01, 15, 1) = "1" Then If RSOC < SOC_PulsingStart Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
-                                        If Mid(ConditionCheckBoxes_01, VK_CONTROL, 1) = "1" Then If Voltage < Voltage_PulsingStart Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
+                                        If Mid(ConditionCheckBoxes_01, 17, 1) = "1" Then If Voltage < Voltage_PulsingStart Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
                                         If Mid(ConditionCheckBoxes_01, 16, 1) = "1" Then If RemCap < RemCap_PulsingStart Then DSCHConditionFulfilled = DSCHConditionFulfilled + 1
                                 End Select
                                 ' The > 0 guard keeps 0 = 0 from passing here. The case with no
