@@ -1,9 +1,9 @@
 Public Class Aardvark_Setup
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
         Dim bitrate As Long
-        ' Val returns 0 for empty or non-numeric text, so such input falls back to 200 kHz. A
-        ' negative Main.GetKeyState(17) skips this range check.
-        If Main.GetKeyState(17) >= 0 AndAlso (Val(I2C_SpeedBox.Text) < 1 Or Val(I2C_SpeedBox.Text) > 800) Then
+        ' Val returns 0 for empty or non-numeric text, so such input falls back to 200 kHz.
+        ' Holding Ctrl skips this range check.
+        If Main.GetKeyState(Main.VK_CONTROL) >= 0 AndAlso (Val(I2C_SpeedBox.Text) < 1 Or Val(I2C_SpeedBox.Text) > 800) Then
             MsgBox("Out of range Bitrate (1-800 kHz)." & Chr(13) & "Using default 200 kHz instead!", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Warning !")
             I2C_SpeedBox.Text = "200"
             Main.I2C_Speed = 200

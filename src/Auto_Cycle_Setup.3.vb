@@ -372,7 +372,7 @@ Partial Public Class Auto_Cycle_Setup
         ' while that key is down. The toggle only happens for fuel gauge 0, 1 or 2 and while
         ' KeepScanning is off, so indexes 3 and 4 keep the relative wording. Because this runs in
         ' CheckedChanged, the same click also flips the checked state of the checkbox.
-        If Main.GetKeyState(17) < 0 AndAlso
+        If Main.GetKeyState(Main.VK_CONTROL) < 0 AndAlso
             (Not Main.KeepScanning.Checked And
             (Main.FuelGauge_ComboBox.SelectedIndex = 0 Or Main.FuelGauge_ComboBox.SelectedIndex = 1 Or Main.FuelGauge_ComboBox.SelectedIndex = 2)) Then
 
@@ -394,7 +394,7 @@ Partial Public Class Auto_Cycle_Setup
 
         ' Same Ctrl-click toggle as CheckBox1_RSOC_ASOC, using the "rises above" wording and
         ' setting AsocForCharge.
-        If Main.GetKeyState(17) < 0 AndAlso
+        If Main.GetKeyState(Main.VK_CONTROL) < 0 AndAlso
             (Not Main.KeepScanning.Checked And
             (Main.FuelGauge_ComboBox.SelectedIndex = 0 Or Main.FuelGauge_ComboBox.SelectedIndex = 1 Or Main.FuelGauge_ComboBox.SelectedIndex = 2)) Then
 
@@ -413,7 +413,7 @@ Partial Public Class Auto_Cycle_Setup
     Private Sub RSOC_ASOCPulsingStartCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles RSOC_ASOCPulsingStartCheckBox.CheckedChanged
 
         ' Same Ctrl-click toggle, setting AsocForPulsingStart.
-        If Main.GetKeyState(17) < 0 AndAlso
+        If Main.GetKeyState(Main.VK_CONTROL) < 0 AndAlso
             (Not Main.KeepScanning.Checked And
             (Main.FuelGauge_ComboBox.SelectedIndex = 0 Or Main.FuelGauge_ComboBox.SelectedIndex = 1 Or Main.FuelGauge_ComboBox.SelectedIndex = 2)) Then
 
@@ -432,7 +432,7 @@ Partial Public Class Auto_Cycle_Setup
 
         ' Same Ctrl-click toggle, setting AsocForPulsingStop. This checkbox uses the "drops below"
         ' wording, the same as pulse start.
-        If Main.GetKeyState(17) < 0 AndAlso
+        If Main.GetKeyState(Main.VK_CONTROL) < 0 AndAlso
             (Not Main.KeepScanning.Checked And
             (Main.FuelGauge_ComboBox.SelectedIndex = 0 Or Main.FuelGauge_ComboBox.SelectedIndex = 1 Or Main.FuelGauge_ComboBox.SelectedIndex = 2)) Then
 

@@ -7,7 +7,7 @@ Public Class Interval_Set
 
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
 
-        If Main.GetKeyState(17) >= 0 Then        ' 17 = Ctrl key; holding it skips the range check
+        If Main.GetKeyState(Main.VK_CONTROL) >= 0 Then        ' Holding Ctrl skips the range check
             If Val(ScanIntervalBox.Text) < 1000 Or Val(ScanIntervalBox.Text) > 1800000 Then
                 MsgBox("Out of range scanning interval." + Chr(13) + _
                        "The new value is not accepted!", MsgBoxStyle.Exclamation, "Warning !")

@@ -59,8 +59,8 @@ Partial Public Class TSP_Instrument_Setup
 
                 '----------------------------------------------------------------------
                 '---- If Ctrl key is pressed disable the output -----
-                If (Main.GetKeyState(17) < 0) Then
-                    ' GetKeyState(17) reads the Ctrl key; a negative result means the key is down.
+                If (Main.GetKeyState(Main.VK_CONTROL) < 0) Then
+                    ' GetKeyState(VK_CONTROL) reads the Ctrl key; a negative result means the key is down.
                     Try
                         Main.TSP_Disable_Output()
                         If Main.TSP_Instrument_in_Use Then
@@ -110,7 +110,7 @@ Partial Public Class TSP_Instrument_Setup
 
                 '----------------------------------------------------------------------
                 '---- If Ctrl key is pressed disable the output -----
-                If (Main.GetKeyState(17) < 0) Then
+                If (Main.GetKeyState(Main.VK_CONTROL) < 0) Then
                     Try
                         Main.TSP_Disable_Output()
                         If Main.TSP_Instrument_in_Use Then
@@ -473,7 +473,7 @@ Partial Public Class TSP_Instrument_Setup
     ''' Use_TSP_Instrument_Setup.
     ''' </summary>
     Private Sub COM_Stat_PictureBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles COM_Stat_PictureBox.Click
-        If Main.GetKeyState(17) < 0 Then
+        If Main.GetKeyState(Main.VK_CONTROL) < 0 Then
             If Main.SMU_Port.IsOpen Then Main.SMU_Port.Close()
             COM_Stat_PictureBox.Image = My.Resources.Empty_Led
             Use_TSP_Instrument_Setup.Checked = False
@@ -504,7 +504,7 @@ Partial Public Class TSP_Instrument_Setup
     ''' currently in the resource string box.
     ''' </summary>
     Private Sub USB_Stat_PictureBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles USB_Stat_PictureBox.Click
-        If Main.GetKeyState(17) < 0 Then
+        If Main.GetKeyState(Main.VK_CONTROL) < 0 Then
             VISAUSB.VISAClose(Main.VISAResourceString)
             USB_Stat_PictureBox.Image = My.Resources.Empty_Led
         End If
