@@ -12,12 +12,10 @@ Partial Public Class Main
             Exit Sub
         End If
         SHA_Authentication.Authentication_FuelGauge_ComboBox.SelectedIndex = 0
-        Dim SHAWarning As Boolean = True
-        ' Comparing with True just tests the index: 1 preselects the same gauge, 2 warns about
-        ' SHA-256.
-        If SHAWarning = (Me.FuelGauge_ComboBox.SelectedIndex = 1) Then
+        ' Index 1 preselects the same gauge, 2 warns about SHA-256.
+        If Me.FuelGauge_ComboBox.SelectedIndex = 1 Then
             SHA_Authentication.Authentication_FuelGauge_ComboBox.SelectedIndex = 1
-        ElseIf SHAWarning = (Me.FuelGauge_ComboBox.SelectedIndex = 2) Then
+        ElseIf Me.FuelGauge_ComboBox.SelectedIndex = 2 Then
             MsgBox("Selected Gauge use SHA-256 Authentication!", MsgBoxStyle.Exclamation, "Warning !")
             Application.DoEvents()
         End If

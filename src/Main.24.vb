@@ -398,7 +398,6 @@ Modif:
     End Sub
 
     Private Sub ReadBlockButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadBlockButton.Click
-        Dim IsChecked As Boolean = True
         Dim ii As String = ""
         If RegularCheck(3) = True Then Exit Sub
         If ReadBlockSMBSendCommand.Text = "" Then MsgBox("Command field is empty.", MsgBoxStyle.Exclamation, "Warning !") : Exit Sub
@@ -418,9 +417,9 @@ Modif:
         Dim aa_buffer_read_byte() As Byte = New Byte(0) {}
 
         I2C_DEVICE = "&h" & TargetAddressTextBox1.Text
-        ' IsChecked is always True, so this branch runs when the custom-length box is ticked. It
-        ' reads exactly that many bytes, with no count-byte handling.
-        If IsChecked = CustomLengthCheckBox.Checked Then
+        ' This branch runs when the custom-length box is ticked. It reads exactly that many bytes,
+        ' with no count-byte handling.
+        If CustomLengthCheckBox.Checked Then
             Resa1 = ReadData("&h" & ReadBlockSMBSendCommand.Text, CInt(CustomLengthTextBox.Text), 0, 0, 0)
         Else
             RepeatCointer1 = 0

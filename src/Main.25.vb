@@ -99,10 +99,8 @@ restore_bitrate:
         While Len(tmp) <> 16
             tmp = "0" + tmp
         End While
-        Dim UserInput As Boolean = True
-        ' Branches on the gauge type: True equals (SelectedIndex = 1) only when index 1 is
-        ' selected. Any other index leaves every label unchanged.
-        If UserInput = (FuelGauge_ComboBox.SelectedIndex = 1) Then      '=  known fuel gauge partnumber
+        ' Branches on the gauge type. Any index other than 1 or 2 leaves every label unchanged.
+        If FuelGauge_ComboBox.SelectedIndex = 1 Then      '=  known fuel gauge partnumber
             ' Index 1 reads characters 2-3 of the 16-bit string, that is bits 14 and 13. Example:
             ' "6000" gives 0110000000000000, so "11" means SEALED. "01" matches no branch and
             ' leaves the labels as they were.
@@ -131,7 +129,7 @@ restore_bitrate:
                 NewGauges_Data_Flash.NewGauges_Data_Flash_LockStatusLabel.ForeColor = Color.Red
                 NewGauges_Data_Flash.DF_LockStatusPictureBox.Image = My.Resources.Locked
             End If
-        ElseIf UserInput = (FuelGauge_ComboBox.SelectedIndex = 2) Then
+        ElseIf FuelGauge_ComboBox.SelectedIndex = 2 Then
             ' Index 2 reads characters 7-8, that is bits 9 and 8 of Operation Status A. Example:
             ' "0300" gives 0000001100000000, so "11" means SEALED. "00" matches no branch.
             If Mid(tmp, 7, 2) = "01" Then

@@ -214,12 +214,10 @@ Partial Public Class Main
         End If
 
 
-        Dim moo As Boolean = True
-
         ' Select Case True idiom: the first Case whose condition is True runs and the rest are
         ' skipped. With no selection (SelectedIndex = -1) or an index above 2, no Case runs, so
         ' only the defaults and the shared block above apply.
-        Select Case moo
+        Select Case True
             Case FuelGauge_ComboBox.SelectedIndex = 0 ' Bq40z50
 
                 UnlockGroupBox.Visible = False
