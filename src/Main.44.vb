@@ -7,30 +7,30 @@ Imports System.Windows.Forms.VisualStyles.VisualStyleElement.ProgressBar
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
-    Partial Friend NotInheritable Class bz
+    Partial Friend NotInheritable Class ExceptionReport
         ''' <summary>
         ''' Holds the exception whose Message is shown and the form whose title becomes the dialog
-        ''' caption. Both must be set before oi or oj runs, or the call throws
+        ''' caption. Both must be set before ShowReport or ShowMessageBox runs, or the call throws
         ''' NullReferenceException.
         ''' </summary>
-        Public og As Exception
-        Public oh As Main
+        Public ReportedException As Exception
+        Public OwnerForm As Main
         ''' <summary>
-        ''' Copies only the exception from arg0, never the form reference, so oh on the new instance
-        ''' starts as Nothing and has to be assigned before showing. Passing Nothing leaves both
-        ''' fields Nothing.
+        ''' Copies only the exception from Source, never the form reference, so OwnerForm on the new
+        ''' instance starts as Nothing and has to be assigned before showing. Passing Nothing leaves
+        ''' both fields Nothing.
         ''' </summary>
-        Public Sub New(ByVal arg0 As bz)
-            If arg0 IsNot Nothing Then
-                Me.og = arg0.og
+        Public Sub New(ByVal Source As ExceptionReport)
+            If Source IsNot Nothing Then
+                Me.ReportedException = Source.ReportedException
             End If
         End Sub
         ''' <summary>
         ''' Shows the dialog and discards the result. With only an OK button there is nothing useful
         ''' to check.
         ''' </summary>
-        Friend Sub oi()
-            Me.oj()
+        Friend Sub ShowReport()
+            Me.ShowMessageBox()
         End Sub
 
 
@@ -38,23 +38,23 @@ Partial Public Class Main
         ''' MsgBox is modal and blocks the calling thread until the user closes it. Exclamation with
         ''' no button flag gives a single OK button, so the result is always Ok.
         ''' </summary>
-        Friend Function oj() As MsgBoxResult
+        Friend Function ShowMessageBox() As MsgBoxResult
             ' An exception with an empty Message yields a box with only the icon and the form's
             ' title.
-            Return MsgBox(Me.og.Message, MsgBoxStyle.Exclamation, Me.oh.Text)
+            Return MsgBox(Me.ReportedException.Message, MsgBoxStyle.Exclamation, Me.OwnerForm.Text)
         End Function
 
     End Class
     ''' <summary>
-    ''' Same contract as bz: the copy constructor takes the exception but not the form, so set ol
-    ''' before calling om or oo.
+    ''' Same contract as ExceptionReport: the copy constructor takes the exception but not the
+    ''' form, so set ol before calling om or oo.
     ''' </summary>
     Friend NotInheritable Class ca
         Public ok As Exception
         Public ol As Main
-        Public Sub New(ByVal arg0 As ca)
-            If arg0 IsNot Nothing Then
-                Me.ok = arg0.ok
+        Public Sub New(ByVal Source As ca)
+            If Source IsNot Nothing Then
+                Me.ok = Source.ok
             End If
         End Sub
         Friend Sub om()
@@ -68,14 +68,14 @@ Partial Public Class Main
 
     End Class
     ''' <summary>
-    ''' Same contract as bz: set oq after copying, before os or ot runs.
+    ''' Same contract as ExceptionReport: set oq after copying, before os or ot runs.
     ''' </summary>
     Friend NotInheritable Class cb
         Public op As Exception
         Public oq As Main
-        Public Sub New(ByVal arg0 As cb)
-            If arg0 IsNot Nothing Then
-                Me.op = arg0.op
+        Public Sub New(ByVal Source As cb)
+            If Source IsNot Nothing Then
+                Me.op = Source.op
             End If
         End Sub
         Friend Sub os()
@@ -88,14 +88,14 @@ Partial Public Class Main
 
     End Class
     ''' <summary>
-    ''' Same contract as bz: set ov after copying, before showing.
+    ''' Same contract as ExceptionReport: set ov after copying, before showing.
     ''' </summary>
     Friend NotInheritable Class cc
         Public ou As Exception
         Public ov As Main
-        Public Sub New(ByVal arg0 As cc)
-            If arg0 IsNot Nothing Then
-                Me.ou = arg0.ou
+        Public Sub New(ByVal Source As cc)
+            If Source IsNot Nothing Then
+                Me.ou = Source.ou
             End If
         End Sub
         Friend Sub ow()
@@ -108,14 +108,14 @@ Partial Public Class Main
 
     End Class
     ''' <summary>
-    ''' Same contract as bz: set oz after copying, before showing.
+    ''' Same contract as ExceptionReport: set oz after copying, before showing.
     ''' </summary>
     Friend NotInheritable Class cd
         Public oy As Exception
         Public oz As Main
-        Public Sub New(ByVal arg0 As cd)
-            If arg0 IsNot Nothing Then
-                Me.oy = arg0.oy
+        Public Sub New(ByVal Source As cd)
+            If Source IsNot Nothing Then
+                Me.oy = Source.oy
             End If
         End Sub
         Friend Sub pa()
@@ -131,9 +131,9 @@ Partial Public Class Main
     Friend NotInheritable Class ce
         Public pc As Exception
         Public pd As Main
-        Public Sub New(ByVal arg0 As ce)
-            If arg0 IsNot Nothing Then
-                Me.pc = arg0.pc
+        Public Sub New(ByVal Source As ce)
+            If Source IsNot Nothing Then
+                Me.pc = Source.pc
             End If
         End Sub
         Friend Sub pe()
@@ -149,9 +149,9 @@ Partial Public Class Main
     Friend NotInheritable Class cf
         Public pg As Exception
         Public ph As Main
-        Public Sub New(ByVal arg0 As cf)
-            If arg0 IsNot Nothing Then
-                Me.pg = arg0.pg
+        Public Sub New(ByVal Source As cf)
+            If Source IsNot Nothing Then
+                Me.pg = Source.pg
             End If
         End Sub
         Friend Sub pi()
@@ -167,9 +167,9 @@ Partial Public Class Main
     Friend NotInheritable Class cg
         Public pk As Exception
         Public pl As Main
-        Public Sub New(ByVal arg0 As cg)
-            If arg0 IsNot Nothing Then
-                Me.pk = arg0.pk
+        Public Sub New(ByVal Source As cg)
+            If Source IsNot Nothing Then
+                Me.pk = Source.pk
             End If
         End Sub
         Friend Sub pm()
@@ -185,9 +185,9 @@ Partial Public Class Main
     Friend NotInheritable Class ch
         Public po As Exception
         Public pp As Main
-        Public Sub New(ByVal arg0 As ch)
-            If arg0 IsNot Nothing Then
-                Me.po = arg0.po
+        Public Sub New(ByVal Source As ch)
+            If Source IsNot Nothing Then
+                Me.po = Source.po
             End If
         End Sub
         Friend Sub pq()
@@ -203,9 +203,9 @@ Partial Public Class Main
     Friend NotInheritable Class ci
         Public ps As Exception
         Public pt As Main
-        Public Sub New(ByVal arg0 As ci)
-            If arg0 IsNot Nothing Then
-                Me.ps = arg0.ps
+        Public Sub New(ByVal Source As ci)
+            If Source IsNot Nothing Then
+                Me.ps = Source.ps
             End If
         End Sub
         Friend Sub pu()
@@ -221,9 +221,9 @@ Partial Public Class Main
     Friend NotInheritable Class cj
         Public pw As Exception
         Public px As Main
-        Public Sub New(ByVal arg0 As cj)
-            If arg0 IsNot Nothing Then
-                Me.pw = arg0.pw
+        Public Sub New(ByVal Source As cj)
+            If Source IsNot Nothing Then
+                Me.pw = Source.pw
             End If
         End Sub
         Friend Sub py()
@@ -239,9 +239,9 @@ Partial Public Class Main
     Friend NotInheritable Class ck
         Public qa As Exception
         Public qb As Main
-        Public Sub New(ByVal arg0 As ck)
-            If arg0 IsNot Nothing Then
-                Me.qa = arg0.qa
+        Public Sub New(ByVal Source As ck)
+            If Source IsNot Nothing Then
+                Me.qa = Source.qa
             End If
         End Sub
         Friend Sub qc()
@@ -257,9 +257,9 @@ Partial Public Class Main
     Friend NotInheritable Class cl
         Public qe As Exception
         Public qf As Main
-        Public Sub New(ByVal arg0 As cl)
-            If arg0 IsNot Nothing Then
-                Me.qe = arg0.qe
+        Public Sub New(ByVal Source As cl)
+            If Source IsNot Nothing Then
+                Me.qe = Source.qe
             End If
         End Sub
         Friend Sub qg()
@@ -275,9 +275,9 @@ Partial Public Class Main
     Friend NotInheritable Class cm
         Public qi As Exception
         Public qj As Main
-        Public Sub New(ByVal arg0 As cm)
-            If arg0 IsNot Nothing Then
-                Me.qi = arg0.qi
+        Public Sub New(ByVal Source As cm)
+            If Source IsNot Nothing Then
+                Me.qi = Source.qi
             End If
         End Sub
         Friend Sub qk()
@@ -293,9 +293,9 @@ Partial Public Class Main
     Friend NotInheritable Class cn
         Public qm As Exception
         Public qn As Main
-        Public Sub New(ByVal arg0 As cn)
-            If arg0 IsNot Nothing Then
-                Me.qm = arg0.qm
+        Public Sub New(ByVal Source As cn)
+            If Source IsNot Nothing Then
+                Me.qm = Source.qm
             End If
         End Sub
         Friend Sub qo()
@@ -311,9 +311,9 @@ Partial Public Class Main
     Friend NotInheritable Class co
         Public qq As Exception
         Public qr As Main
-        Public Sub New(ByVal arg0 As co)
-            If arg0 IsNot Nothing Then
-                Me.qq = arg0.qq
+        Public Sub New(ByVal Source As co)
+            If Source IsNot Nothing Then
+                Me.qq = Source.qq
             End If
         End Sub
         Friend Sub qs()
@@ -329,9 +329,9 @@ Partial Public Class Main
     Friend NotInheritable Class cp
         Public qu As Exception
         Public qv As Main
-        Public Sub New(ByVal arg0 As cp)
-            If arg0 IsNot Nothing Then
-                Me.qu = arg0.qu
+        Public Sub New(ByVal Source As cp)
+            If Source IsNot Nothing Then
+                Me.qu = Source.qu
             End If
         End Sub
         Friend Sub qw()
@@ -347,9 +347,9 @@ Partial Public Class Main
     Friend NotInheritable Class cq
         Public qy As Exception
         Public qz As Main
-        Public Sub New(ByVal arg0 As cq)
-            If arg0 IsNot Nothing Then
-                Me.qy = arg0.qy
+        Public Sub New(ByVal Source As cq)
+            If Source IsNot Nothing Then
+                Me.qy = Source.qy
             End If
         End Sub
         Friend Sub ra()
@@ -365,9 +365,9 @@ Partial Public Class Main
     Friend NotInheritable Class cr
         Public rc As Exception
         Public rd As Main
-        Public Sub New(ByVal arg0 As cr)
-            If arg0 IsNot Nothing Then
-                Me.rc = arg0.rc
+        Public Sub New(ByVal Source As cr)
+            If Source IsNot Nothing Then
+                Me.rc = Source.rc
             End If
         End Sub
         Friend Sub re()
@@ -383,9 +383,9 @@ Partial Public Class Main
     Friend NotInheritable Class cs
         Public rg As Exception
         Public rh As Main
-        Public Sub New(ByVal arg0 As cs)
-            If arg0 IsNot Nothing Then
-                Me.rg = arg0.rg
+        Public Sub New(ByVal Source As cs)
+            If Source IsNot Nothing Then
+                Me.rg = Source.rg
             End If
         End Sub
         Friend Sub ri()
@@ -433,14 +433,15 @@ Partial Public Class Main
     End Class
 
     ''' <summary>
-    ''' The program's error reporter: the message in a box titled like the main form, through bz.
+    ''' The program's error reporter: the message in a box titled like the main form, through
+    ''' ExceptionReport.
     ''' Every caller runs it on a thread of its own.
     ''' </summary>
     Private Sub ShowThreadExceptionDialog(ByVal ex As Exception)
-        Dim Report As New bz(Nothing)
-        Report.og = ex
-        Report.oh = Me
-        Report.oi()
+        Dim Report As New ExceptionReport(Nothing)
+        Report.ReportedException = ex
+        Report.OwnerForm = Me
+        Report.ShowReport()
     End Sub
 
     Private Sub ErrorHandling(ByVal ex As Exception)
