@@ -3,12 +3,10 @@ Partial Public Class Auto_Cycle_Setup
 
 #Region " -- Form Handels -- "
     Private Sub AutoCycleSetup_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' The window is only hidden, so that a running cycle still reads the values set in it. The
-        ' menu adds the instance to the title at each opening.
+        ' The window is only hidden, so that a running cycle still reads the values set in it.
         If e.CloseReason = CloseReason.UserClosing Then
             e.Cancel = True
             Me.Hide()
-            Me.Text = Split(Me.Text, "    (")(0)
         End If
     End Sub
     Private Sub OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK.Click
