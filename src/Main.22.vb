@@ -222,11 +222,13 @@ Partial Public Class Main
             Return
         End If
 
+        'Extract the information from the input string ********************************************
+        vals = Split(Custom_Set_TextBox.Text, ",")
+
         ' More than seven comma-separated fields, or fewer without a clear request, are rejected
         ' before any slot is touched.
-        If Split(Custom_Set_TextBox.Text, ",").Length > 7 Or
-            (Split(Custom_Set_TextBox.Text, ",").Length < 7 And Custom_Set_TextBox.Text <> "*" And
-             Not (Split(Custom_Set_TextBox.Text, ",").Length >= 2 AndAlso Split(Custom_Set_TextBox.Text, ",")(1) = "*")) Then
+        If vals.Length > 7 Or
+            (vals.Length < 7 And Custom_Set_TextBox.Text <> "*" And Not (vals.Length >= 2 AndAlso vals(1) = "*")) Then
             Set_Result_PictureBox.Image = My.Resources.Wrong_sign
             MsgBox("Check the fields in comma separated command string!", MsgBoxStyle.Exclamation, "Warning !")
             Application.DoEvents()
@@ -234,9 +236,6 @@ Partial Public Class Main
             Bq40z50_Panel.Focus()
             Return
         End If
-
-        'Extract the information from the input string ********************************************
-        vals = Split(Custom_Set_TextBox.Text, ",")
 
         'If * then clear ***************************************************************************
         If Custom_Set_TextBox.Text = "*" Then

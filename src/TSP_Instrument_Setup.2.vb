@@ -234,9 +234,6 @@ Partial Public Class TSP_Instrument_Setup
             End If
             Exit Sub
         End Try
-        'Set LED to Green
-        Me.COM_Stat_PictureBox.Image = My.Resources.Green_Led
-
         'Check Buffer if no data in Buffer Exit and Return Un-Authorised
         If Main.COM_Buffer = "" Then
             ' An empty line read back counts as no instrument, and the port is left open.
@@ -246,6 +243,8 @@ Partial Public Class TSP_Instrument_Setup
             Main.TSP_Instrument_in_Use = False
             Exit Sub
         End If
+        'Set LED to Green
+        Me.COM_Stat_PictureBox.Image = My.Resources.Green_Led
 
         'Write Result to TextBox
         Stringlist = Split(Main.COM_Buffer & ",,,", ",")
