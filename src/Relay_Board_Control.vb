@@ -111,6 +111,7 @@ Public Class Relay_Board_Control
     Public Sub LoadRelay()
         Dim RelayBoardAddress As Integer
         RelayBoardAddress = Val("&h" & AddressTextLabel.Text)
+        StopIfPulsingIsStarted()
         If Mid(Main.RelayRegister, 7, 1) = "0" Then
             Main.RelayRegister = Microsoft.VisualBasic.Left(Main.RelayRegister, 6) & "1" & Microsoft.VisualBasic.Right(Main.RelayRegister, 1)
             WriteRelayRegister(RelayBoardAddress, BinaryToDecimal(Main.RelayRegister))
@@ -158,7 +159,6 @@ Public Class Relay_Board_Control
             Main.DischargingPictureBox.Image = My.Resources.Empty_Led
         End If
 
-        StopIfPulsingIsStarted()
         If Main.TargetAddressTextBox.Text = "" Then
             MsgBox("Main target address field in the 'Table View' tab is empty.", MsgBoxStyle.Exclamation, "Warning !")
             Exit Sub
@@ -174,6 +174,7 @@ Public Class Relay_Board_Control
     Public Sub ExtLoadRelay()
         Dim RelayBoardAddress As Integer
         RelayBoardAddress = Val("&h" & AddressTextLabel.Text)
+        StopIfPulsingIsStarted()
         If Mid(Main.RelayRegister, 6, 1) = "0" Then
             Main.RelayRegister = Microsoft.VisualBasic.Left(Main.RelayRegister, 5) & "1" & Microsoft.VisualBasic.Right(Main.RelayRegister, 2)
             WriteRelayRegister(RelayBoardAddress, BinaryToDecimal(Main.RelayRegister))
@@ -231,7 +232,6 @@ Public Class Relay_Board_Control
             Main.DischargingPictureBox.Image = My.Resources.Empty_Led
         End If
 
-        StopIfPulsingIsStarted()
         If Main.TargetAddressTextBox.Text = "" Then
             MsgBox("Main target address field in the 'Table View' tab is empty.", MsgBoxStyle.Exclamation, "Warning !")
             Exit Sub
@@ -421,8 +421,8 @@ Public Class Relay_Board_Control
     End Sub
 
     ''' <summary>
-    ''' This is called after each load relay change. It always leaves Current at 0, Discharge False
-    ''' and both pulsing timers stopped.
+    ''' This is called before each load relay change, so the flags that the change sets stand. It
+    ''' leaves Current at 0, Discharge False and both pulsing timers stopped.
     ''' </summary>
     Public Shared Sub StopIfPulsingIsStarted()
         If Main.EnablePulsingCheckBox = False Then

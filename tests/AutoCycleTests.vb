@@ -119,6 +119,22 @@ Public Class AutoCycleTests
     End Sub
 
     <Fact>
+    Public Sub ALoadSwitchedOnByHandDuringTheCycleIsDischargedToItsStop()
+        UI(Sub()
+               ' In the rest before the charge, relay 2 and later relay 3 are switched on in the relay
+               ' window; each discharge ends at its stop, RSOC 15 below 20.
+               Dim P = Started(DialogResult.Yes, Sub(Options) Options.RSOC_ASOC_DSCH_TextBox.Text = "20", "RelaxTimeBeforeCharge=2")
+               Dim R = Battery_Reader.My.MyProject.Forms.Relay_Board_Control
+               Click(R.Relay2)
+               Assert.True(PumpUntil(Function() P.AutoCycleStatusLabel.Text = "Cycle Counter: 1 of 2 Discharges"))
+               Assert.Equal("FF", Latch())
+               Click(R.Relay3)
+               Assert.True(PumpUntil(Function() Not P.AutoCycleCheckTimer.Enabled))
+               Assert.Equal({"FF", "Successfully completed 2 of 2 Discharges"}, {Latch(), P.AutoCycleStatusLabel.Text})
+           End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PulsesComeInSeriesWithTheGapBetweenThem()
         UI(Sub()
                Dim Latches As New List(Of String)
