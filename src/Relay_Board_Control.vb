@@ -50,6 +50,7 @@ Public Class Relay_Board_Control
         Dim RelayBoardAddress As Integer
         ' Val gives 0 when the label is empty, and "27" gives 39.
         RelayBoardAddress = Val("&h" & AddressTextLabel.Text)
+        StopIfPulsingIsStarted()
         ' RelayRegister is an eight-character string of "0" and "1" with bit 0 last. Character 8
         ' is the supply relay, 7 the main load and 6 the extra load. A "0" means the relay is on,
         ' so this branch turns the supply off.
@@ -421,7 +422,7 @@ Public Class Relay_Board_Control
     End Sub
 
     ''' <summary>
-    ''' This is called before each load relay change, so the flags that the change sets stand. It
+    ''' This is called before each relay change, so the flags that the change sets stand. It
     ''' leaves Current at 0, Discharge False and both pulsing timers stopped.
     ''' </summary>
     Public Shared Sub StopIfPulsingIsStarted()

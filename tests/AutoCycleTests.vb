@@ -142,11 +142,15 @@ Public Class AutoCycleTests
                ' 1 s off and 2 s between series.
                Dim P = Started(DialogResult.No, Nothing, "PulsingState=ONPulses", "PulsingConditionCheckBoxes=1001001010010010", "StartPulsingRSOC=50",
                                "StopPulsingRSOC=5", "TotalPulsingStartCheckBoxesChecked=1", "TotalPulsingStopCheckBoxesChecked=1",
-                               "TimerPulsingONTime=1", "TimerPulsingOFFTime=1", "PulsesInSeries=2", "TimeBetweenSeries=2")
+                               "TimerPulsingONTime=1", "TimerPulsingOFFTime=1", "PulsesInSeries=2", "TimeBetweenSeries=2", "ChargeStopRSOC=90")
                Assert.True(Watch(Latches, Function() P.TimerPulsingOFFTime.Interval = 2000))
                Assert.Equal(2, P.PulseCounter)
                Assert.True(Watch(Latches, Function() P.TimerPulsingOFFTime.Interval = 1000))
                Assert.Equal(0, P.PulseCounter)
+               ' The supply (relay 1) switched on in the relay window ends the pulses, so the extra
+               ' load stays off while the battery charges.
+               Click(Battery_Reader.My.MyProject.Forms.Relay_Board_Control.Relay1)
+               Assert.False(PumpUntil(Function() Latch() <> "FE", 3000))
                P.StopAutoCycleToolStripMenuItem.PerformClick()
                Assert.Equal({"FF", "FD", "F9", "FD", "F9", "FD", "F9"}, Latches)
            End Sub)
